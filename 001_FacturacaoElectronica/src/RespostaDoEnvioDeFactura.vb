@@ -1,0 +1,13 @@
+Public Class RespostaDoEnvioDeFactura
+    Public Property requestID As String
+    ''' <summary>
+    ''' Holds a single error record despite its name, not a collection.
+    ''' </summary>
+    Public Property errorList As RespostaDoEnvioDeFacturaListaDeErros
+End Class
+
+Public Class RespostaDoEnvioDeFacturaListaDeErros
+    Public Property idError As String
+    Public Property documentNo As String
+    Public Property descriptionError As String
+End Class

@@ -1,0 +1,3 @@
+Imports System.Data.OleDb
+Public Class FrmLevantamentosPrecosAoFornecedor
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' This part adds no behaviour; the designer part sets only size and captions.
+''' </summary>
+Public Class FrmProdutosCORRIGE
+
+End Class

@@ -1,0 +1,29 @@
+Public Class FormCaixaDeMensagem
+    Private Sub CARREGAR_IMAGEM(ByVal Tipo50 As String, ByVal Mensagem50 As String, ByVal Titulo50 As String)
+        ' The icon file is named after the type and sits beside the program, so "Sucesso" gives
+        ' "NotSucesso.png".
+        Dim caminhoGeral As String = Application.StartupPath() & "/Not" & Tipo50 & ".png"
+        Me.Text = Titulo50
+        Me.legendaMenagem.Text = Mensagem50
+        If My.Computer.FileSystem.FileExists(caminhoGeral) Then
+            Me.QuadroDeImagem.Load(caminhoGeral)
+        Else
+            ' Without the file, any earlier icon is cleared instead of staying on screen.
+            Me.QuadroDeImagem.Image = Nothing
+        End If
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim TEXTO_TITULO_MENSAGEM As String = "Deseja salvar as alterações deste formulário e todos os seus campos?"
+        ' The window title comes from the hidden footer label's text.
+        Dim TEXTO_RODAPE As String = Me.rodapeTitulo.Text
+        Dim TIPONOT7387 As String = "Sucesso"
+
+
+        CARREGAR_IMAGEM(TIPONOT7387, TEXTO_TITULO_MENSAGEM, TEXTO_RODAPE)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+End Class
