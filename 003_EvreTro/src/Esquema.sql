@@ -1,0 +1,113 @@
+-- The program's databases, one schema for all of them. The build makes each database the
+-- connection strings name from this file (SQLite files kept by the Access engine stand-in);
+-- the tests make theirs from it in a temporary folder. Text columns compare without regard
+-- to case, as in Access. No licence, serial or key rows.
+
+-- Locations, clients and suppliers (ClienteCorrigir, ClienteNaoIntegro, Actualizar)
+CREATE TABLE Tb00Paises (
+    CodigoPais TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE Tb00Provincias (
+    CodigoProvincia TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE,
+    CodigoPais TEXT(10) COLLATE NOCASE);
+CREATE TABLE Tb00Municipios (
+    CodigoMunicipio TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE,
+    CodigoProvincia TEXT(10) COLLATE NOCASE);
+CREATE TABLE tb01CategoriaClientes (
+    CodigoCategoriaCliente TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE tb01Clientes (
+    CodigoCliente TEXT(50) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(200) COLLATE NOCASE,
+    CodigoCategoriaCliente TEXT(10) COLLATE NOCASE,
+    CodigoPais TEXT(10) COLLATE NOCASE,
+    CodigoProvincia TEXT(10) COLLATE NOCASE,
+    CodigoMunicipio TEXT(10) COLLATE NOCASE,
+    NomeCidade TEXT(100) COLLATE NOCASE,
+    TipoDeContabilidade TEXT(50) COLLATE NOCASE,
+    IdAutoFacturacao TEXT(20) COLLATE NOCASE);
+CREATE TABLE tb01Fornecedores (
+    CodigoFornecedor TEXT(50) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(200) COLLATE NOCASE,
+    CodigoPais TEXT(10) COLLATE NOCASE,
+    CodigoProvincia TEXT(10) COLLATE NOCASE,
+    CodigoMunicipio TEXT(10) COLLATE NOCASE,
+    IdAutoFacturacao TEXT(20) COLLATE NOCASE);
+INSERT INTO Tb00Paises VALUES ('AO', 'Angola');
+INSERT INTO Tb00Provincias VALUES ('UIG', 'Uíge', 'AO');
+INSERT INTO Tb00Municipios VALUES ('UIG16', 'Uíge', 'UIG');
+INSERT INTO tb01CategoriaClientes VALUES ('NAC', 'Nacional');
+
+-- Users (UtilizadorNaoIntegro)
+CREATE TABLE Tb00TiposDeUtilizadores (
+    CodigoTipoUtilizador TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE Tb00Utilizadores (
+    NomeDeUsuario TEXT(50) COLLATE NOCASE PRIMARY KEY,
+    NomeCompleto TEXT(200) COLLATE NOCASE,
+    CodigoTipoUtilizador TEXT(20) COLLATE NOCASE);
+INSERT INTO Tb00TiposDeUtilizadores VALUES ('ADMIN', 'Administrador');
+
+-- Taxes, products and sales (ProdutosInconsistentes, ImpostoAGT, PreencherColuna)
+CREATE TABLE tb100Impostos (
+    CodigoImposto TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE,
+    CodigoCategoriaImposto TEXT(10) COLLATE NOCASE,
+    Taxa DOUBLE);
+CREATE TABLE tb100MotivosDeIsencao (
+    CodigoMotivo TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(255) COLLATE NOCASE,
+    Activo YESNO DEFAULT 0);
+CREATE TABLE tb03Produtos (
+    CodigoProduto TEXT(50) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(200) COLLATE NOCASE,
+    CodigoDoImposto TEXT(20) COLLATE NOCASE,
+    CodigoDoImpostoAGT TEXT(20) COLLATE NOCASE,
+    CodigoMotivo TEXT(10) COLLATE NOCASE,
+    TaxaDoImposto DOUBLE DEFAULT 0,
+    DesignacaoDoMotivo TEXT(255) COLLATE NOCASE,
+    NomeDoImposto TEXT(100) COLLATE NOCASE,
+    CodigoCategoriaImpostoAGT TEXT(10) COLLATE NOCASE,
+    CodigoTipoRetencao TEXT(20) COLLATE NOCASE,
+    TaxaRetencaoNaFonte DOUBLE DEFAULT 0,
+    CodigoTipoRetencaoAGT TEXT(20) COLLATE NOCASE,
+    DescricaoRetencaoAGT TEXT(255) COLLATE NOCASE,
+    Excluido YESNO DEFAULT 0);
+CREATE TABLE tb03DetalheVendaMercadorias (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    CodigoVenda TEXT(50) COLLATE NOCASE,
+    CodigoProduto TEXT(50) COLLATE NOCASE,
+    Quantidade DOUBLE,
+    CodigoCategoriaImposto TEXT(10) COLLATE NOCASE);
+INSERT INTO tb100Impostos VALUES ('NOR', 'IVA à taxa normal', 'IVA', 14);
+INSERT INTO tb100Impostos VALUES ('ISE', 'Isento de IVA', 'IVA', 0);
+INSERT INTO tb100Impostos VALUES ('NS', 'Não sujeito', 'NS', 0);
+INSERT INTO tb100MotivosDeIsencao VALUES ('M00', 'Regime Transitório', 0);
+INSERT INTO tb100MotivosDeIsencao VALUES ('M04', 'Regime Simplificado', 0);
+
+-- Document series and AGT document types: the relation keeps the old name that
+-- EditarAtributo drops (tb00SerieDeDocumentostb00TiposDocAGT)
+CREATE TABLE tb100SerieDeDocumentos (
+    CodigoSerie TEXT(50) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE tb100TiposDocAGT (
+    CodigoTipoDocAGT TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE,
+    CodigoSerieAplicacao TEXT(50) COLLATE NOCASE,
+    CONSTRAINT [tb00SerieDeDocumentostb00TiposDocAGT] FOREIGN KEY (CodigoSerieAplicacao) REFERENCES tb100SerieDeDocumentos (CodigoSerie));
+
+-- Configuration values (ActualizeAgora)
+CREATE TABLE tbConfVariaveisstring (
+    Nome TEXT(100) COLLATE NOCASE PRIMARY KEY,
+    Valor TEXT(255) COLLATE NOCASE);
+INSERT INTO tbConfVariaveisstring VALUES ('NomeDoMemento', '');
+INSERT INTO tbConfVariaveisstring VALUES ('CodigigoDoMemento', '');
+
+-- Cash registers of the day (ModuloCalvalor)
+CREATE TABLE tb05CaixasIndividual (
+    CodigoCaixa INTEGER PRIMARY KEY AUTOINCREMENT,
+    NomeDeUsuario TEXT(50) COLLATE NOCASE,
+    DataRegistoDiario DATETIME,
+    EstaAberto YESNO DEFAULT 0);
