@@ -111,3 +111,21 @@ CREATE TABLE tb05CaixasIndividual (
     NomeDeUsuario TEXT(50) COLLATE NOCASE,
     DataRegistoDiario DATETIME,
     EstaAberto YESNO DEFAULT 0);
+
+-- Licences, the software's clients and the last login (LicencaControladorACC, ClienteDeSoftware,
+-- ControladorDeData): empty, no licence, serial or key rows
+CREATE TABLE tb00Licencas (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    CodigoModulo TEXT(20) COLLATE NOCASE,
+    Serial TEXT(255) COLLATE NOCASE,
+    DataRegisto DATETIME,
+    TempoDaChave INTEGER);
+CREATE TABLE tb00ClientesDeSoftware (
+    CodigoModulo TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(200) COLLATE NOCASE,
+    NifDoCliente TEXT(20) COLLATE NOCASE,
+    Maximo INTEGER,
+    Dias INTEGER,
+    UsernameAtendente TEXT(50) COLLATE NOCASE);
+CREATE TABLE tb00UltimoLogin (
+    DataDoUltimoLogin DATETIME);

@@ -1,0 +1,169 @@
+Imports System.IO
+Imports Org.BouncyCastle.Crypto.Generators
+Imports Org.BouncyCastle.OpenSsl
+Imports Org.BouncyCastle.Security
+Imports Torvalor
+Imports Torvalor.UniversalForms
+
+''' <summary>
+''' Group F: licences and serials. Only the refusals of the licence check are tried: no licence
+''' is opened and no valid licence is made.
+''' </summary>
+Public Class LicencasTests
+
+    ''' <summary>
+    ''' Clicks the button and hands the dialog it opens to accao, then closes it; returns the
+    ''' messages shown meanwhile (those of accao too, gathered by a timer of their own).
+    ''' </summary>
+    Private Shared Function Dialogo(Of T As Form)(ByVal botao As Button, ByVal accao As Action(Of T)) As List(Of String)
+        Dim textos As New List(Of String)
+        textos.AddRange(Mensagens(Sub() botao.PerformClick(),
+                                  Sub(aberto)
+                                      textos.AddRange(Mensagens(Sub() accao(CType(aberto, T))))
+                                      aberto.Close()
+                                  End Sub))
+        Return textos
+    End Function
+
+    ''' <summary>A private key that is not the one the licence codes were made for.</summary>
+    Private Shared Function ChaveErrada() As String
+        Dim gerador As New RsaKeyPairGenerator()
+        gerador.Init(New Org.BouncyCastle.Crypto.KeyGenerationParameters(New SecureRandom(), 1024))
+        Dim texto As New StringWriter()
+        Dim escritor As New PemWriter(texto)
+        escritor.WriteObject(gerador.GenerateKeyPair().Private)
+        escritor.Writer.Flush()
+        Return texto.ToString()
+    End Function
+
+    ''' <summary>Runs accao with the licences' database (ConexaoDeLicencas' drive path) made new.</summary>
+    Private Shared Sub ComBaseDeLicencas(ByVal accao As Action)
+        Dim raiz As String = Path.Combine(Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
+        Dim ficheiro As String = Path.Combine(raiz, "C/O SOFTWARE/1-Empresarial/Licencidor378/Licencidor378/bin/Debug/DADOS/MS.accdb")
+        Directory.CreateDirectory(Path.GetDirectoryName(ficheiro))
+        File.Copy(NovaBase().Split("'"c)(3), ficheiro)
+        Environment.SetEnvironmentVariable("ACCESS_DRIVE_ROOT", raiz)
+        Try
+            accao()
+        Finally
+            Environment.SetEnvironmentVariable("ACCESS_DRIVE_ROOT", Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MenuDeLicencasRegistaUmClienteEEncontraONosDetalhes()
+        ComBaseDeLicencas(
+            Sub()
+                Using ecra As New EvreTro.F0000MENU_SERIAL
+                    ecra.Show()
+                    Dim menu As EvreTro.Fz03MenuLicencas = ecra.contentorSala.Controls.OfType(Of EvreTro.Fz03MenuLicencas).Single()
+                    Dim textos As List(Of String) = Dialogo(Of EvreTro.FrmLicenca)(menu.Button1,
+                        Sub(d)
+                            d.Button3.PerformClick()
+                            d.textoNomeCliente.Text = "Escola Nsabi"
+                            d.Button1.PerformClick()
+                        End Sub)
+                    Assert.Equal({"True", "Registado com sucesso!"}, textos)
+
+                    ' The same module again is refused; its client is found by its code.
+                    Assert.Equal({"Falha ao tentar registar"}, Dialogo(Of EvreTro.FrmLicenca)(menu.Button1, Sub(d) d.Button1.PerformClick()))
+                    Dim visto As String = ""
+                    Dialogo(Of EvreTro.FrmLicencaDetalhes)(menu.Button3, Sub(d) visto = d.textoDesignacao.Text & "|" & d.textoNif.Text & "|" & d.textoMaximo.Text)
+                    Assert.Equal("Escola Nsabi|123456789|2", visto)
+                    Dialogo(Of EvreTro.FrmLicenca)(menu.Button2, Sub(d) visto = d.textoCodigoModulo.Text & "|" & d.textoNif.Text)
+                    Assert.Equal("VD|123456789", visto)
+                End Using
+            End Sub)
+        Assert.False(ClienteDeSoftware.existe_conexao("Provider='Microsoft.ACE.OLEDB.12.0';Data Source='/nao/existe.accdb'"))
+    End Sub
+
+    <Fact>
+    Public Sub NumaBaseNovaNenhumaLicencaEValida()
+        Dim con As String = NovaBase()
+        Using f As New EvreTro.Frm0000000000
+            f.rodapeStringDeConexao.Text = con
+            f.Show()
+            Assert.Equal({"", "0", "False"}, {f.textoSerial.Text, f.textoTempoRestante.Text, f.textoEstado.Text})
+            Assert.Equal("xxxxx - Sem licença válida do módulo VD", f.legendaNomeFinal.Text)
+        End Using
+        Using f As New EvreTro.FrmRegistoANTIGO
+            f.rodapeStringDeConexao.Text = con
+            f.Show()
+            f.Button1.PerformClick()
+            Assert.Equal({"", "", "0"}, {f.textoCodigoModulo.Text, f.textoSerial.Text, f.textoTempo.Text})
+        End Using
+        ' The menu opens the licence of VD on the program's own database, where none ships.
+        Using ecra As New EvreTro.F0000MENU_SERIAL
+            ecra.Show()
+            Dim aviso As String = ""
+            Dialogo(Of EvreTro.Frm0000000000)(ecra.contentorSala.Controls.OfType(Of EvreTro.Fz03MenuLicencas).Single().Button4, Sub(d) aviso = d.legendaNomeFinal.Text)
+            Assert.Equal("xxxxx - Sem licença válida do módulo VD", aviso)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LicencaExpiradaNaoEValidaEContaAPartirDoRegisto()
+        Dim con As String = NovaBase()
+        Assert.Equal(Nothing, LicencaControladorACC.BUSCAR_DATA_DE_INSTALACAO(con))
+        Sql(con, "INSERT INTO tb00Licencas (CodigoModulo, Serial, DataRegisto, TempoDaChave) VALUES ('VD', 'S1', @p0, 30)", Date.Today.AddDays(-200).ToString("yyyy-MM-dd"))
+        Sql(con, "INSERT INTO tb00Licencas (CodigoModulo, Serial, DataRegisto, TempoDaChave) VALUES ('VD', 'S2', @p0, 60)", Date.Today.AddDays(-100).ToString("yyyy-MM-dd"))
+
+        Dim licenca As LicencaControladorACC = LicencaControladorACC.BUSCAR_POR_CODIGO_DO_MODULO(con, "vd")
+        Assert.Equal({"S2", Date.Today.AddDays(-40).ToShortDateString()}, {licenca.Serial, licenca.Data_Expiracao})
+        Assert.Equal({60, 30, 0}, {licenca.TempoDachave, licenca.TempoUltimaChave, licenca.Tempo_Restante})
+        Assert.False(licenca.Esta_em_dia)
+        Assert.Equal(Date.Today.AddDays(-200), LicencaControladorACC.BUSCAR_DATA_DE_INSTALACAO(con))
+        Dim legenda As New Label
+        Assert.False(LicencaControladorACC.APRESENTAR(con, "VD", legenda, True, "Nsabi"))
+        Assert.Equal("TESTE - Nsabi - Sem licença válida do módulo VD", legenda.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SerialComTempoPassadoOuTextoQueNaoESerialNaoDaTempo()
+        Dim serial As New SerialNataCodificador(3, "ps", "5417-ab")
+        Assert.Equal("03-ps-5417-ab", serial.Serial_bruto)
+        Assert.NotEqual(serial.Serial_bruto, serial.Serial_final)
+        Dim lido As New SerialNataDescodificador(serial.Serial_final)
+        Assert.Equal({"3", "ps", "5417-ab"}, {CStr(lido.Tempo_de_Uso), lido.CodigoDoModulo, lido.NifDoSerial})
+        Assert.Equal(0, New SerialNataCalculador(serial.Serial_final, Date.Today.AddMonths(-4)).Tempo_Restante)
+
+        ' The plain text is not a serial: no months, no module, no time.
+        Dim naoSerial As New SerialNataDescodificador(serial.Serial_bruto)
+        Assert.Equal({"0", "", ""}, {CStr(naoSerial.Tempo_de_Uso), naoSerial.CodigoDoModulo, naoSerial.NifDoSerial})
+        Assert.Equal(0, New SerialNataCalculador("", Date.Today).Tempo_Restante)
+    End Sub
+
+    <Fact>
+    Public Sub LicencaERecusadaSemAChavePrivadaCerta()
+        Dim codigo As String = Convert.ToBase64String(New Byte(127) {})
+        Dim chave As String = ChaveErrada()
+        For Each tentativa As String In {"", chave, "não é uma chave"}
+            Dim licenca As Licencas = Nothing
+            Dim textos As List(Of String) = Mensagens(Sub() licenca = New Licencas(codigo, tentativa))
+            Assert.Contains("A licença foi recusada.", textos.Single())
+            Assert.Equal({"", "", ""}, {licenca.LicencaDescriptografadaEncriptada, licenca.CodigoModulo, licenca.NifDoCliente})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DataDoUltimoLoginEGuardadaELidaEORecuoEApanhado()
+        Dim con As String = NovaBase()
+        ' Nothing stored: no last login, and the clock counts as not set back.
+        Assert.Equal(Nothing, ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con))
+        Assert.True(ControladorDeData.ESTE_UTILIZADOR_NAO_RECUOU_A_DATA(con))
+
+        Dim antes As Date = Date.Now.AddSeconds(-1)
+        Assert.True(ControladorDeData.ACTUALIZAR_DATA_DE_ULTIMO_LOGIN(con))
+        Assert.True(ControladorDeData.ACTUALIZAR_DATA_DE_ULTIMO_LOGIN(con))
+        Assert.InRange(ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con), antes, Date.Now)
+        Assert.Equal(1L, Sql(con, "SELECT COUNT(*) FROM tb00UltimoLogin"))
+
+        ' A last login later than now: the clock was set back, and the stored date stays.
+        Dim amanha As String = Date.Today.AddDays(1).ToString("yyyy-MM-dd")
+        Sql(con, "UPDATE tb00UltimoLogin SET DataDoUltimoLogin = @p0", amanha)
+        Assert.False(ControladorDeData.ESTE_UTILIZADOR_NAO_RECUOU_A_DATA(con))
+        Assert.False(ControladorDeData.ACTUALIZAR_DATA_DE_ULTIMO_LOGIN(con))
+        Assert.Equal(Date.Today.AddDays(1), ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con))
+    End Sub
+
+End Class
