@@ -111,3 +111,22 @@ CREATE TABLE tb05CaixasIndividual (
     NomeDeUsuario TEXT(50) COLLATE NOCASE,
     DataRegistoDiario DATETIME,
     EstaAberto YESNO DEFAULT 0);
+
+-- Users' passwords, user types' rights, software modules and economic activities (Utilizador,
+-- FrmUtilizadores, FrmDireitos, FrmDIreitosDaCategoria, FrmModulosSoftware, FrmUnivDoisAtributoString;
+-- the licence screens read Tb00Modulos). Passwords and recovery words are SHA-256 hashes (hex).
+ALTER TABLE Tb00Utilizadores ADD COLUMN Senha TEXT(64) COLLATE NOCASE;
+ALTER TABLE Tb00Utilizadores ADD COLUMN PalavraDeRecuperacao TEXT(64) COLLATE NOCASE;
+CREATE TABLE Tb00Modulos (
+    CodigoModulo TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE Tb00Direitos (
+    CodigoDireito TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE Tb00DireitosDosTipos (
+    CodigoTipoUtilizador TEXT(20) COLLATE NOCASE,
+    CodigoDireito TEXT(20) COLLATE NOCASE,
+    PRIMARY KEY (CodigoTipoUtilizador, CodigoDireito));
+CREATE TABLE tb100ActEncoAGT (
+    CodigoDaActividadeEconomica TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(255) COLLATE NOCASE);
