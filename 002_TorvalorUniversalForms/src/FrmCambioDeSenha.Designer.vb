@@ -116,8 +116,7 @@ Partial Class FrmCambioDeSenha
         'FrmCambioDeSenha
         '
         Me.AcceptButton = Me.botaoGravar
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(390, 200)
         Me.Controls.Add(Me.legendaUtilizador)
         Me.Controls.Add(Me.legendaSegredo)

@@ -78,8 +78,7 @@ Partial Class FrmDIreitosDaCategoria
         '
         'FrmDIreitosDaCategoria
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(500, 400)
         Me.Controls.Add(Me.tabelaDireitos)
         Me.Controls.Add(Me.legendaCategoria)

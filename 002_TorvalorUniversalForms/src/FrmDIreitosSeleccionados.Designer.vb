@@ -91,8 +91,7 @@ Partial Class FrmDIreitosSeleccionados
         '
         'FrmDIreitosSeleccionados
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(500, 360)
         Me.Controls.Add(Me.tabelaDireitos)
         Me.Controls.Add(Me.Panel1)

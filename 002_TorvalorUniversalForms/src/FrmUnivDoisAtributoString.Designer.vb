@@ -154,8 +154,7 @@ Partial Class FrmUnivDoisAtributoString
         '
         'FrmUnivDoisAtributoString
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(600, 420)
         Me.Controls.Add(Me.tabelaDados)
         Me.Controls.Add(Me.Panel1)
