@@ -2,7 +2,7 @@
 ''' Module members are shared by the whole program and can be reassigned from anywhere, so a value
 ''' changed by one test stays changed for every later caller.
 ''' </summary>
-Module AgoraLocal
+Public Module AgoraLocal
     Public Preco_do_Produto_de_Teste As Double = 100000
     Public Taxa_do_Imposto_de_Teste As Double = 14
     Public QuantidaProduto As Double = 1
