@@ -111,3 +111,8 @@ CREATE TABLE tb05CaixasIndividual (
     NomeDeUsuario TEXT(50) COLLATE NOCASE,
     DataRegistoDiario DATETIME,
     EstaAberto YESNO DEFAULT 0);
+
+-- Dates stored, read and listed by F000DATAS (Module1's Escola.accdb)
+CREATE TABLE TabelaData (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    DataCompleta DATETIME);
