@@ -111,3 +111,18 @@ CREATE TABLE tb05CaixasIndividual (
     NomeDeUsuario TEXT(50) COLLATE NOCASE,
     DataRegistoDiario DATETIME,
     EstaAberto YESNO DEFAULT 0);
+
+-- Students with their pictures and salaries (frmBuscas, F0000_BANCO_DE_DADOS), and the product
+-- data a workbook brings in (EmigracaoProdutos)
+CREATE TABLE Alunos (
+    Codigo INTEGER PRIMARY KEY,
+    Nome TEXT(100) COLLATE NOCASE,
+    EhEfectivo YESNO DEFAULT 0,
+    Fotos LONGBINARY,
+    Salario DOUBLE);
+ALTER TABLE tb03Produtos ADD COLUMN Categoria TEXT(100) COLLATE NOCASE;
+ALTER TABLE tb03Produtos ADD COLUMN PrecoDeCompra DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN MargemDeLucro DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN PrecoDeVenda DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN Quantidade DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN DataDeExpiracao DATETIME;
