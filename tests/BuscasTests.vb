@@ -61,7 +61,7 @@ Public Class BuscasTests
         NoEcraBuscas(Sub(f, con)
                          f.textoSalario.Text = "1500,50"
                          f.TextBox1.Text = "7"
-                         Assert.Equal({"1500.5"}, Mensagens(AddressOf f.Button10.PerformClick))
+                         Assert.Equal({CStr(1500.5)}, Mensagens(AddressOf f.Button10.PerformClick))
                          Assert.Equal(1500.5, Sql(con, "SELECT Salario FROM Alunos WHERE Codigo = 7"))
                      End Sub)
     End Sub
