@@ -126,3 +126,8 @@ ALTER TABLE tb03Produtos ADD COLUMN MargemDeLucro DOUBLE;
 ALTER TABLE tb03Produtos ADD COLUMN PrecoDeVenda DOUBLE;
 ALTER TABLE tb03Produtos ADD COLUMN Quantidade DOUBLE;
 ALTER TABLE tb03Produtos ADD COLUMN DataDeExpiracao DATETIME;
+
+-- Dates stored, read and listed by F000DATAS (Module1's Escola.accdb)
+CREATE TABLE TabelaData (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    DataCompleta DATETIME);
