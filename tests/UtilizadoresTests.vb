@@ -169,9 +169,17 @@ Public Class UtilizadoresTests
         DoisUtilizadoresEDireitos()
         ecra.textoUsuario.Text = "ana"
         Dim direitos As New List(Of String)
-        Clicar(Of FrmDIreitosSeleccionados)(ecra.Button2,
-            Sub(d) direitos.AddRange(d.tabelaDireitos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString)))
-        Assert.Equal({"VENDER"}, direitos)
+        Dim listar As Action(Of FrmDIreitosSeleccionados) = Sub(d) direitos.AddRange(d.tabelaDireitos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
+        Clicar(ecra.Button2, listar)
+        ' F000NUMEROS's Button2 opens the same dialog for the user typed there.
+        Using numeros As New EvreTro.F000NUMEROS
+            numeros.Show()
+            EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
+            numeros.textoUsuario.Text = "rui"
+            Sql(con, "INSERT INTO Tb00DireitosDosTipos VALUES ('CX', 'ANULAR')")
+            Clicar(numeros.Button2, listar)
+        End Using
+        Assert.Equal({"VENDER", "ANULAR"}, direitos)
     End Sub
 
     <Fact>
