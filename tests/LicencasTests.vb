@@ -13,27 +13,32 @@ Public Class LicencasTests
 
     ''' <summary>
     ''' Clicks the button and hands the dialog it opens to accao, then closes it; returns the
-    ''' messages shown meanwhile (those of accao too, gathered by a timer of their own).
+    ''' messages shown meanwhile, those of accao (gathered by a timer of their own) last.
     ''' </summary>
     Private Shared Function Dialogo(Of T As Form)(ByVal botao As Button, ByVal accao As Action(Of T)) As List(Of String)
-        Dim textos As New List(Of String)
-        textos.AddRange(Mensagens(Sub() botao.PerformClick(),
-                                  Sub(aberto)
-                                      textos.AddRange(Mensagens(Sub() accao(CType(aberto, T))))
-                                      aberto.Close()
-                                  End Sub))
+        Dim dentro As New List(Of String)
+        Dim textos As List(Of String) = Mensagens(Sub() botao.PerformClick(),
+                                                  Sub(aberto)
+                                                      dentro.AddRange(Mensagens(Sub() accao(CType(aberto, T))))
+                                                      aberto.Close()
+                                                  End Sub)
+        textos.AddRange(dentro)
         Return textos
     End Function
 
-    ''' <summary>A private key that is not the one the licence codes were made for.</summary>
-    Private Shared Function ChaveErrada() As String
+    ''' <summary>A key pair that is not the one the licence codes were made for, as PEM texts.</summary>
+    Private Shared Function ChavesErradas() As String()
         Dim gerador As New RsaKeyPairGenerator()
         gerador.Init(New Org.BouncyCastle.Crypto.KeyGenerationParameters(New SecureRandom(), 1024))
-        Dim texto As New StringWriter()
-        Dim escritor As New PemWriter(texto)
-        escritor.WriteObject(gerador.GenerateKeyPair().Private)
-        escritor.Writer.Flush()
-        Return texto.ToString()
+        Dim par As Org.BouncyCastle.Crypto.AsymmetricCipherKeyPair = gerador.GenerateKeyPair()
+        Return {par.Private, par.Public}.Select(
+            Function(chave)
+                Dim texto As New StringWriter()
+                Dim escritor As New PemWriter(texto)
+                escritor.WriteObject(chave)
+                escritor.Writer.Flush()
+                Return texto.ToString()
+            End Function).ToArray()
     End Function
 
     ''' <summary>Runs accao with the licences' database (ConexaoDeLicencas' drive path) made new.</summary>
@@ -134,15 +139,77 @@ Public Class LicencasTests
     End Sub
 
     <Fact>
-    Public Sub LicencaERecusadaSemAChavePrivadaCerta()
-        Dim codigo As String = Convert.ToBase64String(New Byte(127) {})
-        Dim chave As String = ChaveErrada()
-        For Each tentativa As String In {"", chave, "não é uma chave"}
-            Dim licenca As Licencas = Nothing
-            Dim textos As List(Of String) = Mensagens(Sub() licenca = New Licencas(codigo, tentativa))
-            Assert.Contains("A licença foi recusada.", textos.Single())
-            Assert.Equal({"", "", ""}, {licenca.LicencaDescriptografadaEncriptada, licenca.CodigoModulo, licenca.NifDoCliente})
-        Next
+    Public Sub SerialRemotoRecusaAsLicencasSemAChavePrivadaCerta()
+        Dim con As String = NovaBase()
+        Using ecra As New EvreTro.F000SERIAL_REMOTO
+            ecra.Show()
+            EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
+            ' B18 opens FrmRegisto11 with its key box empty: refused as it opens.
+            Dim codigo As String = Nothing
+            Dim textos As List(Of String) = Mensagens(Sub() ecra.Button18.PerformClick(),
+                Sub(d)
+                    codigo = CType(d, EvreTro.FrmRegisto11).rodapeCodigoLicenca.Text
+                    AddHandler d.Shown, Sub() d.Close()
+                End Sub)
+            Assert.StartsWith("Introduza a chave privada", textos.Single())
+            ' A wrong key typed into its box is refused too, and no field is filled.
+            Dim campos As String
+            Using d As New EvreTro.FrmRegisto11
+                d.rodapeCodigoLicenca.Text = codigo
+                d.rodapeStringDeConexao.Text = con
+                Mensagens(Sub() d.Show())
+                d.textoChavePrivada.Text = ChavesErradas()(0)
+                Assert.StartsWith("A chave privada não abre este código de licença", Mensagens(Sub() d.Button1.PerformClick()).Single())
+                campos = d.textoSerial.Text & d.textoCodigoModulo.Text & d.textoNIF.Text & d.textoNomeModulo.Text & d.textoTempo.Text
+            End Using
+            Assert.Equal("", campos)
+
+            ' B1 passes on the empty key boxes; B19's remote server accepts nothing; B2 finds no licence.
+            Assert.StartsWith("Introduza a chave privada", Dialogo(Of FrmRegistoMAIS)(ecra.Button1, Sub(d) d.Button1.PerformClick()).Single())
+            Assert.StartsWith("O servidor de licenças (MySQL) não aceitou", Dialogo(Of FrmRegistoDeLicencaMYSQl)(ecra.Button19, Sub(d) d.Button1.PerformClick()).Single())
+            Dialogo(Of EvreTro.FrmRegistoANTIGO)(ecra.Button2,
+                Sub(d)
+                    d.Button1.PerformClick()
+                    campos = d.textoSerial.Text & d.textoTempo.Text
+                End Sub)
+            Assert.Equal("0", campos)
+        End Using
+        Assert.Equal(0L, Sql(con, "SELECT COUNT(*) FROM tb00Licencas"))
+    End Sub
+
+    <Fact>
+    Public Sub APublicaNoLugarDaPrivadaERecusada()
+        Dim licenca As Licencas = Nothing
+        Dim textos As List(Of String) = Mensagens(Sub() licenca = New Licencas(Convert.ToBase64String(New Byte(127) {}), ChavesErradas()(1)))
+        Assert.StartsWith("A chave privada não abre este código de licença", textos.Single())
+        Assert.Equal({"", ""}, {licenca.LicencaDescriptografadaEncriptada, licenca.CodigoModulo})
+    End Sub
+
+    <Fact>
+    Public Sub Serial2CodificaDescodificaDaOTempoEGuardaAChave()
+        Using f As New EvreTro.F01Serial2
+            f.Show()
+            f.Button1.PerformClick()
+            Assert.Equal("06-VD-5000123456", f.textoSerialBruto.Text)
+            f.Button2.PerformClick()
+            Assert.Equal({"6", "VD", "5000123456"}, {f.legendaDias2.Text, f.legendaModulo2.Text, f.legendaNif2.Text})
+            f.textoDataInstalacao.Value = Date.Today.AddDays(-10)
+            f.Button6.PerformClick()
+            Assert.Equal(CStr((Date.Today.AddDays(-10).AddMonths(6) - Date.Today).Days), f.legendaTempoRestante.Text)
+
+            ' B4 saves the key file beside the program, B3 loads it back, B5 shows it.
+            Try
+                f.textoChave.Text = "CHAVE-DE-TESTE"
+                f.Button4.PerformClick()
+                f.textoChave.Text = ""
+                f.Button3.PerformClick()
+                Assert.Equal("CHAVE-DE-TESTE", f.textoChave.Text)
+                f.Button5.PerformClick()
+                Assert.Equal({"CHAVE-DE-TESTE", ""}, {f.legendaChave.Text, f.legendaDataInstalacao.Text})
+            Finally
+                File.Delete(Path.Combine(Application.StartupPath, "SigenataNsabi.torvalor"))
+            End Try
+        End Using
     End Sub
 
     <Fact>

@@ -43,8 +43,7 @@ Partial Class FrmAviso
         '
         'FrmAviso
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(560, 230)
         Me.Controls.Add(Me.legendaTexto)
         Me.Controls.Add(Me.Button1)

@@ -93,8 +93,7 @@ Partial Class FrmRegistoDeLicenca
         '
         'FrmRegistoDeLicenca
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(584, 310)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.textoLicencaCodificadaNova)

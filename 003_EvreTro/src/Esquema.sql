@@ -112,6 +112,45 @@ CREATE TABLE tb05CaixasIndividual (
     DataRegistoDiario DATETIME,
     EstaAberto YESNO DEFAULT 0);
 
+-- Students with their pictures and salaries (frmBuscas, F0000_BANCO_DE_DADOS), and the product
+-- data a workbook brings in (EmigracaoProdutos)
+CREATE TABLE Alunos (
+    Codigo INTEGER PRIMARY KEY,
+    Nome TEXT(100) COLLATE NOCASE,
+    EhEfectivo YESNO DEFAULT 0,
+    Fotos LONGBINARY,
+    Salario DOUBLE);
+ALTER TABLE tb03Produtos ADD COLUMN Categoria TEXT(100) COLLATE NOCASE;
+ALTER TABLE tb03Produtos ADD COLUMN PrecoDeCompra DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN MargemDeLucro DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN PrecoDeVenda DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN Quantidade DOUBLE;
+ALTER TABLE tb03Produtos ADD COLUMN DataDeExpiracao DATETIME;
+
+-- Dates stored, read and listed by F000DATAS (Module1's Escola.accdb)
+CREATE TABLE TabelaData (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    DataCompleta DATETIME);
+
+-- Users' passwords, user types' rights, software modules and economic activities (Utilizador,
+-- FrmUtilizadores, FrmDireitos, FrmDIreitosDaCategoria, FrmModulosSoftware, FrmUnivDoisAtributoString;
+-- the licence screens read Tb00Modulos). Passwords and recovery words are SHA-256 hashes (hex).
+ALTER TABLE Tb00Utilizadores ADD COLUMN Senha TEXT(64) COLLATE NOCASE;
+ALTER TABLE Tb00Utilizadores ADD COLUMN PalavraDeRecuperacao TEXT(64) COLLATE NOCASE;
+CREATE TABLE Tb00Modulos (
+    CodigoModulo TEXT(10) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE Tb00Direitos (
+    CodigoDireito TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE Tb00DireitosDosTipos (
+    CodigoTipoUtilizador TEXT(20) COLLATE NOCASE,
+    CodigoDireito TEXT(20) COLLATE NOCASE,
+    PRIMARY KEY (CodigoTipoUtilizador, CodigoDireito));
+CREATE TABLE tb100ActEncoAGT (
+    CodigoDaActividadeEconomica TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(255) COLLATE NOCASE);
+
 -- Licences, the software's clients and the last login (LicencaControladorACC, ClienteDeSoftware,
 -- ControladorDeData): empty, no licence, serial or key rows
 CREATE TABLE tb00Licencas (

@@ -14,18 +14,12 @@ Public Class ClienteDeSoftware
     ''' <summary>The client of the module code; empty fields when there is none.</summary>
     Public Shared Function BUSCAR(ByVal StringDeConexao50 As String, ByVal CodigoModulo50 As String) As ClienteDeSoftware
         Dim cliente As New ClienteDeSoftware
-        Using con As New OleDbConnection(StringDeConexao50), cmd As New OleDbCommand("SELECT CodigoModulo, NifDoCliente, Maximo, Designacao FROM tb00ClientesDeSoftware WHERE CodigoModulo = ?", con)
-            cmd.Parameters.AddWithValue("?", CodigoModulo50)
-            con.Open()
-            Using leitor As OleDbDataReader = cmd.ExecuteReader()
-                If leitor.Read() Then
-                    cliente.CodigoDoModulo = leitor("CodigoModulo")
-                    cliente.NifDoCliente = leitor("NifDoCliente")
-                    cliente.Maximo = leitor("Maximo")
-                    cliente.Designaca = leitor("Designacao")
-                End If
-            End Using
-        End Using
+        For Each linha As DataRow In LER(StringDeConexao50, "SELECT CodigoModulo, NifDoCliente, Maximo, Designacao FROM tb00ClientesDeSoftware WHERE CodigoModulo = ?", CodigoModulo50).Rows
+            cliente.CodigoDoModulo = linha("CodigoModulo")
+            cliente.NifDoCliente = linha("NifDoCliente")
+            cliente.Maximo = linha("Maximo")
+            cliente.Designaca = linha("Designacao")
+        Next
         Return cliente
     End Function
 
@@ -35,13 +29,7 @@ Public Class ClienteDeSoftware
     ''' </summary>
     Public Shared Function ADICIONAR(ByVal StringDeConexao50 As String, ByVal Dias50 As Integer, ByVal Maximo50 As Integer, ByVal Nif50 As String, ByVal NomeCliente50 As String, ByVal CodigoModulo50 As String, ByVal UsernameFuncionario50 As String) As String
         Try
-            Using con As New OleDbConnection(StringDeConexao50), cmd As New OleDbCommand("INSERT INTO tb00ClientesDeSoftware (CodigoModulo, Designacao, NifDoCliente, Maximo, Dias, UsernameAtendente) VALUES (?, ?, ?, ?, ?, ?)", con)
-                For Each valor As Object In New Object() {CodigoModulo50, NomeCliente50, Nif50, Maximo50, Dias50, UsernameFuncionario50}
-                    cmd.Parameters.AddWithValue("?", valor)
-                Next
-                con.Open()
-                cmd.ExecuteNonQuery()
-            End Using
+            EXECUTAR(StringDeConexao50, "INSERT INTO tb00ClientesDeSoftware (CodigoModulo, Designacao, NifDoCliente, Maximo, Dias, UsernameAtendente) VALUES (?, ?, ?, ?, ?, ?)", CodigoModulo50, NomeCliente50, Nif50, Maximo50, Dias50, UsernameFuncionario50)
             Return CodigoModulo50
         Catch ex As Exception
             Return ""

@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 ''' <summary>
 ''' The licence of a software module as stored in the database (table tb00Licencas, one row per
 ''' licence registered). The state is computed from the rows: the latest licence of the module
@@ -27,27 +25,23 @@ Public Class LicencaControladorACC
     ''' </summary>
     Public Shared Function BUSCAR_POR_CODIGO_DO_MODULO(ByVal StringDeConexao50 As String, ByVal CodigoModulo50 As String, Optional ByVal MultiEmpresa50 As String = "") As LicencaControladorACC
         Dim licenca As New LicencaControladorACC
+        Dim linhas As DataRowCollection
         Try
-            Using con As New OleDbConnection(StringDeConexao50), cmd As New OleDbCommand("SELECT CodigoModulo, Serial, DataRegisto, TempoDaChave FROM tb00Licencas WHERE CodigoModulo = ? ORDER BY DataRegisto DESC, Codigo DESC", con)
-                cmd.Parameters.AddWithValue("?", CodigoModulo50)
-                con.Open()
-                Using leitor As OleDbDataReader = cmd.ExecuteReader()
-                    If Not leitor.Read() Then Return licenca
-                    Dim registo As Date = leitor("DataRegisto")
-                    Dim expiracao As Date = registo.Date.AddDays(leitor("TempoDaChave"))
-                    licenca.Codigo_Modulo = leitor("CodigoModulo")
-                    licenca.Serial = leitor("Serial")
-                    licenca.TempoDachave = leitor("TempoDaChave")
-                    licenca.Data_Registo_Serial = registo.ToShortDateString()
-                    licenca.Data_Expiracao = expiracao.ToShortDateString()
-                    licenca.Tempo_Restante = Math.Max(0, (expiracao - Date.Today).Days)
-                    licenca.Esta_em_dia = licenca.Tempo_Restante > 0
-                    If leitor.Read() Then licenca.TempoUltimaChave = leitor("TempoDaChave")
-                End Using
-            End Using
+            linhas = LER(StringDeConexao50, "SELECT CodigoModulo, Serial, DataRegisto, TempoDaChave FROM tb00Licencas WHERE CodigoModulo = ? ORDER BY DataRegisto DESC, Codigo DESC", CodigoModulo50).Rows
         Catch ex As Exception
-            Return New LicencaControladorACC
+            Return licenca
         End Try
+        If linhas.Count = 0 Then Return licenca
+        Dim registo As Date = linhas(0)("DataRegisto")
+        Dim expiracao As Date = registo.Date.AddDays(linhas(0)("TempoDaChave"))
+        licenca.Codigo_Modulo = linhas(0)("CodigoModulo")
+        licenca.Serial = linhas(0)("Serial")
+        licenca.TempoDachave = linhas(0)("TempoDaChave")
+        licenca.Data_Registo_Serial = registo.ToShortDateString()
+        licenca.Data_Expiracao = expiracao.ToShortDateString()
+        licenca.Tempo_Restante = Math.Max(0, (expiracao - Date.Today).Days)
+        licenca.Esta_em_dia = licenca.Tempo_Restante > 0
+        If linhas.Count > 1 Then licenca.TempoUltimaChave = linhas(1)("TempoDaChave")
         Return licenca
     End Function
 
@@ -78,24 +72,15 @@ Public Class LicencaControladorACC
     ''' (Nothing) when it gives none.
     ''' </summary>
     Public Shared Function BUSCAR_DATA(ByVal StringDeConexao50 As String, ByVal Sql50 As String) As Date
-        Using con As New OleDbConnection(StringDeConexao50), cmd As New OleDbCommand(Sql50, con)
-            con.Open()
-            Dim data As Object = cmd.ExecuteScalar()
-            Return If(data Is Nothing, Nothing, CDate(data))
-        End Using
+        Dim linhas As DataRowCollection = LER(StringDeConexao50, Sql50).Rows
+        Return If(linhas.Count = 0, Nothing, CDate(linhas(0)(0)))
     End Function
 
     ''' <summary>
     ''' Stores a licence of the module registered today for the given days, under its serial.
     ''' </summary>
     Public Shared Sub GRAVAR(ByVal StringDeConexao50 As String, ByVal CodigoModulo50 As String, ByVal Serial50 As String, ByVal Dias50 As Integer)
-        Using con As New OleDbConnection(StringDeConexao50), cmd As New OleDbCommand("INSERT INTO tb00Licencas (CodigoModulo, Serial, DataRegisto, TempoDaChave) VALUES (?, ?, ?, ?)", con)
-            For Each valor As Object In New Object() {CodigoModulo50, Serial50, Date.Now, Dias50}
-                cmd.Parameters.AddWithValue("?", valor)
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
+        EXECUTAR(StringDeConexao50, "INSERT INTO tb00Licencas (CodigoModulo, Serial, DataRegisto, TempoDaChave) VALUES (?, ?, ?, ?)", CodigoModulo50, Serial50, Date.Now, Dias50)
     End Sub
 
 End Class
