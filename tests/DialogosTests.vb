@@ -1,0 +1,96 @@
+Imports Torvalor.UniversalForms
+
+''' <summary>
+''' Group G: the other dialogs of Torvalor.UniversalForms, opened from F000GERAL, F000RH and
+''' FrmUpDateCamposdeTabela, on a database made from the shipped schema.
+''' </summary>
+Public Class DialogosTests
+
+    ''' <summary>A database with one inconsistent row for each of group A's screens.</summary>
+    Private Shared Function BaseInconsistente() As String
+        Dim con As String = NovaBase()
+        Sql(con, "INSERT INTO tb01Clientes (CodigoCliente, Designacao, CodigoCategoriaCliente, CodigoPais, CodigoProvincia, CodigoMunicipio) VALUES ('C2', 'Bento', 'NAC', 'XX', 'YY', 'ZZ')")
+        Sql(con, "INSERT INTO tb01Fornecedores (CodigoFornecedor, Designacao, CodigoPais, CodigoProvincia, CodigoMunicipio, IdAutoFacturacao) VALUES ('F1', 'Forn', 'XX', 'UIG', 'UIG16', 'Activo')")
+        Sql(con, "INSERT INTO Tb00Utilizadores (NomeDeUsuario, NomeCompleto, CodigoTipoUtilizador) VALUES ('ze', 'José', 'SUMIU')")
+        Sql(con, "INSERT INTO tb03Produtos (CodigoProduto, Designacao, CodigoDoImposto, CodigoMotivo, CodigoCategoriaImpostoAGT, CodigoTipoRetencao) VALUES ('P2', 'Feijão', 'NS', 'M04', '', '6.5')")
+        Return con
+    End Function
+
+    ''' <summary>FrmUpDateCamposdeTabela as F0000_BANCO_DE_DADOS B5 opens it.</summary>
+    Private Shared Function Actualizador(ByVal con As String) As FrmUpDateCamposdeTabela
+        Dim f As New FrmUpDateCamposdeTabela
+        f.rodapeStringDeConexao.Text = con
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>Types table, field and value (and the parent for a key), clicks, returns the messages.</summary>
+    Private Shared Function Correr(ByVal f As FrmUpDateCamposdeTabela, ByVal botao As Button, ByVal tabela As String, ByVal campo As String, Optional ByVal valor As String = "", Optional ByVal tabelaPai As String = "", Optional ByVal campoPai As String = "") As List(Of String)
+        f.textoTabela.Text = tabela
+        f.textoCampo.Text = campo
+        f.textoValor.Text = valor
+        f.textoTabelaPai.Text = tabelaPai
+        f.textoCampoPai.Text = campoPai
+        Return Mensagens(Sub() botao.PerformClick())
+    End Function
+
+    Private Const Sucesso As String = "Operação concluída com sucesso!"
+
+    <Fact>
+    Public Sub ActualizadorCorreOsAjudantesComOQueSeEscreve()
+        Dim con As String = BaseInconsistente()
+        Using f As FrmUpDateCamposdeTabela = Actualizador(con)
+            Assert.Equal({Sucesso}, Correr(f, f.botaoPreencherVazios, "tb01Clientes", "TipoDeContabilidade", "D"))
+            Assert.Equal({"TOTAL ACTUALIZADOS: 1", Sucesso}, Correr(f, f.botaoPreencherTudo, "tb01Fornecedores", "Designacao", "Novo"))
+            Assert.Equal("D|Novo", Sql(con, "SELECT (SELECT TipoDeContabilidade FROM tb01Clientes) || '|' || (SELECT Designacao FROM tb01Fornecedores)"))
+
+            Assert.Equal({Sucesso}, Correr(f, f.botaoDoubleComVerificacao, "tb03Produtos", "CodigoTipoRetencao"))
+            Assert.Equal({Sucesso}, Correr(f, f.botaoDoubleSemVerificacao, "tb03Produtos", "CodigoTipoRetencaoAGT"))
+            Assert.Contains("CodigoTipoRetencaoAGT DOUBLE", CStr(Sql(con, "SELECT sql FROM sqlite_master WHERE name = 'tb03Produtos'")))
+            Assert.Equal({Sucesso}, Correr(f, f.botaoActivarIsencoes, "", ""))
+            Assert.Equal(2L, Sql(con, "SELECT COUNT(*) FROM tb100MotivosDeIsencao WHERE Activo = 1"))
+
+            Assert.Equal({Sucesso}, Correr(f, f.botaoRemoverRelacaoSerie, "", ""))
+            Assert.Equal({Sucesso}, Correr(f, f.botaoAlargarSerieSo, "", ""))
+            ' No relation left to drop: the full correction says so, widens and makes it again.
+            Assert.Equal(Sucesso, Correr(f, f.botaoAlargarSerie, "", "").Last())
+            Assert.Contains("tb100SerieDeDocumentostb100TiposDocAGT", CStr(Sql(con, "SELECT sql FROM sqlite_master WHERE name = 'tb100TiposDocAGT'")))
+
+            Assert.Equal({"Chave estrangeira: Sucesso"}, Correr(f, f.botaoCriarChave, "Tb00Provincias", "CodigoPais", "", "Tb00Paises", "CodigoPais"))
+            Assert.Equal({Sucesso}, Correr(f, f.botaoNomeDoMomento, "", "", "Fecho"))
+            Assert.Equal({Sucesso}, Correr(f, f.botaoCodigoDoMomento, "", "", "F01"))
+            Assert.Equal("Fecho|F01", Sql(con, "SELECT group_concat(Valor, '|') FROM (SELECT Valor FROM tbConfVariaveisstring ORDER BY Nome DESC)"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ActualizadorAbreOsEcrasDeCorreccaoComASuaConexao()
+        Dim con As String = BaseInconsistente()
+        Dim vistos As New List(Of String)
+        Using f As FrmUpDateCamposdeTabela = Actualizador(con)
+            Mensagens(Sub()
+                          For Each botao As Button In {f.botaoClientesCorrige, f.botaoClientesInconsistentes, f.botaoFornecedoresInconsistentes, f.botaoUtilizadoresInconsistentes, f.botaoProdutosInconsistentes}
+                              botao.PerformClick()
+                          Next
+                      End Sub,
+                      Sub(ecra)
+                          Dim contador As Control = ecra.Controls.Find("legendaTotalFalhas", True).Concat(ecra.Controls.Find("legendaTotalCritocos", True)).Single()
+                          vistos.Add(ecra.Name & ": " & contador.Text)
+                          ecra.Close()
+                      End Sub)
+        End Using
+        Assert.Equal({"FrmClientesCORRIGE: EXISTE UM REGISTO CRÍTICO!", "FrmClientesInconsistentes: 1", "FrmFornecedoresInconsistentes: 1", "FrmUtilizadoresInconsistentes: 1", "FrmProdutosInconsistentes: TOTAL CRÍTICOS: 1"}, vistos)
+    End Sub
+
+    <Fact>
+    Public Sub ActualizadorMostraFalhasEErros()
+        Dim con As String = BaseInconsistente()
+        Using f As FrmUpDateCamposdeTabela = Actualizador(con)
+            ' A helper that answers False, one that throws, and a key the data breaks.
+            Assert.Equal({"A operação não foi concluída."}, Correr(f, f.botaoDoubleComVerificacao, "tb03Produtos", "NaoExiste"))
+            Assert.StartsWith("Erro: ", Correr(f, f.botaoPreencherTudo, "NaoExiste", "Coluna", "X").Single())
+            Assert.Equal({"Chave estrangeira: Insucesso"}, Correr(f, f.botaoCriarChave, "tb01Clientes", "CodigoPais", "", "Tb00Paises", "CodigoPais"))
+        End Using
+    End Sub
+
+End Class
