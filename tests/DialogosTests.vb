@@ -93,4 +93,29 @@ Public Class DialogosTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NovasTabelasListaECriaAPartirDasColunasEscritas()
+        Dim con As String = NovaBase()
+        Using f As New FrmGerirNovasTabelas
+            f.rodapeStringDeConexao.Text = con
+            f.Show()
+            Assert.Contains("tb01Clientes", f.listaTabelas.Items.Cast(Of String))
+            f.textoNomeTabela.Text = "tb00Turmas"
+            f.textoChavePrimaria.Text = "CodigoTurma"
+            f.tabelaColunas.Rows.Add("CodigoTurma", "TEXT(20)", True)
+            f.tabelaColunas.Rows.Add("Designacao", "TEXT(100)", False)
+            Assert.Equal({"Tabela criada com sucesso!"}, Mensagens(Sub() f.botaoCriar.PerformClick()))
+            Assert.Contains("tb00Turmas", f.listaTabelas.Items.Cast(Of String))
+            Sql(con, "INSERT INTO tb00Turmas VALUES ('T1', 'Primeira')")
+            Assert.Equal("Primeira", Sql(con, "SELECT Designacao FROM tb00Turmas WHERE CodigoTurma = 't1'"))
+
+            ' The same name again; a key that is not among the columns.
+            Assert.Equal({"A tabela tb00Turmas já existe."}, Mensagens(Sub() f.botaoCriar.PerformClick()))
+            f.textoNomeTabela.Text = "tb00Salas"
+            f.textoChavePrimaria.Text = "NaoExiste"
+            Assert.Equal({"Falha ao criar tabela!"}, Mensagens(Sub() f.botaoCriar.PerformClick()))
+            Assert.DoesNotContain("tb00Salas", f.listaTabelas.Items.Cast(Of String))
+        End Using
+    End Sub
+
 End Class
