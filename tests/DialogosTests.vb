@@ -118,4 +118,122 @@ Public Class DialogosTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Clicks the screen's button; acao acts inside the dialog it opens (after the timer's tick, so
+    ''' that the timer can close the messages it shows), which is then closed. Returns the messages.
+    ''' </summary>
+    Private Shared Function NoDialogo(Of T As Form)(ByVal botao As Button, ByVal acao As Action(Of T)) As List(Of String)
+        Return Mensagens(Sub() botao.PerformClick(),
+                         Sub(ecra) ecra.BeginInvoke(Sub()
+                                                        acao(DirectCast(ecra, T))
+                                                        ecra.Close()
+                                                    End Sub))
+    End Function
+
+    ''' <summary>F000GERAL shown, with the connection its buttons pass on pointing at the test database.</summary>
+    Private Shared Function Geral(ByVal con As String) As EvreTro.F000GERAL
+        Dim g As New EvreTro.F000GERAL
+        g.Show()
+        EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
+        Return g
+    End Function
+
+    Private Shared Function Linhas(ByVal grelha As DataGridView) As String()
+        Return grelha.Rows.Cast(Of DataGridViewRow).Select(Function(l) String.Join("|", l.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub GeralB2ChefeAssinanteGuardaEMostraDuasLinhas()
+        Dim con As String = NovaBase()
+        Dim mostradas As String() = Nothing
+        Using g As EvreTro.F000GERAL = Geral(con)
+            Dim textos As List(Of String) = NoDialogo(Of FrmChefeAssinante)(g.Button2,
+                Sub(f)
+                    For Each chefe As String() In {({"Ana Silva", "Directora"}), ({"Bento Costa", "Chefe de Secção"})}
+                        f.textoNomeDoChefe.Text = chefe(0)
+                        f.textoCargoDoChefe.Text = chefe(1)
+                        f.botaoGravar.PerformClick()
+                    Next
+                    mostradas = Linhas(f.tabelaChefes)
+                End Sub)
+            Assert.Equal({"Chefe gravado com sucesso!", "Chefe gravado com sucesso!"}, textos)
+        End Using
+        Assert.Equal({"Ana Silva|Directora", "Bento Costa|Chefe de Secção"}, mostradas)
+        Assert.Equal(2L, Sql(con, "SELECT COUNT(*) FROM tb00ChefeAssinante"))
+    End Sub
+
+    <Fact>
+    Public Sub GeralB3CabecalhoGuardaEMostraDuasLinhas()
+        Dim con As String = NovaBase()
+        Dim mostradas As String() = Nothing
+        Using g As EvreTro.F000GERAL = Geral(con)
+            NoDialogo(Of FrmModeloCabecalho)(g.Button3,
+                Sub(f)
+                    For Each escola As String In {"Escola 1", "Escola 2"}
+                        f.textoCabecalhoA.Text = "República de Angola"
+                        f.textoCabecalhoB.Text = "Ministério da Educação"
+                        f.textoCabecalhoC.Text = escola
+                        f.botaoGravar.PerformClick()
+                    Next
+                    mostradas = Linhas(f.tabelaCabecalhos)
+                End Sub)
+        End Using
+        Assert.Equal({"República de Angola|Ministério da Educação|Escola 1|", "República de Angola|Ministério da Educação|Escola 2|"}, mostradas)
+    End Sub
+
+    <Fact>
+    Public Sub GeralB1NotificacaoFechaSozinhaAoFimDeTresSegundos()
+        Dim notificacao As FrmMensagemNotificacao = Nothing
+        Dim relogio As Stopwatch = Stopwatch.StartNew()
+        Using g As EvreTro.F000GERAL = Geral(NovaBase())
+            Mensagens(Sub() g.Button1.PerformClick(), Sub(ecra) notificacao = DirectCast(ecra, FrmMensagemNotificacao))
+        End Using
+        relogio.Stop()
+        Assert.InRange(relogio.Elapsed.TotalSeconds, 2.8, 4.5)
+        Assert.Equal("Notificação nova|Bom dia senhores|Rodapé da notificação", notificacao.legendaTitulo.Text & "|" & notificacao.legendaMensagem.Text & "|" & notificacao.legendaRodape.Text)
+        Assert.Equal(FormBorderStyle.None, notificacao.FormBorderStyle)
+        Assert.False(notificacao.StatusStrip1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub NotificacaoSegueOsSinaisEFicaSemDuracaoValida()
+        Using f As New FrmMensagemNotificacao
+            f.rodapeTempoDeDuracao.Text = "três"
+            f.rodapeMostrarBoradaEN.Text = "True"
+            f.rodapeEstamosEmTesteEN.Text = "True"
+            f.Show()
+            Assert.NotEqual(FormBorderStyle.None, f.FormBorderStyle)
+            Assert.True(f.StatusStrip1.Visible)
+            ' With no duration it waits for a click.
+            Assert.False(f.relogio.Enabled)
+            f.legendaMensagem.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.legendaMensagem, {EventArgs.Empty})
+            Assert.False(f.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChefeECabecalhoPedemOsCamposQueOsDocumentosImprimem()
+        Dim con As String = NovaBase()
+        Using g As EvreTro.F000GERAL = Geral(con)
+            Dim textos As List(Of String) = NoDialogo(Of FrmChefeAssinante)(g.Button2,
+                Sub(f)
+                    f.textoNomeDoChefe.Text = "Ana Silva"
+                    f.botaoGravar.PerformClick()
+                End Sub)
+            textos.AddRange(NoDialogo(Of FrmModeloCabecalho)(g.Button3,
+                Sub(f)
+                    f.textoCabecalhoA.Text = "República de Angola"
+                    f.textoCabecalhoC.Text = "Escola 1"
+                    f.botaoGravar.PerformClick()
+                End Sub))
+            Assert.Equal({"Preencha o nome e o cargo do chefe.", "Preencha pelo menos as duas primeiras linhas do cabeçalho."}, textos)
+        End Using
+        Assert.Equal(0L, Sql(con, "SELECT (SELECT COUNT(*) FROM tb00ChefeAssinante) + (SELECT COUNT(*) FROM tb00ModeloCabecalho)"))
+
+        ' A database without the tables: the dialog says so on opening.
+        Using g As EvreTro.F000GERAL = Geral(con.Replace("teste.accdb", "outra.accdb"))
+            Assert.StartsWith("Não foi possível listar os chefes: ", NoDialogo(Of FrmChefeAssinante)(g.Button2, Sub(f) Return).Single())
+        End Using
+    End Sub
+
 End Class

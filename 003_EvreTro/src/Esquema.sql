@@ -131,3 +131,15 @@ ALTER TABLE tb03Produtos ADD COLUMN DataDeExpiracao DATETIME;
 CREATE TABLE TabelaData (
     Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
     DataCompleta DATETIME);
+
+-- Signing head, document header, employee functions and categories (Torvalor.UniversalForms dialogs of F000GERAL and F000RH)
+CREATE TABLE tb00ModeloCabecalho (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    CabecalhoA TEXT(255) COLLATE NOCASE,
+    CabecalhoB TEXT(255) COLLATE NOCASE,
+    CabecalhoC TEXT(255) COLLATE NOCASE,
+    CabecalhoD TEXT(255) COLLATE NOCASE);
+CREATE TABLE tb00ChefeAssinante (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    NomeDoChefe TEXT(200) COLLATE NOCASE,
+    CargoDoChefe TEXT(200) COLLATE NOCASE);
