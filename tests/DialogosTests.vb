@@ -117,7 +117,6 @@ Public Class DialogosTests
             Assert.DoesNotContain("tb00Salas", f.listaTabelas.Items.Cast(Of String))
         End Using
     End Sub
-
     ''' <summary>
     ''' Clicks the screen's button; acao acts inside the dialog it opens (after the timer's tick, so
     ''' that the timer can close the messages it shows), which is then closed. Returns the messages.
@@ -130,44 +129,76 @@ Public Class DialogosTests
                                                     End Sub))
     End Function
 
-    ''' <summary>F000GERAL shown, with the connection its buttons pass on pointing at the test database.</summary>
-    Private Shared Function Geral(ByVal con As String) As EvreTro.F000GERAL
-        Dim g As New EvreTro.F000GERAL
-        g.Show()
+    ''' <summary>The screen shown, with the connection its buttons pass on pointing at the test database.</summary>
+    Private Shared Function Ecra(Of T As {Form, New})(ByVal con As String) As T
+        Dim e As New T
+        e.Show()
         EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
-        Return g
+        Return e
     End Function
 
     Private Shared Function Linhas(ByVal grelha As DataGridView) As String()
         Return grelha.Rows.Cast(Of DataGridViewRow).Select(Function(l) String.Join("|", l.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Clicks the button of a two-text table dialog, writes the two rows in it and returns the
+    ''' rows it then shows.
+    ''' </summary>
+    Private Shared Function DuasLinhas(ByVal botao As Button, ByVal ParamArray chavesEValores As String()) As String()
+        Dim mostradas As String() = Nothing
+        Dim textos As List(Of String) = NoDialogo(Of FrmUnivDoisAtributoString)(botao,
+            Sub(d)
+                For i As Integer = 0 To chavesEValores.Length - 1 Step 2
+                    d.textoChave.Text = chavesEValores(i)
+                    d.textoValor.Text = chavesEValores(i + 1)
+                    d.botaoGravar.PerformClick()
+                Next
+                mostradas = Linhas(d.tabelaDados)
+            End Sub)
+        Assert.Equal({"Gravado com sucesso!", "Gravado com sucesso!"}, textos)
+        Return mostradas
+    End Function
+
     <Fact>
     Public Sub GeralB2ChefeAssinanteGuardaEMostraDuasLinhas()
         Dim con As String = NovaBase()
-        Dim mostradas As String() = Nothing
-        Using g As EvreTro.F000GERAL = Geral(con)
-            Dim textos As List(Of String) = NoDialogo(Of FrmChefeAssinante)(g.Button2,
-                Sub(f)
-                    For Each chefe As String() In {({"Ana Silva", "Directora"}), ({"Bento Costa", "Chefe de Secção"})}
-                        f.textoNomeDoChefe.Text = chefe(0)
-                        f.textoCargoDoChefe.Text = chefe(1)
-                        f.botaoGravar.PerformClick()
-                    Next
-                    mostradas = Linhas(f.tabelaChefes)
-                End Sub)
-            Assert.Equal({"Chefe gravado com sucesso!", "Chefe gravado com sucesso!"}, textos)
+        Using g As EvreTro.F000GERAL = Ecra(Of EvreTro.F000GERAL)(con)
+            Assert.Equal({"Ana Silva|Directora", "Bento Costa|Chefe de Secção"}, DuasLinhas(g.Button2, "Ana Silva", "Directora", "Bento Costa", "Chefe de Secção"))
         End Using
-        Assert.Equal({"Ana Silva|Directora", "Bento Costa|Chefe de Secção"}, mostradas)
-        Assert.Equal(2L, Sql(con, "SELECT COUNT(*) FROM tb00ChefeAssinante"))
+        Assert.Equal("Directora", Sql(con, "SELECT CargoDoChefe FROM tb00ChefeAssinante WHERE NomeDoChefe = 'ana silva'"))
+    End Sub
+
+    <Fact>
+    Public Sub RhB16FuncoesGuardaEMostraDuasLinhas()
+        Dim con As String = NovaBase()
+        Using rh As EvreTro.F000RH = Ecra(Of EvreTro.F000RH)(con)
+            Assert.Equal({"MOT|Motorista", "PROF|Professor"}, DuasLinhas(rh.Button16, "PROF", "Professor", "MOT", "Motorista"))
+        End Using
+        Assert.Equal(2L, Sql(con, "SELECT COUNT(*) FROM tb00FuncoesDeFuncionarios"))
+    End Sub
+
+    <Fact>
+    Public Sub RhB17CategoriasGuardaEMostraDuasLinhasEPassaOSinalDeTeste()
+        Dim con As String = NovaBase()
+        Using rh As EvreTro.F000RH = Ecra(Of EvreTro.F000RH)(con)
+            ' The footer shows only in test, as the box says at the click.
+            Dim rodapeVisivel As New List(Of Boolean)
+            For Each emTeste As Boolean In {False, True}
+                rh.selectorEstamosEmTeste.Checked = emTeste
+                NoDialogo(Of Frm02MenuCategorias)(rh.Button17, Sub(d) rodapeVisivel.Add(d.StatusStrip1.Visible))
+            Next
+            Assert.Equal({False, True}, rodapeVisivel)
+            Assert.Equal({"A1|Técnico superior", "B2|Auxiliar"}, DuasLinhas(rh.Button17, "A1", "Técnico superior", "B2", "Auxiliar"))
+        End Using
+        Assert.Equal("Auxiliar", Sql(con, "SELECT Designacao FROM tb00CategoriasDeFuncionarios WHERE CodigoCategoria = 'B2'"))
     End Sub
 
     <Fact>
     Public Sub GeralB3CabecalhoGuardaEMostraDuasLinhas()
-        Dim con As String = NovaBase()
         Dim mostradas As String() = Nothing
-        Using g As EvreTro.F000GERAL = Geral(con)
-            NoDialogo(Of FrmModeloCabecalho)(g.Button3,
+        Using g As EvreTro.F000GERAL = Ecra(Of EvreTro.F000GERAL)(NovaBase())
+            Dim textos As List(Of String) = NoDialogo(Of FrmModeloCabecalho)(g.Button3,
                 Sub(f)
                     For Each escola As String In {"Escola 1", "Escola 2"}
                         f.textoCabecalhoA.Text = "República de Angola"
@@ -177,6 +208,7 @@ Public Class DialogosTests
                     Next
                     mostradas = Linhas(f.tabelaCabecalhos)
                 End Sub)
+            Assert.Equal({"Cabeçalho gravado com sucesso!", "Cabeçalho gravado com sucesso!"}, textos)
         End Using
         Assert.Equal({"República de Angola|Ministério da Educação|Escola 1|", "República de Angola|Ministério da Educação|Escola 2|"}, mostradas)
     End Sub
@@ -185,8 +217,8 @@ Public Class DialogosTests
     Public Sub GeralB1NotificacaoFechaSozinhaAoFimDeTresSegundos()
         Dim notificacao As FrmMensagemNotificacao = Nothing
         Dim relogio As Stopwatch = Stopwatch.StartNew()
-        Using g As EvreTro.F000GERAL = Geral(NovaBase())
-            Mensagens(Sub() g.Button1.PerformClick(), Sub(ecra) notificacao = DirectCast(ecra, FrmMensagemNotificacao))
+        Using g As EvreTro.F000GERAL = Ecra(Of EvreTro.F000GERAL)(NovaBase())
+            Mensagens(Sub() g.Button1.PerformClick(), Sub(e) notificacao = DirectCast(e, FrmMensagemNotificacao))
         End Using
         relogio.Stop()
         Assert.InRange(relogio.Elapsed.TotalSeconds, 2.8, 4.5)
@@ -212,27 +244,20 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub ChefeECabecalhoPedemOsCamposQueOsDocumentosImprimem()
+    Public Sub CabecalhoPedeAsDuasPrimeirasLinhasESemTabelaDizQueNaoLista()
         Dim con As String = NovaBase()
-        Using g As EvreTro.F000GERAL = Geral(con)
-            Dim textos As List(Of String) = NoDialogo(Of FrmChefeAssinante)(g.Button2,
-                Sub(f)
-                    f.textoNomeDoChefe.Text = "Ana Silva"
-                    f.botaoGravar.PerformClick()
-                End Sub)
-            textos.AddRange(NoDialogo(Of FrmModeloCabecalho)(g.Button3,
+        Using g As EvreTro.F000GERAL = Ecra(Of EvreTro.F000GERAL)(con)
+            Dim textos As List(Of String) = NoDialogo(Of FrmModeloCabecalho)(g.Button3,
                 Sub(f)
                     f.textoCabecalhoA.Text = "República de Angola"
                     f.textoCabecalhoC.Text = "Escola 1"
                     f.botaoGravar.PerformClick()
-                End Sub))
-            Assert.Equal({"Preencha o nome e o cargo do chefe.", "Preencha pelo menos as duas primeiras linhas do cabeçalho."}, textos)
-        End Using
-        Assert.Equal(0L, Sql(con, "SELECT (SELECT COUNT(*) FROM tb00ChefeAssinante) + (SELECT COUNT(*) FROM tb00ModeloCabecalho)"))
+                End Sub)
+            Assert.Equal({"Preencha pelo menos as duas primeiras linhas do cabeçalho."}, textos)
+            Assert.Equal(0L, Sql(con, "SELECT COUNT(*) FROM tb00ModeloCabecalho"))
 
-        ' A database without the tables: the dialog says so on opening.
-        Using g As EvreTro.F000GERAL = Geral(con.Replace("teste.accdb", "outra.accdb"))
-            Assert.StartsWith("Não foi possível listar os chefes: ", NoDialogo(Of FrmChefeAssinante)(g.Button2, Sub(f) Return).Single())
+            EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con.Replace("teste.accdb", "outra.accdb")
+            Assert.StartsWith("Não foi possível listar os cabeçalhos: ", NoDialogo(Of FrmModeloCabecalho)(g.Button3, Sub(f) Return).Single())
         End Using
     End Sub
 

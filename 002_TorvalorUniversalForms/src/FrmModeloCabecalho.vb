@@ -5,11 +5,15 @@
 Public Class FrmModeloCabecalho
 
     Private Sub LISTAR()
-        RegistosDoDialogo.LISTAR(rodapeStringDeConexao.Text, "SELECT CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD FROM tb00ModeloCabecalho ORDER BY Codigo", tabelaCabecalhos, "os cabeçalhos")
+        tabelaCabecalhos.DataSource = Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD FROM tb00ModeloCabecalho ORDER BY Codigo")
     End Sub
 
     Private Sub FrmModeloCabecalho_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        LISTAR()
+        Try
+            LISTAR()
+        Catch ex As Exception
+            MessageBox.Show("Não foi possível listar os cabeçalhos: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub botaoGravar_Click(sender As Object, e As EventArgs) Handles botaoGravar.Click
@@ -18,8 +22,13 @@ Public Class FrmModeloCabecalho
             MessageBox.Show("Preencha pelo menos as duas primeiras linhas do cabeçalho.")
             Exit Sub
         End If
-        RegistosDoDialogo.GRAVAR(rodapeStringDeConexao.Text, "INSERT INTO tb00ModeloCabecalho (CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD) VALUES (?, ?, ?, ?)", "Cabeçalho",
-                                 textoCabecalhoA.Text, textoCabecalhoB.Text, textoCabecalhoC.Text, textoCabecalhoD.Text)
-        LISTAR()
+        Try
+            Consulta.EXECUTAR(rodapeStringDeConexao.Text, "INSERT INTO tb00ModeloCabecalho (CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD) VALUES (?, ?, ?, ?)",
+                              textoCabecalhoA.Text, textoCabecalhoB.Text, textoCabecalhoC.Text, textoCabecalhoD.Text)
+            LISTAR()
+            MessageBox.Show("Cabeçalho gravado com sucesso!")
+        Catch ex As Exception
+            MessageBox.Show("Não foi possível gravar o cabeçalho: " & ex.Message)
+        End Try
     End Sub
 End Class
