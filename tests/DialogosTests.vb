@@ -1,8 +1,9 @@
 Imports Torvalor.UniversalForms
 
 ''' <summary>
-''' Group G: the other dialogs of Torvalor.UniversalForms, opened from F000GERAL, F000RH and
-''' FrmUpDateCamposdeTabela, on a database made from the shipped schema.
+''' Group G: the other dialogs of Torvalor.UniversalForms (from F000GERAL, F000RH, and as
+''' F0000_BANCO_DE_DADOS B5 and Fm0000UNIVERSAL B11 open them), on a database made from the
+''' shipped schema.
 ''' </summary>
 Public Class DialogosTests
 
@@ -117,6 +118,7 @@ Public Class DialogosTests
             Assert.DoesNotContain("tb00Salas", f.listaTabelas.Items.Cast(Of String))
         End Using
     End Sub
+
     ''' <summary>
     ''' Clicks the screen's button; acao acts inside the dialog it opens (after the timer's tick, so
     ''' that the timer can close the messages it shows), which is then closed. Returns the messages.

@@ -151,7 +151,8 @@ CREATE TABLE tb100ActEncoAGT (
     CodigoDaActividadeEconomica TEXT(20) COLLATE NOCASE PRIMARY KEY,
     Designacao TEXT(255) COLLATE NOCASE);
 
--- Signing head, document header, employee functions and categories (Torvalor.UniversalForms dialogs of F000GERAL and F000RH)
+-- Signing heads, document headers, employee functions and categories (FrmChefeAssinante,
+-- FrmModeloCabecalho, FrmFuncionarioFuncao, Frm02MenuCategorias)
 CREATE TABLE tb00ModeloCabecalho (
     Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
     CabecalhoA TEXT(255) COLLATE NOCASE,
