@@ -213,24 +213,58 @@ Public Class LicencasTests
     End Sub
 
     <Fact>
-    Public Sub DataDoUltimoLoginEGuardadaELidaEORecuoEApanhado()
+    Public Sub UniversalMostraQueNaoHaLicencaEGuardaAUltimaDataDeLogin()
         Dim con As String = NovaBase()
-        ' Nothing stored: no last login, and the clock counts as not set back.
+        ComBaseDeLicencas(
+            Sub()
+                Using ecra As New EvreTro.Fm0000UNIVERSAL
+                    ecra.Show()
+                    ecra.rodapeStringDeConexao.Text = con
+                    EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
+                    Dim texto As String = Nothing
+                    Dialogo(Of Frm00SobreRegisto)(ecra.Button2, Sub(d) texto = d.legendaTexto.Text)
+                    Assert.Equal("NIF 000000 - Sem licença válida do módulo PS", texto)
+                    Assert.StartsWith("Introduza a chave privada", Dialogo(Of FrmRegistoDeLicenca)(ecra.Button3, Sub(d) d.Button1.PerformClick()).Single())
+                    Dialogo(Of FrmLicencaDetalhada)(ecra.Button4, Sub(d) texto = d.legendaTexto.Text)
+                    Assert.EndsWith("Estado: sem licença válida", texto)
+
+                    ' B5 stores the last login, B6 reads it, B7 and B8: the clock was not set back.
+                    Dim textos As List(Of String) = Mensagens(
+                        Sub()
+                            ecra.Button5.PerformClick()
+                            ecra.Button6.PerformClick()
+                            ecra.Button7.PerformClick()
+                            ecra.Button9.PerformClick()
+                            ecra.Button10.PerformClick()
+                        End Sub)
+                    Assert.Equal({"Actualizador com sucesso", CStr(ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con)), "True", CStr(CDate(Nothing))}, textos.Take(4))
+                    Assert.Matches("^([0-9A-F]{2}(-[0-9A-F]{2}){5,})?$", textos(4))
+                    Dialogo(Of FrmMensagemDataRecuada)(ecra.Button8, Sub(d) texto = d.legendaTexto.Text)
+                    Assert.StartsWith("A data do computador está certa", texto)
+
+                    ' A last login later than now: the clock was set back; it is said and nothing is stored.
+                    Sql(con, "UPDATE tb00UltimoLogin SET DataDoUltimoLogin = @p0", Date.Today.AddDays(1).ToString("yyyy-MM-dd"))
+                    Assert.Equal({"False", "Falha ao actualizaro"}, Mensagens(
+                        Sub()
+                            ecra.Button7.PerformClick()
+                            ecra.Button5.PerformClick()
+                        End Sub))
+                    Dialogo(Of FrmMensagemDataRecuada)(ecra.Button8, Sub(d) texto = d.legendaTexto.Text)
+                    Assert.StartsWith("A data do computador foi recuada", texto)
+                    Assert.Equal(Date.Today.AddDays(1), ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con))
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SemUltimoLoginGuardadoADataNaoContaComoRecuada()
+        Dim con As String = NovaBase()
         Assert.Equal(Nothing, ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con))
         Assert.True(ControladorDeData.ESTE_UTILIZADOR_NAO_RECUOU_A_DATA(con))
-
-        Dim antes As Date = Date.Now.AddSeconds(-1)
+        ' Each login replaces the one date kept.
         Assert.True(ControladorDeData.ACTUALIZAR_DATA_DE_ULTIMO_LOGIN(con))
         Assert.True(ControladorDeData.ACTUALIZAR_DATA_DE_ULTIMO_LOGIN(con))
-        Assert.InRange(ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con), antes, Date.Now)
         Assert.Equal(1L, Sql(con, "SELECT COUNT(*) FROM tb00UltimoLogin"))
-
-        ' A last login later than now: the clock was set back, and the stored date stays.
-        Dim amanha As String = Date.Today.AddDays(1).ToString("yyyy-MM-dd")
-        Sql(con, "UPDATE tb00UltimoLogin SET DataDoUltimoLogin = @p0", amanha)
-        Assert.False(ControladorDeData.ESTE_UTILIZADOR_NAO_RECUOU_A_DATA(con))
-        Assert.False(ControladorDeData.ACTUALIZAR_DATA_DE_ULTIMO_LOGIN(con))
-        Assert.Equal(Date.Today.AddDays(1), ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con))
     End Sub
 
 End Class

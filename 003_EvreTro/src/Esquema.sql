@@ -151,6 +151,24 @@ CREATE TABLE tb100ActEncoAGT (
     CodigoDaActividadeEconomica TEXT(20) COLLATE NOCASE PRIMARY KEY,
     Designacao TEXT(255) COLLATE NOCASE);
 
+-- Signing heads, document headers, employee functions and categories (FrmChefeAssinante,
+-- FrmModeloCabecalho, FrmFuncionarioFuncao, Frm02MenuCategorias)
+CREATE TABLE tb00ModeloCabecalho (
+    Codigo INTEGER PRIMARY KEY AUTOINCREMENT,
+    CabecalhoA TEXT(255) COLLATE NOCASE,
+    CabecalhoB TEXT(255) COLLATE NOCASE,
+    CabecalhoC TEXT(255) COLLATE NOCASE,
+    CabecalhoD TEXT(255) COLLATE NOCASE);
+CREATE TABLE tb00ChefeAssinante (
+    NomeDoChefe TEXT(200) COLLATE NOCASE PRIMARY KEY,
+    CargoDoChefe TEXT(200) COLLATE NOCASE);
+CREATE TABLE tb00FuncoesDeFuncionarios (
+    CodigoFuncao TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+CREATE TABLE tb00CategoriasDeFuncionarios (
+    CodigoCategoria TEXT(20) COLLATE NOCASE PRIMARY KEY,
+    Designacao TEXT(100) COLLATE NOCASE);
+
 -- Licences, the software's clients and the last login (LicencaControladorACC, ClienteDeSoftware,
 -- ControladorDeData): empty, no licence, serial or key rows
 CREATE TABLE tb00Licencas (
