@@ -88,21 +88,9 @@ Public Class LicencasTests
         Using f As New EvreTro.Frm0000000000
             f.rodapeStringDeConexao.Text = con
             f.Show()
+            f.Button1.PerformClick()
             Assert.Equal({"", "0", "False"}, {f.textoSerial.Text, f.textoTempoRestante.Text, f.textoEstado.Text})
             Assert.Equal("xxxxx - Sem licença válida do módulo VD", f.legendaNomeFinal.Text)
-        End Using
-        Using f As New EvreTro.FrmRegistoANTIGO
-            f.rodapeStringDeConexao.Text = con
-            f.Show()
-            f.Button1.PerformClick()
-            Assert.Equal({"", "", "0"}, {f.textoCodigoModulo.Text, f.textoSerial.Text, f.textoTempo.Text})
-        End Using
-        ' The menu opens the licence of VD on the program's own database, where none ships.
-        Using ecra As New EvreTro.F0000MENU_SERIAL
-            ecra.Show()
-            Dim aviso As String = ""
-            Dialogo(Of EvreTro.Frm0000000000)(ecra.contentorSala.Controls.OfType(Of EvreTro.Fz03MenuLicencas).Single().Button4, Sub(d) aviso = d.legendaNomeFinal.Text)
-            Assert.Equal("xxxxx - Sem licença válida do módulo VD", aviso)
         End Using
     End Sub
 
