@@ -263,4 +263,31 @@ Public Class DialogosTests
         End Using
     End Sub
 
+
+    <Fact>
+    Public Sub UniversalB1ActividadesEconomicasEB11NovasTabelas()
+        Dim con As String = NovaBase()
+        Dim recebida As String = Nothing
+        Using ecra As New EvreTro.Fm0000UNIVERSAL
+            ecra.Show()
+            EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
+            Mensagens(Sub() ecra.Button1.PerformClick(),
+                      Sub(f) f.BeginInvoke(Sub()
+                                               Dim d = DirectCast(f, Torvalor.UniversalForms.FrmUnivDoisAtributoString)
+                                               d.textoChave.Text = "01110"
+                                               d.textoValor.Text = "Cereais"
+                                               d.botaoGravar.PerformClick()
+                                               f.Close()
+                                           End Sub))
+            ' B11 hands the local database to the tables' dialog.
+            Mensagens(Sub() ecra.Button11.PerformClick(),
+                      Sub(f) f.BeginInvoke(Sub()
+                                               recebida = DirectCast(f, Torvalor.UniversalForms.FrmGerirNovasTabelas).rodapeStringDeConexao.Text
+                                               f.Close()
+                                           End Sub))
+        End Using
+        Assert.Equal("Cereais", Sql(con, "SELECT Designacao FROM tb100ActEncoAGT WHERE CodigoDaActividadeEconomica = '01110'"))
+        Assert.Equal(EvreTro.Conexao1.Buscar_string_de_conexao_LOCAL, recebida)
+    End Sub
+
 End Class
