@@ -34,4 +34,35 @@ Public Class InicioTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Starts the built program once for every screen of EvreTro, as the README says, and checks
+    ''' that each is still running, with no error written, some seconds later.
+    ''' </summary>
+    <Fact>
+    Public Sub TodosOsEcrasAbremPeloNome()
+        Dim saida As String = AppDomain.CurrentDomain.BaseDirectory.Replace(IO.Path.Combine("tests", "bin"), IO.Path.Combine("003_EvreTro", "src", "bin"))
+        Dim ecras As List(Of String) = GetType(EvreTro.FormCaixaDeMensagem).Assembly.GetTypes().Where(Function(t) GetType(Form).IsAssignableFrom(t)).Select(Function(t) t.Name).ToList()
+        Dim programas As New Dictionary(Of String, Process)
+        For Each ecra As String In ecras
+            Dim inicio As New ProcessStartInfo("mono", "EvreTro.exe " & ecra) With {.WorkingDirectory = saida, .UseShellExecute = False, .RedirectStandardError = True}
+            programas(ecra) = Process.Start(inicio)
+        Next
+        Threading.Thread.Sleep(15000)
+        Dim falhas As New List(Of String)
+        For Each par As KeyValuePair(Of String, Process) In programas
+            If par.Value.HasExited Then falhas.Add(par.Key & ": " & par.Value.StandardError.ReadToEnd()) Else par.Value.Kill()
+        Next
+        Assert.True(ecras.Count > 25)
+        Assert.Empty(falhas)
+    End Sub
+
+    <Fact>
+    Public Sub Registo11AbreSemLigacaoNoRodape()
+        ' Started by name, its footer holds no connection: the licence is refused and the screen opens.
+        Using f As New EvreTro.FrmRegisto11
+            Assert.StartsWith("Introduza a chave privada", Mensagens(Sub() f.Show()).Single())
+            Assert.True(f.Visible)
+        End Using
+    End Sub
+
 End Class

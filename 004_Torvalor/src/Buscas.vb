@@ -53,10 +53,15 @@ Public Module Buscas
 
     ''' <summary>
     ''' The text field of the first row whose condition field equals the text; "" when no row has
-    ''' it or the field is empty.
+    ''' it, the field is empty or the database cannot be read (FrmRegisto11 started with no
+    ''' connection in its footer looks its module up all the same).
     ''' </summary>
     Public Function BUSCAR_TEXTO_POR_UM_TEXTO(ByVal St50 As String, ByVal Tabela50 As String, ByVal Campo50 As String, ByVal CampoCondicao50 As String, ByVal Valor50 As String) As String
-        Return Convert.ToString(BUSCAR_VALOR(St50, Tabela50, Campo50, CampoCondicao50, Valor50))
+        Try
+            Return Convert.ToString(BUSCAR_VALOR(St50, Tabela50, Campo50, CampoCondicao50, Valor50))
+        Catch ex As Exception
+            Return ""
+        End Try
     End Function
 
     ''' <summary>
