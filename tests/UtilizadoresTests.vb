@@ -48,7 +48,7 @@ Public Class UtilizadoresTests
     End Sub
 
     Private Sub DoisUtilizadoresEDireitos()
-        Sql(con, "INSERT INTO Tb00TiposDeUtilizadores VALUES ('SA', 'Supervisor'), ('CX', 'Caixa')")
+        Sql(con, "INSERT INTO Tb00TiposDeUtilizadores VALUES ('CX', 'Caixa')")
         Sql(con, "INSERT INTO Tb00Utilizadores (NomeDeUsuario, CodigoTipoUtilizador) VALUES ('ana', 'SA'), ('rui', 'CX')")
         Sql(con, "INSERT INTO Tb00Direitos VALUES ('ANULAR', 'Anular vendas'), ('VENDER', 'Vender')")
         Sql(con, "INSERT INTO Tb00DireitosDosTipos VALUES ('SA', 'VENDER')")
@@ -109,7 +109,7 @@ Public Class UtilizadoresTests
                 d.botaoGravar.PerformClick()
                 Assert.Equal(1, d.tabelaDados.Rows.Count)
             End Sub)
-        Assert.Equal({"CX"}, tiposDoCliente)
+        Assert.Equal({"CX", "SA"}, tiposDoCliente)
         Assert.Equal("ADMIN", Sql(con, "SELECT CodigoTipoUtilizador FROM Tb00Utilizadores WHERE NomeDeUsuario = 'ana'"))
         Assert.Equal("Rui Lopes|CX", Sql(con, "SELECT NomeCompleto || '|' || CodigoTipoUtilizador FROM Tb00Utilizadores WHERE NomeDeUsuario = 'rui'"))
         Assert.True(Utilizador.ESTE_USUARIO_EXISTE(con, "rui", "s2"))
@@ -305,6 +305,7 @@ Public Class UtilizadoresTests
 
     <Fact>
     Public Sub DireitosDeUmaCategoriaQueNaoExisteNaoSaoGravados()
+        Sql(con, "DELETE FROM Tb00TiposDeUtilizadores WHERE CodigoTipoUtilizador = 'SA'")
         Sql(con, "INSERT INTO Tb00Direitos VALUES ('VENDER', 'Vender')")
         Dim textos As List(Of String) = Clicar(Of FrmDIreitosDaCategoria)(ecra.Button11,
             Sub(d)

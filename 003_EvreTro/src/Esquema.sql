@@ -49,6 +49,7 @@ CREATE TABLE Tb00Utilizadores (
     NomeCompleto TEXT(200) COLLATE NOCASE,
     CodigoTipoUtilizador TEXT(20) COLLATE NOCASE);
 INSERT INTO Tb00TiposDeUtilizadores VALUES ('ADMIN', 'Administrador');
+INSERT INTO Tb00TiposDeUtilizadores VALUES ('SA', 'Super Administrador');
 
 -- Taxes, products and sales (ProdutosInconsistentes, ImpostoAGT, PreencherColuna)
 CREATE TABLE tb100Impostos (
