@@ -8,7 +8,7 @@ Public Class FrmConfigurarUtilizadorInicio
 
     Private Sub FrmConfigurarUtilizadorInicio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         StatusStrip1.Visible = (UCase(rodapeEstamosEmTeste.Text) = "TRUE")
-        Dim dt As DataTable = Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT NomeCompleto FROM Tb00Utilizadores WHERE NomeDeUsuario = ?", rodaoeNomeDeUsuario.Text)
+        Dim dt As DataTable = AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT NomeCompleto FROM Tb00Utilizadores WHERE NomeDeUsuario = ?", rodaoeNomeDeUsuario.Text)
         If dt.Rows.Count > 0 Then textoNomeCompleto.Text = dt.Rows(0)(0).ToString
     End Sub
 

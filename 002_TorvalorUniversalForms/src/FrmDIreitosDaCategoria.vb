@@ -8,9 +8,9 @@ Public Class FrmDIreitosDaCategoria
     ''' Lists every right, ticked where the category has it.
     ''' </summary>
     Protected Sub LISTAR()
-        Dim dt As DataTable = Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT CodigoDireito, Designacao FROM Tb00Direitos ORDER BY CodigoDireito")
+        Dim dt As DataTable = AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT CodigoDireito, Designacao FROM Tb00Direitos ORDER BY CodigoDireito")
         Dim concedidos As New List(Of String)
-        For Each linha As DataRow In Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT CodigoDireito FROM Tb00DireitosDosTipos WHERE CodigoTipoUtilizador = ?", rodapeCodigoCategoria.Text).Rows
+        For Each linha As DataRow In AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT CodigoDireito FROM Tb00DireitosDosTipos WHERE CodigoTipoUtilizador = ?", rodapeCodigoCategoria.Text).Rows
             concedidos.Add(UCase(linha(0).ToString))
         Next
         dt.Columns.Add("Concedido", GetType(Boolean))
@@ -33,14 +33,14 @@ Public Class FrmDIreitosDaCategoria
     Private Sub botaoGravar_Click(sender As Object, e As EventArgs) Handles botaoGravar.Click
         Dim categoria As String = rodapeCodigoCategoria.Text
         tabelaDireitos.EndEdit()
-        If Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT CodigoTipoUtilizador FROM Tb00TiposDeUtilizadores WHERE CodigoTipoUtilizador = ?", categoria).Rows.Count = 0 Then
+        If AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT CodigoTipoUtilizador FROM Tb00TiposDeUtilizadores WHERE CodigoTipoUtilizador = ?", categoria).Rows.Count = 0 Then
             MessageBox.Show("A categoria " & categoria & " não existe!", "Notificação!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
-        Consulta.EXECUTAR(rodapeStringDeConexao.Text, "DELETE FROM Tb00DireitosDosTipos WHERE CodigoTipoUtilizador = ?", categoria)
+        AcessoAoBanco.EXECUTAR(rodapeStringDeConexao.Text, "DELETE FROM Tb00DireitosDosTipos WHERE CodigoTipoUtilizador = ?", categoria)
         For Each linha As DataRow In CType(tabelaDireitos.DataSource, DataTable).Rows
             If linha("Concedido") = True Then
-                Consulta.EXECUTAR(rodapeStringDeConexao.Text, "INSERT INTO Tb00DireitosDosTipos (CodigoTipoUtilizador, CodigoDireito) VALUES (?, ?)", categoria, linha("CodigoDireito"))
+                AcessoAoBanco.EXECUTAR(rodapeStringDeConexao.Text, "INSERT INTO Tb00DireitosDosTipos (CodigoTipoUtilizador, CodigoDireito) VALUES (?, ?)", categoria, linha("CodigoDireito"))
             End If
         Next
         MessageBox.Show("Direitos da categoria " & categoria & " gravados!", "Notificação!", MessageBoxButtons.OK, MessageBoxIcon.Information)

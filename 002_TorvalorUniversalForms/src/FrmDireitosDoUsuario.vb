@@ -7,7 +7,7 @@ Public Class FrmDireitosDoUsuario
     Private Sub FrmDireitosDoUsuario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         comboUtilizador.DisplayMember = "NomeDeUsuario"
         comboUtilizador.ValueMember = "CodigoTipoUtilizador"
-        comboUtilizador.DataSource = Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT NomeDeUsuario, CodigoTipoUtilizador FROM Tb00Utilizadores ORDER BY NomeDeUsuario")
+        comboUtilizador.DataSource = AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT NomeDeUsuario, CodigoTipoUtilizador FROM Tb00Utilizadores ORDER BY NomeDeUsuario")
     End Sub
 
     Private Sub comboUtilizador_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboUtilizador.SelectedIndexChanged

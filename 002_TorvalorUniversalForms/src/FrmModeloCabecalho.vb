@@ -5,7 +5,7 @@
 Public Class FrmModeloCabecalho
 
     Private Sub LISTAR()
-        tabelaCabecalhos.DataSource = Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD FROM tb00ModeloCabecalho ORDER BY Codigo")
+        tabelaCabecalhos.DataSource = AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD FROM tb00ModeloCabecalho ORDER BY Codigo")
     End Sub
 
     Private Sub FrmModeloCabecalho_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -23,7 +23,7 @@ Public Class FrmModeloCabecalho
             Exit Sub
         End If
         Try
-            Consulta.EXECUTAR(rodapeStringDeConexao.Text, "INSERT INTO tb00ModeloCabecalho (CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD) VALUES (?, ?, ?, ?)",
+            AcessoAoBanco.EXECUTAR(rodapeStringDeConexao.Text, "INSERT INTO tb00ModeloCabecalho (CabecalhoA, CabecalhoB, CabecalhoC, CabecalhoD) VALUES (?, ?, ?, ?)",
                               textoCabecalhoA.Text, textoCabecalhoB.Text, textoCabecalhoC.Text, textoCabecalhoD.Text)
             LISTAR()
             MessageBox.Show("Cabeçalho gravado com sucesso!")

@@ -26,7 +26,7 @@ Public Class FrmUnivDoisAtributoString
     ''' The rows listed: the whole table here; a dialog that inherits it may list fewer.
     ''' </summary>
     Protected Overridable Function LINHAS() As DataTable
-        Return Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT * FROM [" & rodapeNomeTabela.Text & "] ORDER BY [" & rodapeNomeCampoChave.Text & "]")
+        Return AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT * FROM [" & rodapeNomeTabela.Text & "] ORDER BY [" & rodapeNomeCampoChave.Text & "]")
     End Function
 
     ''' <summary>
@@ -84,7 +84,7 @@ Public Class FrmUnivDoisAtributoString
 
     Private Sub botaoEliminar_Click(sender As Object, e As EventArgs) Handles botaoEliminar.Click
         If Not PODE_ALTERAR(Nothing, Nothing) Then Return
-        If Consulta.EXECUTAR(rodapeStringDeConexao.Text, "DELETE FROM [" & rodapeNomeTabela.Text & "] WHERE [" & rodapeNomeCampoChave.Text & "] = ?", Trim(textoChave.Text)) = 0 Then
+        If AcessoAoBanco.EXECUTAR(rodapeStringDeConexao.Text, "DELETE FROM [" & rodapeNomeTabela.Text & "] WHERE [" & rodapeNomeCampoChave.Text & "] = ?", Trim(textoChave.Text)) = 0 Then
             MessageBox.Show("Não existe o registo " & textoChave.Text & "!", "Notificação!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If

@@ -25,7 +25,7 @@ Public Class FrmUtilizadores
     End Function
 
     Protected Overrides Function LINHAS() As DataTable
-        Return SEM_ADMIN_PARA_O_CLIENTE(Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT NomeDeUsuario, NomeCompleto, CodigoTipoUtilizador FROM Tb00Utilizadores ORDER BY NomeDeUsuario"))
+        Return SEM_ADMIN_PARA_O_CLIENTE(AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT NomeDeUsuario, NomeCompleto, CodigoTipoUtilizador FROM Tb00Utilizadores ORDER BY NomeDeUsuario"))
     End Function
 
     ''' <summary>
@@ -57,7 +57,7 @@ Public Class FrmUtilizadores
         Text = "Utilizadores - " & rodapeEntidade.Text
         comboTipo.DisplayMember = "CodigoTipoUtilizador"
         comboTipo.ValueMember = "CodigoTipoUtilizador"
-        comboTipo.DataSource = SEM_ADMIN_PARA_O_CLIENTE(Consulta.TABELA(rodapeStringDeConexao.Text, "SELECT CodigoTipoUtilizador FROM Tb00TiposDeUtilizadores ORDER BY CodigoTipoUtilizador"))
+        comboTipo.DataSource = SEM_ADMIN_PARA_O_CLIENTE(AcessoAoBanco.LER(rodapeStringDeConexao.Text, "SELECT CodigoTipoUtilizador FROM Tb00TiposDeUtilizadores ORDER BY CodigoTipoUtilizador"))
     End Sub
 
     Private Sub tabelaDados_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles tabelaDados.CellClick

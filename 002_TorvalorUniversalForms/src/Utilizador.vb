@@ -22,7 +22,7 @@ Public Class Utilizador
     ''' True when the administrator user (named admin, in any case) exists.
     ''' </summary>
     Public Shared Function JA_EXISTE_USUARIO_ADMIN(ByVal StringConexao50 As String) As Boolean
-        Return Consulta.TABELA(StringConexao50, "SELECT NomeDeUsuario FROM Tb00Utilizadores WHERE NomeDeUsuario = ?", ADMIN_PADRAO).Rows.Count > 0
+        Return AcessoAoBanco.LER(StringConexao50, "SELECT NomeDeUsuario FROM Tb00Utilizadores WHERE NomeDeUsuario = ?", ADMIN_PADRAO).Rows.Count > 0
     End Function
 
     ''' <summary>
@@ -31,7 +31,7 @@ Public Class Utilizador
     ''' </summary>
     Public Shared Function ADICIONAR_USUARIO_PADRAO1(ByVal StringConexao50 As String) As Boolean
         If JA_EXISTE_USUARIO_ADMIN(StringConexao50) Then Return False
-        Return Consulta.EXECUTAR(StringConexao50, "INSERT INTO Tb00Utilizadores (NomeDeUsuario, NomeCompleto, CodigoTipoUtilizador, Senha) VALUES (?, ?, ?, ?)",
+        Return AcessoAoBanco.EXECUTAR(StringConexao50, "INSERT INTO Tb00Utilizadores (NomeDeUsuario, NomeCompleto, CodigoTipoUtilizador, Senha) VALUES (?, ?, ?, ?)",
                                  ADMIN_PADRAO, "Administrador", "ADMIN", CODIFICAR(ADMIN_PADRAO)) = 1
     End Function
 
@@ -48,7 +48,7 @@ Public Class Utilizador
     ''' The user's type, or Nothing when there is no such user.
     ''' </summary>
     Friend Shared Function CATEGORIA(ByVal StringConexao50 As String, ByVal NomeDeUsuario50 As String) As String
-        Dim dt As DataTable = Consulta.TABELA(StringConexao50, "SELECT CodigoTipoUtilizador FROM Tb00Utilizadores WHERE NomeDeUsuario = ?", NomeDeUsuario50)
+        Dim dt As DataTable = AcessoAoBanco.LER(StringConexao50, "SELECT CodigoTipoUtilizador FROM Tb00Utilizadores WHERE NomeDeUsuario = ?", NomeDeUsuario50)
         If dt.Rows.Count = 0 Then Return Nothing
         Return dt.Rows(0)(0).ToString
     End Function
@@ -57,7 +57,7 @@ Public Class Utilizador
     ''' The rights the user has through its type (CodigoDireito, Designacao).
     ''' </summary>
     Friend Shared Function DIREITOS_DO_UTILIZADOR(ByVal StringConexao50 As String, ByVal NomeDeUsuario50 As String) As DataTable
-        Return Consulta.TABELA(StringConexao50, "SELECT r.CodigoDireito, r.Designacao FROM (Tb00Utilizadores AS u INNER JOIN Tb00DireitosDosTipos AS d ON d.CodigoTipoUtilizador = u.CodigoTipoUtilizador) INNER JOIN Tb00Direitos AS r ON r.CodigoDireito = d.CodigoDireito WHERE u.NomeDeUsuario = ? ORDER BY r.CodigoDireito", NomeDeUsuario50)
+        Return AcessoAoBanco.LER(StringConexao50, "SELECT r.CodigoDireito, r.Designacao FROM (Tb00Utilizadores AS u INNER JOIN Tb00DireitosDosTipos AS d ON d.CodigoTipoUtilizador = u.CodigoTipoUtilizador) INNER JOIN Tb00Direitos AS r ON r.CodigoDireito = d.CodigoDireito WHERE u.NomeDeUsuario = ? ORDER BY r.CodigoDireito", NomeDeUsuario50)
     End Function
 
     ''' <summary>
@@ -70,13 +70,13 @@ Public Class Utilizador
         Trocou50 = False
         If Nova50 = "" OrElse Nova50 <> Confirmacao50 Then Return "A nova senha está vazia ou difere da confirmação!"
         If CONTAR(StringConexao50, Campo50, NomeDeUsuario50, Segredo50) <> 1 Then Return "Utilizador ou " & If(Campo50 = "Senha", "senha actual", "palavra de recuperação") & " errada!"
-        Consulta.EXECUTAR(StringConexao50, "UPDATE Tb00Utilizadores SET Senha = ? WHERE NomeDeUsuario = ?", CODIFICAR(Nova50), NomeDeUsuario50)
+        AcessoAoBanco.EXECUTAR(StringConexao50, "UPDATE Tb00Utilizadores SET Senha = ? WHERE NomeDeUsuario = ?", CODIFICAR(Nova50), NomeDeUsuario50)
         Trocou50 = True
         Return "Senha alterada com sucesso!"
     End Function
 
     Private Shared Function CONTAR(ByVal StringConexao50 As String, ByVal Campo50 As String, ByVal NomeDeUsuario50 As String, ByVal Segredo50 As String) As Integer
-        Return Consulta.TABELA(StringConexao50, "SELECT NomeDeUsuario FROM Tb00Utilizadores WHERE NomeDeUsuario = ? AND [" & Campo50 & "] = ?", NomeDeUsuario50, CODIFICAR(Segredo50)).Rows.Count
+        Return AcessoAoBanco.LER(StringConexao50, "SELECT NomeDeUsuario FROM Tb00Utilizadores WHERE NomeDeUsuario = ? AND [" & Campo50 & "] = ?", NomeDeUsuario50, CODIFICAR(Segredo50)).Rows.Count
     End Function
 
 End Class

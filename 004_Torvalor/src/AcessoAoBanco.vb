@@ -1,16 +1,16 @@
 Imports System.Data.OleDb
 
 ''' <summary>
-''' The two ways the helpers of this library reach an Access database: read the rows of a query,
+''' The two ways the helpers of these libraries reach an Access database: read the rows of a query,
 ''' or run a statement. Each call opens its own connection and closes it; values bind to the "?"
 ''' of the SQL by position.
 ''' </summary>
-Friend Module AcessoAoBanco
+Public Module AcessoAoBanco
 
     ''' <summary>
     ''' Returns every row the query gives.
     ''' </summary>
-    Friend Function LER(ByVal St50 As String, ByVal Sql50 As String, ByVal ParamArray Valores50 As Object()) As DataTable
+    Public Function LER(ByVal St50 As String, ByVal Sql50 As String, ByVal ParamArray Valores50 As Object()) As DataTable
         Dim Registos As New DataTable
         Using MinhaConexao As New OleDbConnection(St50), MeuComando As OleDbCommand = COMANDO(MinhaConexao, Sql50, Valores50)
             Using Adaptador As New OleDbDataAdapter(MeuComando)
@@ -23,7 +23,7 @@ Friend Module AcessoAoBanco
     ''' <summary>
     ''' Runs the statement and returns the number of rows it changed.
     ''' </summary>
-    Friend Function EXECUTAR(ByVal St50 As String, ByVal Sql50 As String, ByVal ParamArray Valores50 As Object()) As Integer
+    Public Function EXECUTAR(ByVal St50 As String, ByVal Sql50 As String, ByVal ParamArray Valores50 As Object()) As Integer
         Using MinhaConexao As New OleDbConnection(St50), MeuComando As OleDbCommand = COMANDO(MinhaConexao, Sql50, Valores50)
             MinhaConexao.Open()
             Return MeuComando.ExecuteNonQuery()
