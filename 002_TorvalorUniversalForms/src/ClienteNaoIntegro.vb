@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class ClienteNaoIntegro
     ''' <summary>
     ''' Lists the clients whose location data Actualizar mends: no self-billing state yet, or a
@@ -22,17 +21,9 @@ Public Class ClienteNaoIntegro
             " LEFT JOIN Tb00Provincias AS r ON r.CodigoProvincia = e.CodigoProvincia)" &
             " LEFT JOIN Tb00Municipios AS m ON m.CodigoMunicipio = e.CodigoMunicipio" &
             " WHERE e.IdAutoFacturacao IS NULL OR p.CodigoPais IS NULL OR r.CodigoProvincia IS NULL OR m.CodigoMunicipio IS NULL"
-        Dim dt As New DataTable
-
-        Using conn As New OleDbConnection(StringConexao50)
-            conn.Open()
-            Using da As New OleDbDataAdapter(sql, conn)
-                da.Fill(dt)
-            End Using
-        End Using
 
         Grid50.AutoGenerateColumns = True
-        Grid50.DataSource = dt
+        Grid50.DataSource = AcessoAoBanco.LER(StringConexao50, sql)
         Grid50.ClearSelection()
     End Sub
 End Class
