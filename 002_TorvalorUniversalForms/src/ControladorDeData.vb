@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 ''' <summary>
 ''' The date of the last login (table tb00UltimoLogin, one row), to catch a computer clock set
 ''' back to before it. With nothing stored there was no login yet: the date read is the empty
@@ -18,14 +16,10 @@ Public Class ControladorDeData
     Public Shared Function ACTUALIZAR_DATA_DE_ULTIMO_LOGIN(ByVal StringDeConexao50 As String) As Boolean
         Try
             If Not ESTE_UTILIZADOR_NAO_RECUOU_A_DATA(StringDeConexao50) Then Return False
-            Using con As New OleDbConnection(StringDeConexao50), cmd As New OleDbCommand("UPDATE tb00UltimoLogin SET DataDoUltimoLogin = ?", con)
-                cmd.Parameters.AddWithValue("?", Date.Now)
-                con.Open()
-                If cmd.ExecuteNonQuery() = 0 Then
-                    cmd.CommandText = "INSERT INTO tb00UltimoLogin (DataDoUltimoLogin) VALUES (?)"
-                    cmd.ExecuteNonQuery()
-                End If
-            End Using
+            Dim Agora50 As Date = Date.Now
+            If AcessoAoBanco.EXECUTAR(StringDeConexao50, "UPDATE tb00UltimoLogin SET DataDoUltimoLogin = ?", Agora50) = 0 Then
+                AcessoAoBanco.EXECUTAR(StringDeConexao50, "INSERT INTO tb00UltimoLogin (DataDoUltimoLogin) VALUES (?)", Agora50)
+            End If
             Return True
         Catch ex As Exception
             Return False
