@@ -77,4 +77,25 @@ Public Module Apoio
         Return textos
     End Function
 
+    ''' <summary>
+    ''' Clicks the button; in the dialog it opens runs acao, then closes it. Returns the messages
+    ''' shown meanwhile. acao runs from the dialog's own loop, not from the timer that found the
+    ''' dialog, so that the timer closes the message boxes acao opens; what it throws is thrown here.
+    ''' </summary>
+    Public Function NoDialogo(Of T As Form)(ByVal botao As Button, ByVal acao As Action(Of T)) As List(Of String)
+        Dim erro As Exception = Nothing
+        Dim textos As List(Of String) = Mensagens(Sub() botao.PerformClick(),
+            Sub(dialogo) dialogo.BeginInvoke(New Action(Sub()
+                                                            Try
+                                                                acao(CType(dialogo, T))
+                                                            Catch ex As Exception
+                                                                erro = ex
+                                                            Finally
+                                                                dialogo.Close()
+                                                            End Try
+                                                        End Sub)))
+        If erro IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erro).Throw()
+        Return textos
+    End Function
+
 End Module

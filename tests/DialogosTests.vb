@@ -119,18 +119,6 @@ Public Class DialogosTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Clicks the screen's button; acao acts inside the dialog it opens (after the timer's tick, so
-    ''' that the timer can close the messages it shows), which is then closed. Returns the messages.
-    ''' </summary>
-    Private Shared Function NoDialogo(Of T As Form)(ByVal botao As Button, ByVal acao As Action(Of T)) As List(Of String)
-        Return Mensagens(Sub() botao.PerformClick(),
-                         Sub(ecra) ecra.BeginInvoke(Sub()
-                                                        acao(DirectCast(ecra, T))
-                                                        ecra.Close()
-                                                    End Sub))
-    End Function
-
     ''' <summary>The screen shown, with the connection its buttons pass on pointing at the test database.</summary>
     Private Shared Function Ecra(Of T As {Form, New})(ByVal con As String) As T
         Dim e As New T
@@ -262,7 +250,6 @@ Public Class DialogosTests
             Assert.StartsWith("Não foi possível listar os cabeçalhos: ", NoDialogo(Of FrmModeloCabecalho)(g.Button3, Sub(f) Return).Single())
         End Using
     End Sub
-
 
     <Fact>
     Public Sub UniversalB1ActividadesEconomicasEB11NovasTabelas()

@@ -11,21 +11,6 @@ Imports Torvalor.UniversalForms
 ''' </summary>
 Public Class LicencasTests
 
-    ''' <summary>
-    ''' Clicks the button and hands the dialog it opens to accao, then closes it; returns the
-    ''' messages shown meanwhile, those of accao (gathered by a timer of their own) last.
-    ''' </summary>
-    Private Shared Function Dialogo(Of T As Form)(ByVal botao As Button, ByVal accao As Action(Of T)) As List(Of String)
-        Dim dentro As New List(Of String)
-        Dim textos As List(Of String) = Mensagens(Sub() botao.PerformClick(),
-                                                  Sub(aberto)
-                                                      dentro.AddRange(Mensagens(Sub() accao(CType(aberto, T))))
-                                                      aberto.Close()
-                                                  End Sub)
-        textos.AddRange(dentro)
-        Return textos
-    End Function
-
     ''' <summary>A key pair that is not the one the licence codes were made for, as PEM texts.</summary>
     Private Shared Function ChavesErradas() As String()
         Dim gerador As New RsaKeyPairGenerator()
@@ -62,7 +47,7 @@ Public Class LicencasTests
                 Using ecra As New EvreTro.F0000MENU_SERIAL
                     ecra.Show()
                     Dim menu As EvreTro.Fz03MenuLicencas = ecra.contentorSala.Controls.OfType(Of EvreTro.Fz03MenuLicencas).Single()
-                    Dim textos As List(Of String) = Dialogo(Of EvreTro.FrmLicenca)(menu.Button1,
+                    Dim textos As List(Of String) = NoDialogo(Of EvreTro.FrmLicenca)(menu.Button1,
                         Sub(d)
                             d.Button3.PerformClick()
                             d.textoNomeCliente.Text = "Escola Nsabi"
@@ -71,11 +56,11 @@ Public Class LicencasTests
                     Assert.Equal({"True", "Registado com sucesso!"}, textos)
 
                     ' The same module again is refused; its client is found by its code.
-                    Assert.Equal({"Falha ao tentar registar"}, Dialogo(Of EvreTro.FrmLicenca)(menu.Button1, Sub(d) d.Button1.PerformClick()))
+                    Assert.Equal({"Falha ao tentar registar"}, NoDialogo(Of EvreTro.FrmLicenca)(menu.Button1, Sub(d) d.Button1.PerformClick()))
                     Dim visto As String = ""
-                    Dialogo(Of EvreTro.FrmLicencaDetalhes)(menu.Button3, Sub(d) visto = d.textoDesignacao.Text & "|" & d.textoNif.Text & "|" & d.textoMaximo.Text)
+                    NoDialogo(Of EvreTro.FrmLicencaDetalhes)(menu.Button3, Sub(d) visto = d.textoDesignacao.Text & "|" & d.textoNif.Text & "|" & d.textoMaximo.Text)
                     Assert.Equal("Escola Nsabi|123456789|2", visto)
-                    Dialogo(Of EvreTro.FrmLicenca)(menu.Button2, Sub(d) visto = d.textoCodigoModulo.Text & "|" & d.textoNif.Text)
+                    NoDialogo(Of EvreTro.FrmLicenca)(menu.Button2, Sub(d) visto = d.textoCodigoModulo.Text & "|" & d.textoNif.Text)
                     Assert.Equal("VD|123456789", visto)
                 End Using
             End Sub)
@@ -153,9 +138,9 @@ Public Class LicencasTests
             Assert.Equal("", campos)
 
             ' B1 passes on the empty key boxes; B19's remote server accepts nothing; B2 finds no licence.
-            Assert.StartsWith("Introduza a chave privada", Dialogo(Of FrmRegistoMAIS)(ecra.Button1, Sub(d) d.Button1.PerformClick()).Single())
-            Assert.StartsWith("O servidor de licenças (MySQL) não aceitou", Dialogo(Of FrmRegistoDeLicencaMYSQl)(ecra.Button19, Sub(d) d.Button1.PerformClick()).Single())
-            Dialogo(Of EvreTro.FrmRegistoANTIGO)(ecra.Button2,
+            Assert.StartsWith("Introduza a chave privada", NoDialogo(Of FrmRegistoMAIS)(ecra.Button1, Sub(d) d.Button1.PerformClick()).Single())
+            Assert.StartsWith("O servidor de licenças (MySQL) não aceitou", NoDialogo(Of FrmRegistoDeLicencaMYSQl)(ecra.Button19, Sub(d) d.Button1.PerformClick()).Single())
+            NoDialogo(Of EvreTro.FrmRegistoANTIGO)(ecra.Button2,
                 Sub(d)
                     d.Button1.PerformClick()
                     campos = d.textoSerial.Text & d.textoTempo.Text
@@ -210,10 +195,10 @@ Public Class LicencasTests
                     ecra.rodapeStringDeConexao.Text = con
                     EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
                     Dim texto As String = Nothing
-                    Dialogo(Of Frm00SobreRegisto)(ecra.Button2, Sub(d) texto = d.legendaTexto.Text)
+                    NoDialogo(Of Frm00SobreRegisto)(ecra.Button2, Sub(d) texto = d.legendaTexto.Text)
                     Assert.Equal("NIF 000000 - Sem licença válida do módulo PS", texto)
-                    Assert.StartsWith("Introduza a chave privada", Dialogo(Of FrmRegistoDeLicenca)(ecra.Button3, Sub(d) d.Button1.PerformClick()).Single())
-                    Dialogo(Of FrmLicencaDetalhada)(ecra.Button4, Sub(d) texto = d.legendaTexto.Text)
+                    Assert.StartsWith("Introduza a chave privada", NoDialogo(Of FrmRegistoDeLicenca)(ecra.Button3, Sub(d) d.Button1.PerformClick()).Single())
+                    NoDialogo(Of FrmLicencaDetalhada)(ecra.Button4, Sub(d) texto = d.legendaTexto.Text)
                     Assert.EndsWith("Estado: sem licença válida", texto)
 
                     ' B5 stores the last login, B6 reads it, B7 and B8: the clock was not set back.
@@ -227,7 +212,7 @@ Public Class LicencasTests
                         End Sub)
                     Assert.Equal({"Actualizador com sucesso", CStr(ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con)), "True", CStr(CDate(Nothing))}, textos.Take(4))
                     Assert.Matches("^([0-9A-F]{2}(-[0-9A-F]{2}){5,})?$", textos(4))
-                    Dialogo(Of FrmMensagemDataRecuada)(ecra.Button8, Sub(d) texto = d.legendaTexto.Text)
+                    NoDialogo(Of FrmMensagemDataRecuada)(ecra.Button8, Sub(d) texto = d.legendaTexto.Text)
                     Assert.StartsWith("A data do computador está certa", texto)
 
                     ' A last login later than now: the clock was set back; it is said and nothing is stored.
@@ -237,7 +222,7 @@ Public Class LicencasTests
                             ecra.Button7.PerformClick()
                             ecra.Button5.PerformClick()
                         End Sub))
-                    Dialogo(Of FrmMensagemDataRecuada)(ecra.Button8, Sub(d) texto = d.legendaTexto.Text)
+                    NoDialogo(Of FrmMensagemDataRecuada)(ecra.Button8, Sub(d) texto = d.legendaTexto.Text)
                     Assert.StartsWith("A data do computador foi recuada", texto)
                     Assert.Equal(Date.Today.AddDays(1), ControladorDeData.BUSCAR_DATA_DO_ULTIMO_LOGIN(con))
                 End Using

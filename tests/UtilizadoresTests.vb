@@ -19,28 +19,6 @@ Public Class UtilizadoresTests
         ecra.Dispose()
     End Sub
 
-    ''' <summary>
-    ''' Clicks a button of the screen; in the dialog it opens runs accao, then closes it. Returns
-    ''' the messages shown meanwhile. accao runs from the dialog's own loop, not from the timer
-    ''' that found the dialog, so that the timer closes the message boxes accao opens; what it
-    ''' throws is thrown here.
-    ''' </summary>
-    Private Shared Function Clicar(Of T As Form)(ByVal botao As Button, ByVal accao As Action(Of T)) As List(Of String)
-        Dim erro As Exception = Nothing
-        Dim textos As List(Of String) = Mensagens(Sub() botao.PerformClick(),
-            Sub(dialogo) dialogo.BeginInvoke(New Action(Sub()
-                                                            Try
-                                                                accao(CType(dialogo, T))
-                                                            Catch ex As Exception
-                                                                erro = ex
-                                                            Finally
-                                                                dialogo.Close()
-                                                            End Try
-                                                        End Sub)))
-        If erro IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erro).Throw()
-        Return textos
-    End Function
-
     Private Shared Sub Gravar(ByVal d As FrmUnivDoisAtributoString, ByVal chave As String, ByVal valor As String)
         d.textoChave.Text = chave
         d.textoValor.Text = valor
@@ -77,9 +55,9 @@ Public Class UtilizadoresTests
 
     <Fact>
     Public Sub B6B16B17GuardamTiposDireitosEModulos()
-        Clicar(Of FrmTipoUtilizadores)(ecra.Button6, Sub(d) Gravar(d, "CX", "Caixa"))
-        Clicar(Of FrmDireitos)(ecra.Button16, Sub(d) Gravar(d, "VENDER", "Vender"))
-        Clicar(Of FrmModulosSoftware)(ecra.Button17, Sub(d) Gravar(d, "VD", "Vendas"))
+        NoDialogo(Of FrmTipoUtilizadores)(ecra.Button6, Sub(d) Gravar(d, "CX", "Caixa"))
+        NoDialogo(Of FrmDireitos)(ecra.Button16, Sub(d) Gravar(d, "VENDER", "Vender"))
+        NoDialogo(Of FrmModulosSoftware)(ecra.Button17, Sub(d) Gravar(d, "VD", "Vendas"))
         Assert.Equal("Caixa", Sql(con, "SELECT Designacao FROM Tb00TiposDeUtilizadores WHERE CodigoTipoUtilizador = 'CX'"))
         Assert.Equal("Vender", Sql(con, "SELECT Designacao FROM Tb00Direitos WHERE CodigoDireito = 'VENDER'"))
         Assert.Equal("Vendas", Sql(con, "SELECT Designacao FROM Tb00Modulos WHERE CodigoModulo = 'VD'"))
@@ -89,7 +67,7 @@ Public Class UtilizadoresTests
     Public Sub B18EB5AcrescentamUtilizadoresDeDoisTipos()
         Sql(con, "INSERT INTO Tb00TiposDeUtilizadores VALUES ('CX', 'Caixa')")
         Dim tiposDoCliente As New List(Of String)
-        Clicar(Of FrmUtilizadores)(ecra.Button18,
+        NoDialogo(Of FrmUtilizadores)(ecra.Button18,
             Sub(d)
                 Assert.Equal("Utilizadores - Programador", d.Text)
                 d.textoChave.Text = "ana"
@@ -97,7 +75,7 @@ Public Class UtilizadoresTests
                 d.textoSenha.Text = "s1"
                 d.botaoGravar.PerformClick()
             End Sub)
-        Clicar(Of FrmUtilizadores)(ecra.Button5,
+        NoDialogo(Of FrmUtilizadores)(ecra.Button5,
             Sub(d)
                 ' A Cliente neither sees nor gives the type ADMIN.
                 tiposDoCliente.AddRange(d.comboTipo.Items.Cast(Of DataRowView).Select(Function(r) r(0).ToString))
@@ -138,7 +116,7 @@ Public Class UtilizadoresTests
     <Fact>
     Public Sub B11DaDireitosACategoriaSA()
         DoisUtilizadoresEDireitos()
-        Dim textos As List(Of String) = Clicar(Of FrmDIreitosDaCategoria)(ecra.Button11,
+        Dim textos As List(Of String) = NoDialogo(Of FrmDIreitosDaCategoria)(ecra.Button11,
             Sub(d)
                 Assert.Equal("Categoria: SA", d.legendaCategoria.Text)
                 Assert.Equal({False, True}, d.tabelaDireitos.Rows.Cast(Of DataGridViewRow).Select(Function(r) CBool(r.Cells("Concedido").Value)))
@@ -152,7 +130,7 @@ Public Class UtilizadoresTests
     <Fact>
     Public Sub B1MostraEGuardaOsDireitosDoUtilizadorPeloSeuTipo()
         DoisUtilizadoresEDireitos()
-        Clicar(Of FrmDireitosDoUsuario)(ecra.Button1,
+        NoDialogo(Of FrmDireitosDoUsuario)(ecra.Button1,
             Sub(d)
                 Assert.Equal("Categoria: SA", d.legendaCategoria.Text)
                 Assert.True(CBool(d.tabelaDireitos.Rows(1).Cells("Concedido").Value))
@@ -170,14 +148,14 @@ Public Class UtilizadoresTests
         ecra.textoUsuario.Text = "ana"
         Dim direitos As New List(Of String)
         Dim listar As Action(Of FrmDIreitosSeleccionados) = Sub(d) direitos.AddRange(d.tabelaDireitos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
-        Clicar(ecra.Button2, listar)
+        NoDialogo(ecra.Button2, listar)
         ' F000NUMEROS's Button2 opens the same dialog for the user typed there.
         Using numeros As New EvreTro.F000NUMEROS
             numeros.Show()
             EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
             numeros.textoUsuario.Text = "rui"
             Sql(con, "INSERT INTO Tb00DireitosDosTipos VALUES ('CX', 'ANULAR')")
-            Clicar(numeros.Button2, listar)
+            NoDialogo(numeros.Button2, listar)
         End Using
         Assert.Equal({"VENDER", "ANULAR"}, direitos)
     End Sub
@@ -185,7 +163,7 @@ Public Class UtilizadoresTests
     <Fact>
     Public Sub B3TestaSeOUtilizadorTemODireito()
         DoisUtilizadoresEDireitos()
-        Dim textos As List(Of String) = Clicar(Of FrmTesteDeDireitos)(ecra.Button3,
+        Dim textos As List(Of String) = NoDialogo(Of FrmTesteDeDireitos)(ecra.Button3,
             Sub(d)
                 d.textoNomedeUsuario.Text = "ana"
                 For Each direito As String In {"vender", "ANULAR"}
@@ -199,7 +177,7 @@ Public Class UtilizadoresTests
     <Fact>
     Public Sub B12MudaASenhaDoAdmin()
         Utilizador.ADICIONAR_USUARIO_PADRAO1(con)
-        Dim textos As List(Of String) = Clicar(Of FrmCambioDeSenha)(ecra.Button12,
+        Dim textos As List(Of String) = NoDialogo(Of FrmCambioDeSenha)(ecra.Button12,
             Sub(d)
                 d.textoSegredo.Text = "admin"
                 d.textoNovaSenha.Text = "nova"
@@ -214,7 +192,7 @@ Public Class UtilizadoresTests
     Public Sub B15CriaOAdminPersonalizadoEB8EditaOs()
         ecra.selectorEstamosEmTeste.Checked = True
         Dim rodapeVisivel As Boolean
-        Dim textos As List(Of String) = Clicar(Of FrmConfigurarUtilizadorInicio)(ecra.Button15,
+        Dim textos As List(Of String) = NoDialogo(Of FrmConfigurarUtilizadorInicio)(ecra.Button15,
             Sub(d)
                 rodapeVisivel = d.StatusStrip1.Visible
                 d.textoNomeCompleto.Text = "Chefe"
@@ -227,7 +205,7 @@ Public Class UtilizadoresTests
         Assert.Equal({"Dados do utilizador gravados!"}, textos)
         Assert.Equal("Admin|ADMIN", Sql(con, "SELECT NomeDeUsuario || '|' || CodigoTipoUtilizador FROM Tb00Utilizadores"))
 
-        Clicar(Of FrmConfigurarUtilizadorInicio)(ecra.Button8,
+        NoDialogo(Of FrmConfigurarUtilizadorInicio)(ecra.Button8,
             Sub(d)
                 Assert.Equal("Chefe", d.textoNomeCompleto.Text)
                 d.textoNomeCompleto.Text = "Chefe Geral"
@@ -244,7 +222,7 @@ Public Class UtilizadoresTests
     Public Sub B9RecuperaASenhaComAPalavraDeRecuperacao()
         Sql(con, "INSERT INTO Tb00Utilizadores (NomeDeUsuario, CodigoTipoUtilizador, PalavraDeRecuperacao) VALUES ('ana', 'ADMIN', @p0)", Utilizador.CODIFICAR("gato"))
         ecra.textoUsuario.Text = "ana"
-        Dim textos As List(Of String) = Clicar(Of FrmRecuperarSenha)(ecra.Button9,
+        Dim textos As List(Of String) = NoDialogo(Of FrmRecuperarSenha)(ecra.Button9,
             Sub(d)
                 Assert.Equal("Utilizador: ana", d.legendaUtilizador.Text)
                 d.textoSegredo.Text = "gato"
@@ -265,7 +243,7 @@ Public Class UtilizadoresTests
     Public Sub SenhasNaoMudamComSegredoErradoOuConfirmacaoDiferente()
         Utilizador.ADICIONAR_USUARIO_PADRAO1(con)
         Dim tentar = Function(botao As Button, segredo As String, nova As String, confirmacao As String)
-                         Return Clicar(Of FrmCambioDeSenha)(botao,
+                         Return NoDialogo(Of FrmCambioDeSenha)(botao,
                              Sub(d)
                                  d.textoSegredo.Text = segredo
                                  d.textoNovaSenha.Text = nova
@@ -285,7 +263,7 @@ Public Class UtilizadoresTests
     <Fact>
     Public Sub UtilizadoresPedemOQueFaltaEOClienteNaoTocaNoAdmin()
         Utilizador.ADICIONAR_USUARIO_PADRAO1(con)
-        Dim textos As List(Of String) = Clicar(Of FrmUtilizadores)(ecra.Button5,
+        Dim textos As List(Of String) = NoDialogo(Of FrmUtilizadores)(ecra.Button5,
             Sub(d)
                 d.botaoGravar.PerformClick()
                 d.textoChave.Text = "novo"
@@ -307,7 +285,7 @@ Public Class UtilizadoresTests
     Public Sub DireitosDeUmaCategoriaQueNaoExisteNaoSaoGravados()
         Sql(con, "DELETE FROM Tb00TiposDeUtilizadores WHERE CodigoTipoUtilizador = 'SA'")
         Sql(con, "INSERT INTO Tb00Direitos VALUES ('VENDER', 'Vender')")
-        Dim textos As List(Of String) = Clicar(Of FrmDIreitosDaCategoria)(ecra.Button11,
+        Dim textos As List(Of String) = NoDialogo(Of FrmDIreitosDaCategoria)(ecra.Button11,
             Sub(d)
                 d.tabelaDireitos.Rows(0).Cells("Concedido").Value = True
                 d.botaoGravar.PerformClick()
