@@ -52,13 +52,11 @@ Public Class BancoDeDadosTests
         Using ecra As New EvreTro.F0000_BANCO_DE_DADOS
             ecra.Show()
             ecra.rodapeStringDeConexao.Text = con
-            Mensagens(Sub() ecra.Button5.PerformClick(),
-                      Sub(f) f.BeginInvoke(Sub()
-                                               Dim actualizador = DirectCast(f, Torvalor.UniversalForms.FrmUpDateCamposdeTabela)
-                                               actualizador.textoValor.Text = "Fecho"
-                                               actualizador.botaoNomeDoMomento.PerformClick()
-                                               f.Close()
-                                           End Sub))
+            NoDialogo(Of Torvalor.UniversalForms.FrmUpDateCamposdeTabela)(ecra.Button5,
+                Sub(actualizador)
+                    actualizador.textoValor.Text = "Fecho"
+                    actualizador.botaoNomeDoMomento.PerformClick()
+                End Sub)
         End Using
         Assert.Equal("Fecho", Sql(con, "SELECT Valor FROM tbConfVariaveisstring WHERE Nome = 'NomeDoMemento'"))
     End Sub

@@ -258,20 +258,14 @@ Public Class DialogosTests
         Using ecra As New EvreTro.Fm0000UNIVERSAL
             ecra.Show()
             EvreTro.Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO = con
-            Mensagens(Sub() ecra.Button1.PerformClick(),
-                      Sub(f) f.BeginInvoke(Sub()
-                                               Dim d = DirectCast(f, Torvalor.UniversalForms.FrmUnivDoisAtributoString)
-                                               d.textoChave.Text = "01110"
-                                               d.textoValor.Text = "Cereais"
-                                               d.botaoGravar.PerformClick()
-                                               f.Close()
-                                           End Sub))
+            NoDialogo(Of Torvalor.UniversalForms.FrmUnivDoisAtributoString)(ecra.Button1,
+                Sub(d)
+                    d.textoChave.Text = "01110"
+                    d.textoValor.Text = "Cereais"
+                    d.botaoGravar.PerformClick()
+                End Sub)
             ' B11 hands the local database to the tables' dialog.
-            Mensagens(Sub() ecra.Button11.PerformClick(),
-                      Sub(f) f.BeginInvoke(Sub()
-                                               recebida = DirectCast(f, Torvalor.UniversalForms.FrmGerirNovasTabelas).rodapeStringDeConexao.Text
-                                               f.Close()
-                                           End Sub))
+            NoDialogo(Of Torvalor.UniversalForms.FrmGerirNovasTabelas)(ecra.Button11, Sub(d) recebida = d.rodapeStringDeConexao.Text)
         End Using
         Assert.Equal("Cereais", Sql(con, "SELECT Designacao FROM tb100ActEncoAGT WHERE CodigoDaActividadeEconomica = '01110'"))
         Assert.Equal(EvreTro.Conexao1.Buscar_string_de_conexao_LOCAL, recebida)
