@@ -16,9 +16,7 @@ Public Class AssinaturaDIgital
         Dim entrada As String = BASE64_URL(Encoding.UTF8.GetBytes("{""alg"":""RS256"",""typ"":""JOSE""}")) & "." & BASE64_URL(Encoding.UTF8.GetBytes(Texto50))
         Dim assinador As ISigner = SignerUtilities.GetSigner("SHA256withRSA")
         Try
-            Dim lido As Object = New PemReader(New StringReader(If(ChavePrivada50, "").Trim())).ReadObject()
-            If TypeOf lido Is AsymmetricCipherKeyPair Then lido = CType(lido, AsymmetricCipherKeyPair).Private
-            assinador.Init(True, CType(lido, AsymmetricKeyParameter))
+            assinador.Init(True, CHAVE_PRIVADA(ChavePrivada50))
         Catch ex As Exception
             MessageBox.Show("A chave privada está vazia ou não é uma chave RSA privada em formato PEM (openssl genrsa). O texto não foi assinado.", "Assinatura digital", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return ""
@@ -26,6 +24,18 @@ Public Class AssinaturaDIgital
         Dim bytes As Byte() = Encoding.ASCII.GetBytes(entrada)
         assinador.BlockUpdate(bytes, 0, bytes.Length)
         Return entrada & "." & BASE64_URL(assinador.GenerateSignature())
+    End Function
+
+    ''' <summary>
+    ''' The RSA private key of a PEM text (PKCS#1 or PKCS#8, as "openssl genrsa" writes it); throws
+    ''' when the text holds no private key. Licencas opens its codes with it too.
+    ''' </summary>
+    Friend Shared Function CHAVE_PRIVADA(ByVal Pem50 As String) As AsymmetricKeyParameter
+        Dim lido As Object = New PemReader(New StringReader(If(Pem50, "").Trim())).ReadObject()
+        If TypeOf lido Is AsymmetricCipherKeyPair Then lido = CType(lido, AsymmetricCipherKeyPair).Private
+        Dim chave As AsymmetricKeyParameter = CType(lido, AsymmetricKeyParameter)
+        If Not chave.IsPrivate Then Throw New InvalidCastException()
+        Return chave
     End Function
 
     Private Shared Function BASE64_URL(ByVal Bytes50 As Byte()) As String

@@ -1,7 +1,5 @@
-Imports System.IO
 Imports System.Text
 Imports Org.BouncyCastle.Crypto
-Imports Org.BouncyCastle.OpenSsl
 Imports Org.BouncyCastle.Security
 
 ''' <summary>
@@ -32,11 +30,8 @@ Public Class Licencas
         End If
         Dim campos As String()
         Try
-            Dim chave As Object = New PemReader(New StringReader(ChavePrivada50.Trim())).ReadObject()
-            If TypeOf chave Is AsymmetricCipherKeyPair Then chave = CType(chave, AsymmetricCipherKeyPair).Private
-            If Not CType(chave, AsymmetricKeyParameter).IsPrivate Then Throw New InvalidCastException()
             Dim cifra As IBufferedCipher = CipherUtilities.GetCipher("RSA/NONE/PKCS1Padding")
-            cifra.Init(False, CType(chave, AsymmetricKeyParameter))
+            cifra.Init(False, AssinaturaDIgital.CHAVE_PRIVADA(ChavePrivada50))
             Dim texto As String = Encoding.UTF8.GetString(cifra.DoFinal(Convert.FromBase64String(CodigoDaLicenca50)))
             campos = texto.Split(";"c)
             If campos.Length <> 9 Then Throw New FormatException()
