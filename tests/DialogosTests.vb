@@ -154,6 +154,7 @@ Public Class DialogosTests
     Public Sub GeralB2ChefeAssinanteGuardaEMostraDuasLinhas()
         Dim con As String = NovaBase()
         Using g As EvreTro.F000GERAL = Ecra(Of EvreTro.F000GERAL)(con)
+            Assert.True(g.textoSenha.Text = "" AndAlso g.textoSenha.UseSystemPasswordChar)
             Assert.Equal({"Ana Silva|Directora", "Bento Costa|Chefe de Secção"}, DuasLinhas(g.Button2, "Ana Silva", "Directora", "Bento Costa", "Chefe de Secção"))
         End Using
         Assert.Equal("Directora", Sql(con, "SELECT CargoDoChefe FROM tb00ChefeAssinante WHERE NomeDoChefe = 'ana silva'"))

@@ -108,6 +108,9 @@ Public Class UtilizadoresTests
     <Fact>
     Public Sub B4FazLoginComASenhaCertaOuErrada()
         Utilizador.ADICIONAR_USUARIO_PADRAO1(con)
+        ' The password box starts empty and hides what is typed.
+        Assert.True(ecra.textoSenha.Text = "" AndAlso ecra.textoSenha.UseSystemPasswordChar)
+        ecra.textoSenha.Text = "admin"
         Dim certa As List(Of String) = Mensagens(Sub() ecra.Button4.PerformClick())
         ecra.textoSenha.Text = "errada"
         Assert.Equal({"True", "False"}, certa.Concat(Mensagens(Sub() ecra.Button4.PerformClick())))

@@ -298,7 +298,7 @@ Partial Class F0000_BANCO_DE_DADOS
         Me.textoSenha.Name = "textoSenha"
         Me.textoSenha.Size = New System.Drawing.Size(100, 20)
         Me.textoSenha.TabIndex = 19
-        Me.textoSenha.Text = "admin"
+        Me.textoSenha.UseSystemPasswordChar = True
         '
         'Button4
         '

@@ -79,7 +79,7 @@ Partial Class F000FICHEIROS
         Me.textoSenha.Name = "textoSenha"
         Me.textoSenha.Size = New System.Drawing.Size(100, 20)
         Me.textoSenha.TabIndex = 19
-        Me.textoSenha.Text = "admin"
+        Me.textoSenha.UseSystemPasswordChar = True
         '
         'selectorEstamosEmTeste
         '

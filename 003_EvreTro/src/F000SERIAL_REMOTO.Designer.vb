@@ -122,7 +122,7 @@ Partial Class F000SERIAL_REMOTO
         Me.textoSenha.Name = "textoSenha"
         Me.textoSenha.Size = New System.Drawing.Size(100, 20)
         Me.textoSenha.TabIndex = 19
-        Me.textoSenha.Text = "admin"
+        Me.textoSenha.UseSystemPasswordChar = True
         '
         'Button7
         '

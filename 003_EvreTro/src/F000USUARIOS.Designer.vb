@@ -222,7 +222,7 @@ Partial Class F000USUARIOS
         Me.textoSenha.Name = "textoSenha"
         Me.textoSenha.Size = New System.Drawing.Size(132, 22)
         Me.textoSenha.TabIndex = 19
-        Me.textoSenha.Text = "admin"
+        Me.textoSenha.UseSystemPasswordChar = True
         '
         'Button7
         '

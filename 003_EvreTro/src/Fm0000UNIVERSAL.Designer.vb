@@ -169,7 +169,7 @@ Partial Class Fm0000UNIVERSAL
         Me.textoSenha.Name = "textoSenha"
         Me.textoSenha.Size = New System.Drawing.Size(100, 20)
         Me.textoSenha.TabIndex = 23
-        Me.textoSenha.Text = "admin"
+        Me.textoSenha.UseSystemPasswordChar = True
         '
         'Label3
         '
