@@ -12,7 +12,7 @@ Public Class BancoDeDadosTests
     Private Shared Sub NoEcra(ByVal acao As Action(Of EvreTro.F0000_BANCO_DE_DADOS, String, String))
         Dim local As String = IO.Path.Combine(Application.StartupPath, "Torvalor.accdb")
         Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
-        Dim remoto As String = IO.Path.Combine(raiz, "C/Wimdows/System32/DADOS/Bancos/sigenata.accdb")
+        Dim remoto As String = IO.Path.Combine(raiz, "C/Windows/System32/DADOS/Bancos/sigenata.accdb")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(remoto))
         IO.File.Copy(NovaBase().Split("'"c)(3), local, True)
         IO.File.Copy(NovaBase().Split("'"c)(3), remoto, True)
@@ -33,6 +33,8 @@ Public Class BancoDeDadosTests
     Public Sub B1AcrescentaDuasColunasAAlunos()
         NoEcra(Sub(f, local, remoto)
                    Assert.Equal({"sUCESSO!"}, Mensagens(AddressOf f.Button1.PerformClick))
+                   ' The columns are there now: the error is shown.
+                   Assert.Contains("duplicate column name", Mensagens(AddressOf f.Button1.PerformClick).Single())
                    Assert.Equal(2L, Sql(local, "SELECT COUNT(*) FROM pragma_table_info('Alunos') WHERE name IN ('Coluna1', 'Coluna2')"))
                End Sub)
     End Sub

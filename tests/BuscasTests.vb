@@ -150,15 +150,30 @@ Public Class BuscasTests
         Return caminho
     End Function
 
+    ''' <summary>Chooses the file in B1's open dialog (Mono's FileDialog) and presses its Open button.</summary>
+    Private Shared Sub Escolher(ByVal f As EvreTro.FrmImportar, ByVal caminho As String)
+        Mensagens(AddressOf f.Button1.PerformClick,
+                  Sub(d)
+                      Dim campo = Function(nome As String) GetType(FileDialog).GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.Procurador)
+                      CType(campo("fileNameComboBox"), ComboBox).Text = caminho
+                      CType(campo("openSaveButton"), Button).PerformClick()
+                  End Sub)
+    End Sub
+
     <Fact>
-    Public Sub B2MostraAFolhaNaGrelha()
+    Public Sub B1EscolheOLivroEB2MostraAFolhaNaGrelha()
         Using f As New EvreTro.FrmImportar()
             f.Show()
-            ' B1 writes the chosen file followed by a line break.
-            f.textoCaminhoArquivo.Text = LivroDeProdutos() & vbCrLf
+            ' A second choice takes the place of the first.
+            Escolher(f, LivroDeProdutos())
+            Dim livro As String = LivroDeProdutos()
+            Escolher(f, livro)
+            Assert.Equal(livro, f.textoCaminhoArquivo.Text)
             f.Button2.PerformClick()
             Assert.Equal("Arroz 1kg", f.dgvDados.Rows(0).Cells(1).Value)
             Assert.Equal(1500.0, f.dgvDados.Rows(1).Cells("Preco de venda").Value)
+            ' Mono's dialog keeps watching the folder it showed until it is disposed.
+            f.Procurador.Dispose()
         End Using
     End Sub
 
@@ -170,6 +185,8 @@ Public Class BuscasTests
             f.textoCaminhoArquivo.Text = LivroDeProdutos()
             f.textoNomePlanilia.Text = " "
             Assert.Equal({"Infome o nome da planilha Excel"}, Mensagens(AddressOf f.Button2.PerformClick))
+            f.textoNomePlanilia.Text = "Vendas"
+            Assert.Contains("could not find the object 'Vendas$'", Mensagens(AddressOf f.Button2.PerformClick).Single())
         End Using
     End Sub
 

@@ -32,6 +32,15 @@ Public Class InicioTests
             f.Button2.PerformClick()
             Assert.False(f.Visible)
         End Using
+        ' What a caller puts in the hidden footer labels.
+        Using f As New EvreTro.FormCaixaDeMensagem()
+            f.rodapeTitulo.Text = "Aviso"
+            f.rodapeMensagem.Text = "Guardado"
+            f.rodapeTipo.Text = "Erro"
+            f.Show()
+            Assert.Equal({"Aviso", "Guardado"}, {f.Text, f.legendaMenagem.Text})
+            Assert.Null(f.QuadroDeImagem.Image)
+        End Using
     End Sub
 
     ''' <summary>

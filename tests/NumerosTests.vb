@@ -24,8 +24,13 @@ Public Class NumerosTests
     Public Sub FormatosDoClienteEDaAGT()
         Using f As New EvreTro.F000NUMEROS
             f.Show()
-            Assert.Equal({"0,00 AOA"}, Mensagens(Sub() f.Button4.PerformClick()))
-            Assert.Equal({"500000.00"}, Mensagens(Sub() f.Button5.PerformClick()))
+            Assert.Equal({"7.777,00 AOA"}, Mensagens(Sub() f.Button4.PerformClick()))
+            Assert.Equal({"7777.00"}, Mensagens(Sub() f.Button5.PerformClick()))
+            f.textoNumero.Text = ""
+            Assert.Equal({"Informe um número", "Informe um número"}, Mensagens(Sub()
+                                                                                  f.Button4.PerformClick()
+                                                                                  f.Button5.PerformClick()
+                                                                              End Sub))
         End Using
     End Sub
 

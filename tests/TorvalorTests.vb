@@ -107,6 +107,8 @@ Public Class TorvalorTests
             f.textoMes.Text = "12"
             f.Button1.PerformClick()
             Assert.Equal({CStr(#12/1/2023#), CStr(#12/31/2023#), "Dezembro"}, {f.legendaPrimeiroDia.Text, f.legendaUltimoDia.Text, f.legendaNome.Text})
+            f.textoAno.Text = ""
+            Assert.Equal({"Informe o ano e o mês"}, Mensagens(AddressOf f.Button1.PerformClick))
         End Using
         Assert.Equal(#2/28/2023#, New MeuMes(2023, 2).UltimoDIA)
         Assert.Throws(Of ArgumentOutOfRangeException)(Function() New MeuMes(2023, 13))
@@ -117,6 +119,8 @@ Public Class TorvalorTests
         EvreTro.Module1.Caminho_do_Banco = NovaBase()
         Using f As New EvreTro.F000DATAS
             f.Show()
+            ' An empty table gives the empty date.
+            Assert.Equal({CStr(New Date)}, Mensagens(Sub() f.Button3.PerformClick()))
             Dim guardada As List(Of String) = Mensagens(Sub() f.Button4.PerformClick())
             Assert.Equal("ADICIONADO COM SUCESSO", guardada(1))
             Assert.Equal(1L, Sql(EvreTro.Module1.Caminho_do_Banco, "SELECT COUNT(*) FROM TabelaData"))
@@ -292,7 +296,7 @@ Public Class TorvalorTests
         Dim texto As String = String.Concat(Text.RegularExpressions.Regex.Matches(conteudo, "\((.*?)\)\s*Tj").Cast(Of Text.RegularExpressions.Match).Select(Function(m) m.Groups(1).Value))
         leitor.Close()
         Assert.Equal(1, leitor.NumberOfPages)
-        Assert.Contains("DECLARAÇÃO DE SERVÍÇO Nº 7/" & Now.Year, texto)
+        Assert.Contains("DECLARAÇÃO DE SERVÍÇO Nº 007/" & Now.Year, texto)
         Assert.Contains("João Manuel", texto)
         Assert.Contains("nascido aos 05 de Março de 1990", texto)
         Assert.Contains("aos 09 de Janeiro de 2015.", texto)

@@ -13,7 +13,7 @@ Public Class Conexao1
     End Function
     Public Shared Function BUSCAR_STRING_DE_CONEXAO_REMOTA() As String
 
-        Return "Provider='Microsoft.ACE.OLEDB.12.0';Data Source='" & "C:\Wimdows\System32" & "/DADOS/Bancos/" & "sigenata" & ".accdb'"
+        Return "Provider='Microsoft.ACE.OLEDB.12.0';Data Source='" & "C:\Windows\System32" & "/DADOS/Bancos/" & "sigenata" & ".accdb'"
 
     End Function
     Public Shared Function Buscar_string_de_conexao_LOCAL() As String

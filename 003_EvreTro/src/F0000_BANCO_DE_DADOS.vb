@@ -24,12 +24,16 @@ Public Class F0000_BANCO_DE_DADOS
         meuDataMeuComando.CommandType = CommandType.Text
         meuDataMeuComando.Connection = minhaConexao
         ' If the ALTER statement fails, ExecuteReader throws, so the success message only appears
-        ' after both columns were added.
-        meuDataReader = meuDataMeuComando.ExecuteReader()
+        ' after both columns were added; otherwise the error is shown.
+        Try
+            meuDataReader = meuDataMeuComando.ExecuteReader()
 
-        MessageBox.Show("sUCESSO!")
-
-        minhaConexao.Close()
+            MessageBox.Show("sUCESSO!")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            minhaConexao.Close()
+        End Try
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click

@@ -53,17 +53,18 @@ Public Class F000DATAS
 
         COMANDO.Connection = CONEX
 
-        Dim LEITOR As OleDbDataReader
-        LEITOR = COMANDO.ExecuteReader()
+        Try
+            Dim LEITOR As OleDbDataReader
+            LEITOR = COMANDO.ExecuteReader()
 
-        ' If the table has no rows, Read returns False and reading column 0 throws
-        ' InvalidOperationException.
-        LEITOR.Read()
-
-        ' With no ORDER BY, the row returned first is whatever order the provider gives.
-        BUSCAR_UMA_DATA = LEITOR(0)
-
-        CONEX.Close()
+            ' If the table has no rows, Read returns False and the date stays empty (Nothing).
+            If LEITOR.Read() Then
+                ' With no ORDER BY, the row returned first is whatever order the provider gives.
+                BUSCAR_UMA_DATA = LEITOR(0)
+            End If
+        Finally
+            CONEX.Close()
+        End Try
 
     End Function
 

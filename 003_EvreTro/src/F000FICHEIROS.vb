@@ -42,10 +42,9 @@ Public Class F000FICHEIROS
 
 
         DIALOGO_DE_INFOMAR_FICHEIRO.Filter = "DIAGNÓSTIC FILE|*.nata"
-        DIALOGO_DE_INFOMAR_FICHEIRO.ShowDialog()
+        ' Cancelling leaves textoNumero as it was.
+        If DIALOGO_DE_INFOMAR_FICHEIRO.ShowDialog() <> DialogResult.OK Then Return
 
-        ' ShowDialog's result is not checked, so cancelling still copies whatever FileName holds
-        ' into textoNumero.
         CAMINHO_DO_FICHEIRO = DIALOGO_DE_INFOMAR_FICHEIRO.FileName
         textoNumero.Text = CAMINHO_DO_FICHEIRO
 

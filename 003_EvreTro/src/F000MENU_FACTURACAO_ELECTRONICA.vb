@@ -19,13 +19,13 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
         Dim schemaVersion = _
             """schemaVersion"": " & """" & info.schemaVersion & """" & "," & vbNewLine
         Dim submissionUUID = _
-            """submissionUUID"": " & """" & info.schemaVersion & """" & "," & vbNewLine
+            """submissionUUID"": " & """" & info.CodigoUUIdDaSolicitacao & """" & "," & vbNewLine
         Dim taxRegistrationNumber = _
-            """taxRegistrationNumber"": " & """" & info.schemaVersion & """" & "," & vbNewLine
+            """taxRegistrationNumber"": " & """" & info.Contribuinte & """" & "," & vbNewLine
         ' This is the last entry before the closing brace, so it has no trailing comma; a field
         ' added after it needs one here.
         Dim submissionTimeStamp = _
-            """submissionTimeStamp"": " & """" & info.schemaVersion & """" & vbNewLine
+            """submissionTimeStamp"": " & """" & info.DataDaSolicitacaoFormatoUniversal & """" & vbNewLine
 
 
         '-----------------------------
@@ -120,12 +120,13 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
         listaDeDocumentos.Add(documentoClassico_)
 
         '_______________________________
-        Dim datahoje As Date = Now.Date
-        ' Hour, minute and second are read from separate calls to Now, apart from the date taken
-        ' above, then joined by the helper.
-        Dim hor = Now.Hour
-        Dim min = Now.Minute
-        Dim sec = Now.Second
+        ' Date, hour, minute and second all come from one reading of the clock, then are joined by
+        ' the helper.
+        Dim instante As Date = Now
+        Dim datahoje As Date = instante.Date
+        Dim hor = instante.Hour
+        Dim min = instante.Minute
+        Dim sec = instante.Second
 
 
         '-----------Colocar No Software Info--------------

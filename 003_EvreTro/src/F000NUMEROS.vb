@@ -89,14 +89,18 @@ Public Class F000NUMEROS
 
         Dim entrada_numeros As Double
         ' CDbl uses the current culture and throws InvalidCastException for empty or non-numeric
-        ' text.
+        ' text, so such text is refused first.
+        If Not IsNumeric(textoNumero.Text) Then
+            MessageBox.Show("Informe um número")
+            Return
+        End If
         entrada_numeros = CDbl(textoNumero.Text)
 
         Dim entrada_taxa As Double
         entrada_taxa = 0.0005
 
         Dim saida_final As String
-        saida_final = Torvalor.Converter.COLOCAR_NO_FORMATO_CLIENTE(entrada_taxa, False, "AOA", 2)
+        saida_final = Torvalor.Converter.COLOCAR_NO_FORMATO_CLIENTE(entrada_numeros, False, "AOA", 2)
 
         MessageBox.Show(saida_final)
 
@@ -142,13 +146,17 @@ Public Class F000NUMEROS
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim ENTRADA_DUPLO_NUMERO As Double
+        If Not IsNumeric(textoNumero.Text) Then
+            MessageBox.Show("Informe um número")
+            Return
+        End If
         ENTRADA_DUPLO_NUMERO = CDbl(textoNumero.Text)
 
         Dim ENTRADA_TAXA_A_ICLUIR As Double
         ENTRADA_TAXA_A_ICLUIR = 500000
 
         Dim SAIDA_STRING As String
-        SAIDA_STRING = Torvalor.Converter.COLOCAR_NO_FORMATO_AGT(ENTRADA_TAXA_A_ICLUIR)
+        SAIDA_STRING = Torvalor.Converter.COLOCAR_NO_FORMATO_AGT(ENTRADA_DUPLO_NUMERO)
 
         MessageBox.Show(SAIDA_STRING)
     End Sub

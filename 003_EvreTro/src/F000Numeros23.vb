@@ -3,7 +3,11 @@ Imports Torvalor
 Public Class F000Numeros23
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' CInt throws on empty or non-numeric text, and nothing here catches it.
+        ' CInt throws on empty or non-numeric text, so such text is refused first.
+        If Not IsNumeric(textoAno.Text) OrElse Not IsNumeric(Me.textoMes.Text) Then
+            MessageBox.Show("Informe o ano e o mês")
+            Return
+        End If
         Dim Ano = CInt(textoAno.Text)
         Dim Mes = CInt(Me.textoMes.Text)
 

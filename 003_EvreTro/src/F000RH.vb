@@ -23,6 +23,7 @@ Public Class F000RH
 
         FrmFuncoes.rodapeStringDeConexao.Text = Variaveis.De_Conexao.torvalor_STRING_DE_COMEXAO
         FrmFuncoes.ShowDialog()
+        FrmFuncoes.Dispose()
     End Sub
 
     Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles Button17.Click 'categorias
@@ -33,5 +34,6 @@ Public Class F000RH
         ' reach only editors opened afterwards.
         FrmCategorias.rodapeEstamosEmTeste.Text = selectorEstamosEmTeste.Checked.ToString
         FrmCategorias.ShowDialog()
+        FrmCategorias.Dispose()
     End Sub
 End Class

@@ -20,6 +20,7 @@ Public Class F000SERIAL_REMOTO
         Dim teste_de_direitos As New Torvalor.UniversalForms.FrmTesteDeDireitos
         teste_de_direitos.rodapeStringDeConexao.Text = De_Conexao.torvalor_STRING_DE_COMEXAO
         teste_de_direitos.ShowDialog()
+        teste_de_direitos.Dispose()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -40,6 +41,7 @@ Public Class F000SERIAL_REMOTO
         mudarPalavraChave.rodapeStringDeConexao.Text = De_Conexao.torvalor_STRING_DE_COMEXAO
         mudarPalavraChave.rodaoeNomeDeUsuario.Text = "admin"
         mudarPalavraChave.ShowDialog()
+        mudarPalavraChave.Dispose()
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
@@ -52,6 +54,7 @@ Public Class F000SERIAL_REMOTO
         ' The category code is fixed to "SA", whatever the selectors on this form say.
         Direitos_de_categoria.rodapeCodigoCategoria.Text = "SA"
         Direitos_de_categoria.ShowDialog()
+        Direitos_de_categoria.Dispose()
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click

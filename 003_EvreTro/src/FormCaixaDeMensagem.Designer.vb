@@ -131,7 +131,7 @@ Partial Class FormCaixaDeMensagem
         Me.rodapeMensagem.Name = "rodapeMensagem"
         Me.rodapeMensagem.Size = New System.Drawing.Size(59, 13)
         Me.rodapeMensagem.TabIndex = 5
-        Me.rodapeMensagem.Text = "Mensagem"
+        Me.rodapeMensagem.Text = "Deseja salvar as alterações deste formulário e todos os seus campos?"
         Me.rodapeMensagem.Visible = False
         '
         'rodapeTipo

@@ -14,10 +14,11 @@ Public Class FormCaixaDeMensagem
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim TEXTO_TITULO_MENSAGEM As String = "Deseja salvar as alterações deste formulário e todos os seus campos?"
-        ' The window title comes from the hidden footer label's text.
+        ' The message, window title and type come from the hidden footer labels, which a caller sets
+        ' before showing the dialog.
+        Dim TEXTO_TITULO_MENSAGEM As String = Me.rodapeMensagem.Text
         Dim TEXTO_RODAPE As String = Me.rodapeTitulo.Text
-        Dim TIPONOT7387 As String = "Sucesso"
+        Dim TIPONOT7387 As String = Me.rodapeTipo.Text
 
 
         CARREGAR_IMAGEM(TIPONOT7387, TEXTO_TITULO_MENSAGEM, TEXTO_RODAPE)

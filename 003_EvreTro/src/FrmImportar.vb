@@ -26,7 +26,7 @@ Public Class FrmImportar
 
             ' Multiselect is False, so this loop runs at most once.
             For Each file In Procurador.FileNames
-                textoCaminhoArquivo.Text &= file & vbCrLf
+                textoCaminhoArquivo.Text = file
                 Try
                 Catch s As SecurityException
                     MessageBox.Show("Erro de segurança entre em contato com o administrador de segurança da rede." + vbLf + vbLf + _
@@ -59,7 +59,7 @@ Public Class FrmImportar
         'Carrega as informações da planilia
         Dim builder As New OleDbConnectionStringBuilder()
         builder.Provider = "Microsoft.Jet.OLEDB.4.0"
-        ' Trim drops the vbCrLf that Button1_Click appends after the chosen path.
+        ' Trim drops spaces typed around the path.
         builder.DataSource = fullFilePath.Trim()
         ' Jet 4.0 with "Excel 8.0" reads workbooks in the .xls format.
         builder("Extended Properties") = "Excel 8.0;"
@@ -71,7 +71,12 @@ Public Class FrmImportar
         '//Captura todas as colunas da planilia 
         SCmd.TableMappings.Add("Table", "tabelaExcel")
         Dim dataSet As New DataSet 'Variavel para armazenar as informações
-        SCmd.Fill(dataSet) 'Carrega os dados
+        Try
+            SCmd.Fill(dataSet) 'Carrega os dados
+        Catch ex As OleDbException
+            MessageBox.Show(ex.Message, "Nome Planilha", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End Try
         ' Fill opens the closed connection and closes it again; Tables(0) is the "tabelaExcel"
         ' table it filled.
         dgvDados.DataSource = dataSet.Tables(0)

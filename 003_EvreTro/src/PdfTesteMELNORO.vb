@@ -114,9 +114,9 @@ Public Class PdfTesteMELNORO
         paragraphCabecalho_3.SpacingAfter = -4
         paragraphCabecalho_4.SpacingAfter = 20
 
-        Dim Numero_Declaracao As Integer
+        Dim Numero_Declaracao As String
         Numero_Declaracao = Numero_da_Declaracao50
-        Numero_Declaracao = CInt(Converter.Converter_Numero_inteiro_em_String_e_definir_o_Comprimento(Numero_Declaracao, 3))
+        Numero_Declaracao = Converter.Converter_Numero_inteiro_em_String_e_definir_o_Comprimento(Numero_Declaracao, 3)
 
         ' Split into three phrases so only the number uses the red font; the year is the year of
         ' printing, not taken from any parameter.
