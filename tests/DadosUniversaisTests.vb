@@ -217,7 +217,8 @@ Public Class DadosUniversaisTests
         Assert.Equal("Arroz|NOR|6.5", produto.Designacao & "|" & produto.CodigoDoImposto & "|" & produto.TaxaRetencaoNaFonte)
         Assert.Equal("IVA", ImpostoAGT.BUSCAR_CODIGO_CATEGORIA_IMPOSTO_POR_CODIGO_IMPOSTO_SIGE(con, "NOR"))
         Assert.Equal("UIG16", ClienteCorrigir.BUSCAR_CODIGO_MUNICIPIO_POR_NOME(con, "UÍGE"))
-        Assert.Throws(Of InvalidOperationException)(Function() ClienteCorrigir.BUSCAR_CODIGO_PAIS_POR_NOME(con, "Portugal"))
+        ' A name with no row gives no code.
+        Assert.Equal({"", "", ""}, {ClienteCorrigir.BUSCAR_CODIGO_PAIS_POR_NOME(con, "Portugal"), ClienteCorrigir.BUSCAR_CODIGO_PROVINCIA_POR_NOME(con, "Lisboa"), ClienteCorrigir.BUSCAR_CODIGO_MUNICIPIO_POR_NOME(con, "Sintra")})
     End Sub
 
     <Fact>

@@ -59,8 +59,8 @@ Public Class ClienteCorrigir
     ''' duplicated one (2 or more) gives False.
     ''' </summary>
     Public Shared Function ACTUALIZAR_UM_CLIENTE(St50 As String, IdCliente50 As String, TipoContabil50 As String, Pais50 As ComboBox, Provincia50 As ComboBox, Municipio50 As ComboBox) As Boolean
-        ' Each lookup opens its own connection and throws if the name has no match, which happens
-        ' before the update connection is opened.
+        ' Each lookup opens its own connection, before the update connection is opened, and gives
+        ' "" if the name has no match.
         Dim CodigoMunicipio As String = BUSCAR_CODIGO_MUNICIPIO_POR_NOME(St50, Municipio50.Text)
         Dim CodigoProvincia As String = BUSCAR_CODIGO_PROVINCIA_POR_NOME(St50, Provincia50.Text)
         Dim CodigoPais As String = BUSCAR_CODIGO_PAIS_POR_NOME(St50, Pais50.Text)
@@ -124,8 +124,8 @@ Public Class ClienteCorrigir
         End If
     End Function
     ''' <summary>
-    ''' Returns the code of the first municipality with this exact name. Read's result is not
-    ''' checked: when no row matches, reading the column throws, so the name must exist.
+    ''' Returns the code of the first municipality with this exact name, or "" when no row has
+    ''' that name.
     ''' </summary>
     Public Shared Function BUSCAR_CODIGO_MUNICIPIO_POR_NOME(St50 As String, NomeMunicipio50 As String) As String
         Dim MinhaConexão As New OleDbConnection
@@ -137,8 +137,8 @@ Public Class ClienteCorrigir
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto
-        Registos.Read() 'Abre a primeira linha
-        Dim Resultado As String = Registos("CodigoMunicipio").ToString
+        Dim Resultado As String = ""
+        If Registos.Read() Then Resultado = Registos("CodigoMunicipio").ToString 'Abre a primeira linha
         MinhaConexão.Close()
         Return Resultado
     End Function
@@ -155,8 +155,8 @@ Public Class ClienteCorrigir
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto
-        Registos.Read() 'Abre a primeira linha
-        Dim Resultado As String = Registos("CodigoProvincia").ToString
+        Dim Resultado As String = ""
+        If Registos.Read() Then Resultado = Registos("CodigoProvincia").ToString 'Abre a primeira linha
         MinhaConexão.Close()
         Return Resultado
     End Function
@@ -173,8 +173,8 @@ Public Class ClienteCorrigir
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto
-        Registos.Read() 'Abre a primeira linha
-        Dim Resultado As String = Registos("CodigoPais").ToString
+        Dim Resultado As String = ""
+        If Registos.Read() Then Resultado = Registos("CodigoPais").ToString 'Abre a primeira linha
         MinhaConexão.Close()
         Return Resultado
     End Function
