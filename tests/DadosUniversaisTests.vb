@@ -12,7 +12,7 @@ Public Class DadosUniversaisTests
     Public Sub ClientesCorrigeMarcaOsCriticosEResolverCorrigeOs()
         Dim con As String = NovaBase()
         Sql(con, ClienteCorrecto)
-        Sql(con, "INSERT INTO tb01Clientes (CodigoCliente, Designacao, CodigoCategoriaCliente, CodigoPais, CodigoProvincia, CodigoMunicipio, TipoDeContabilidade) VALUES ('C2', 'Bento', 'NAC', 'XX', 'YY', 'ZZ', 'D')")
+        Sql(con, "INSERT INTO tb01Clientes (CodigoCliente, Designacao, CodigoCategoriaCliente, CodigoPais, CodigoProvincia, CodigoMunicipio, TipoDeContabilidade) VALUES ('C2', 'Bento', 'OUTRA', 'XX', 'YY', 'ZZ', 'D')")
         Using f As New FrmClientesCORRIGE
             f.rodapeConexao.Text = con
             f.Show()
@@ -29,7 +29,7 @@ Public Class DadosUniversaisTests
             Dim textos As List(Of String) = Mensagens(Sub() f.botaoResolver.PerformClick())
 
             Assert.Contains("Total corrigidos: 1", textos.Single())
-            Assert.Equal("AO|UIG|UIG16|Uíge|D", Sql(con, "SELECT CodigoPais || '|' || CodigoProvincia || '|' || CodigoMunicipio || '|' || NomeCidade || '|' || TipoDeContabilidade FROM tb01Clientes WHERE CodigoCliente = 'C2'"))
+            Assert.Equal("AO|UIG|UIG16|Uíge|D|NAC", Sql(con, "SELECT CodigoPais || '|' || CodigoProvincia || '|' || CodigoMunicipio || '|' || NomeCidade || '|' || TipoDeContabilidade || '|' || CodigoCategoriaCliente FROM tb01Clientes WHERE CodigoCliente = 'C2'"))
             Assert.Equal("TODOS REGISTOS DE CLIENTES ESTÃO CORRECTOS!", f.legendaTotalCritocos.Text)
             f.botaoContinuar.PerformClick()
             Assert.False(f.Visible)

@@ -54,16 +54,17 @@ Public Class ClienteCorrigir
 
     End Function
     ''' <summary>
-    ''' Looks up the three codes from the names shown in the combos, then writes them to the client
+    ''' Looks up the four codes from the names shown in the combos, then writes them to the client
     ''' row. Returns True only when exactly one row changed, so an unknown client code (0 rows) or a
     ''' duplicated one (2 or more) gives False.
     ''' </summary>
-    Public Shared Function ACTUALIZAR_UM_CLIENTE(St50 As String, IdCliente50 As String, TipoContabil50 As String, Pais50 As ComboBox, Provincia50 As ComboBox, Municipio50 As ComboBox) As Boolean
+    Public Shared Function ACTUALIZAR_UM_CLIENTE(St50 As String, IdCliente50 As String, TipoContabil50 As String, Pais50 As ComboBox, Provincia50 As ComboBox, Municipio50 As ComboBox, Categoria50 As ComboBox) As Boolean
         ' Each lookup opens its own connection, before the update connection is opened, and gives
         ' "" if the name has no match.
         Dim CodigoMunicipio As String = BUSCAR_CODIGO_MUNICIPIO_POR_NOME(St50, Municipio50.Text)
         Dim CodigoProvincia As String = BUSCAR_CODIGO_PROVINCIA_POR_NOME(St50, Provincia50.Text)
         Dim CodigoPais As String = BUSCAR_CODIGO_PAIS_POR_NOME(St50, Pais50.Text)
+        Dim CodigoCategoria As String = Buscas.BUSCAR_TEXTO_POR_UM_TEXTO(St50, "tb01CategoriaClientes", "CodigoCategoriaCliente", "Designacao", Categoria50.Text)
         ' The city name is stored as the municipality text exactly as it appears in the combo.
         Dim NomeCidade As String = Municipio50.Text
         ' Every branch below overwrites this value. "Vazio" reaches the Select in upper case and
@@ -93,20 +94,21 @@ Public Class ClienteCorrigir
         Campos1 = "NomeCidade = ?, " &
             "TipoDeContabilidade = ?"
 
-        Campos2 = ""
+        Campos2 = ", CodigoCategoriaCliente = ?"
         Campos = Campos & Campos1 & Campos2
 
         Condição = " WHERE CodigoCliente = ?"
         Sql = "UPDATE tb01Clientes SET " & Campos & "" & Condição & ""
         Sql = Sql
         MeuComando.CommandText = Sql
-        ' OleDb binds "?" placeholders by position, not by name. These six Adds must stay in the
+        ' OleDb binds "?" placeholders by position, not by name. These seven Adds must stay in the
         ' same order as the SET list and the WHERE clause.
         MeuComando.Parameters.AddWithValue("@CodigoPais", If(CodigoPais, ""))
         MeuComando.Parameters.AddWithValue("@CodigoProvincia", If(CodigoProvincia, ""))
         MeuComando.Parameters.AddWithValue("@CodigoMunicipio", If(CodigoMunicipio, ""))
         MeuComando.Parameters.AddWithValue("@NomeCidade", If(NomeCidade, ""))
         MeuComando.Parameters.AddWithValue("@TipoDeContabilidade", If(TipoContabilidade, ""))
+        MeuComando.Parameters.AddWithValue("@CodigoCategoriaCliente", If(CodigoCategoria, ""))
         MeuComando.Parameters.AddWithValue("@CodigoCliente", If(IdCliente50, ""))
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão

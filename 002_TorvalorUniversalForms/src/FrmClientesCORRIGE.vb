@@ -42,7 +42,8 @@ Public Class FrmClientesCORRIGE
                                                                                             nomeCliente, _
                                                                                             comboPais, _
                                                                                             comboProvincia, _
-                                                                                            comboMunicipio)
+                                                                                            comboMunicipio, _
+                                                                                            comboCategoria)
 
 
                     ' A failed update shows a message and the loop goes on with the next row. Only
