@@ -122,6 +122,13 @@ Public Class DadosUniversaisTests
             f.ActualizarColunaCategoriaImpostoToolStripMenuItem.PerformClick()
             Assert.Equal("IVA", Sql(con, "SELECT CodigoCategoriaImpostoAGT FROM tb03Produtos WHERE CodigoProduto = 'P1'"))
             Assert.Equal("TOTAL CRÍTICOS: 0", f.legendaTotalFalhas.Text)
+
+            ' A product with no tax code and no withholding rate is listed, and Resolver goes past it.
+            Sql(con, "INSERT INTO tb03Produtos (CodigoProduto, Designacao, CodigoMotivo, TaxaRetencaoNaFonte) VALUES ('P3', 'Sal', 'M00', NULL)")
+            f.Button2.PerformClick()
+            Assert.Equal("TOTAL CRÍTICOS: 1", f.legendaTotalFalhas.Text)
+            Assert.Equal({"(3) REGISTOS FORMAM CORRIGIDOS"}, Mensagens(Sub() f.botaoResolverTudo.PerformClick()))
+            Assert.Equal("", Sql(con, "SELECT CodigoCategoriaImpostoAGT FROM tb03Produtos WHERE CodigoProduto = 'P3'"))
         End Using
     End Sub
 

@@ -187,9 +187,7 @@ Public Class ImpostoAGT
         Produto250.NomeDoImposto = TabelaEmpresa50.Item("NomeDoImposto").ToString
         Produto250.CodigoCategoriaImpostoAGT = TabelaEmpresa50.Item("CodigoCategoriaImpostoAGT").ToString
         Produto250.CodigoTipoRetencao = TabelaEmpresa50.Item("CodigoTipoRetencao").ToString
-        ' Unlike the neighbouring fields, this one uses CStr, which raises an exception on
-        ' DBNull. The column must therefore hold a value.
-        Produto250.TaxaRetencaoNaFonte = CStr(TabelaEmpresa50.Item("TaxaRetencaoNaFonte"))
+        Produto250.TaxaRetencaoNaFonte = TabelaEmpresa50.Item("TaxaRetencaoNaFonte").ToString
         Produto250.CodigoTipoRetencaoAGT = TabelaEmpresa50.Item("CodigoTipoRetencaoAGT").ToString
         Produto250.DescricaoRetencaoAGT = TabelaEmpresa50.Item("DescricaoRetencaoAGT").ToString
 
@@ -232,11 +230,10 @@ Public Class ImpostoAGT
         Meucomando50.Parameters.AddWithValue("?", If(IdImpostoSige50, ""))
 
         TabelaEmpresa50 = Meucomando50.ExecuteReader()
-        TabelaEmpresa50.Read()
 
-        ' GetString needs a non-null text value in column 0. Unlike ToString, it does not turn
-        ' a null category into "".
-        CodigoCategoriaImposto = TabelaEmpresa50.GetString(0)
+        ' A tax code with no row, or with a null category, gives "".
+        CodigoCategoriaImposto = ""
+        If TabelaEmpresa50.Read() Then CodigoCategoriaImposto = TabelaEmpresa50.Item(0).ToString
 
         Conexao50.Close()
 

@@ -56,7 +56,7 @@ Public Class ProdutosInconsistentes
         FUNCAO_FUNCIONARIO.NomeDoImposto = dr("NomeDoImposto").ToString
         FUNCAO_FUNCIONARIO.CodigoCategoriaImpostoAGT = dr("CodigoCategoriaImpostoAGT").ToString
         FUNCAO_FUNCIONARIO.CodigoTipoRetencao = dr("CodigoTipoRetencao").ToString
-        FUNCAO_FUNCIONARIO.TaxaRetencaoNaFonte = dr("TaxaRetencaoNaFonte")
+        FUNCAO_FUNCIONARIO.TaxaRetencaoNaFonte = dr("TaxaRetencaoNaFonte").ToString
         FUNCAO_FUNCIONARIO.CodigoTipoRetencaoAGT = dr("CodigoTipoRetencaoAGT").ToString
         FUNCAO_FUNCIONARIO.DescricaoRetencaoAGT = dr("DescricaoRetencaoAGT").ToString
 
@@ -199,7 +199,7 @@ Public Class ProdutosInconsistentes
             'Pode ler
             Cont = Cont + 1
             NomeCamp = dr.GetString(0)
-            NomeCamp2 = dr.GetString(1)
+            NomeCamp2 = dr(1).ToString
 
             'Buscar o novo codigo da categoria do imposto
             Dim CodigoCategoriaImposto As String
