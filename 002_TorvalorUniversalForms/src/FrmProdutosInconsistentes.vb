@@ -143,7 +143,7 @@ Public Class FrmProdutosInconsistentes
         Dim message As String = "(" & numeroDeRegistosCorrigidos & ") REGISTOS FORMAM CORRIGIDOS"
         Dim title As String = "SIGENATA/Notificação"
         Dim buttons As MessageBoxButtons = MessageBoxButtons.OK
-        Dim icon As MessageBoxIcon = MessageBoxIcon.Error
+        Dim icon As MessageBoxIcon = MessageBoxIcon.Information
         MessageBox.Show(message, title, buttons, icon)
 
         LISTAR_TODOS_REGISTO_DE_COLUNAS()
