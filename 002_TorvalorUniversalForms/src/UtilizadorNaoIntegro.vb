@@ -44,10 +44,14 @@ Public Class UtilizadorNaoIntegro
         Cmd.CommandType = CommandType.Text
         Cmd.Connection = Conn
         Cmd.Parameters.AddWithValue("@NomeDeUsuario", If(Username50, ""))
-        'Criar um data ader que vai armazenar a informacao seleccinoada pelo comando SQL!
-        Dim dr As OleDb.OleDbDataReader = Cmd.ExecuteReader
-        Dim Tot As Integer = dr.RecordsAffected
-        Conn.Close()
+        Dim Tot As Integer
+        Try
+            'Criar um data ader que vai armazenar a informacao seleccinoada pelo comando SQL!
+            Dim dr As OleDb.OleDbDataReader = Cmd.ExecuteReader
+            Tot = dr.RecordsAffected
+        Finally
+            Conn.Close()
+        End Try
         If (1 = Tot) Then
             Return True
         Else
