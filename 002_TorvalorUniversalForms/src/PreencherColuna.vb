@@ -101,15 +101,16 @@ Public Class PreencherColuna
         Meucomando50.CommandType = CommandType.Text
         Meucomando50.Connection = Conecao50
         Meucomando50.Parameters.AddWithValue("?", If(Valor50, ""))
-        reader = Meucomando50.ExecuteReader()
-
         Dim recordAffected As Integer
+        Try
+            reader = Meucomando50.ExecuteReader()
 
-        ' For an UPDATE run through ExecuteReader, RecordsAffected gives the number of rows
-        ' changed.
-        recordAffected = reader.RecordsAffected
-
-        Conecao50.Close()
+            ' For an UPDATE run through ExecuteReader, RecordsAffected gives the number of rows
+            ' changed.
+            recordAffected = reader.RecordsAffected
+        Finally
+            Conecao50.Close()
+        End Try
         MessageBox.Show("TOTAL ACTUALIZADOS: " & recordAffected)
         Return True
     End Function
