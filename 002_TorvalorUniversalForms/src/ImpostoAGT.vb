@@ -171,28 +171,30 @@ Public Class ImpostoAGT
         ' the same order as the placeholders appear.
         Meucomando50.Parameters.AddWithValue("?", If(Codigo_Funcao_Funcionario50, ""))
         TabelaEmpresa50 = Meucomando50.ExecuteReader()
-        ' If several rows share the code, only the first one returned is used. There is no
-        ' ORDER BY, so the database decides which row that is.
-        TabelaEmpresa50.Read()
-
         Dim Produto250 As New ProdutosInconsistentes
-        ' ToString turns a DBNull column into an empty string, so null fields come back as "".
-        Produto250.CodigoProduto = TabelaEmpresa50.Item("CodigoProduto").ToString
-        Produto250.Designacao = TabelaEmpresa50.Item("Designacao").ToString
-        Produto250.CodigoDoImposto = TabelaEmpresa50.Item("CodigoDoImposto").ToString
-        Produto250.CodigoDoImpostoAGT = TabelaEmpresa50.Item("CodigoDoImpostoAGT").ToString
-        Produto250.CodigoMotivo = TabelaEmpresa50.Item("CodigoMotivo").ToString
-        Produto250.TaxaDoImposto = TabelaEmpresa50.Item("TaxaDoImposto").ToString
-        Produto250.DesignacaoDoMotivo = TabelaEmpresa50.Item("DesignacaoDoMotivo").ToString
-        Produto250.NomeDoImposto = TabelaEmpresa50.Item("NomeDoImposto").ToString
-        Produto250.CodigoCategoriaImpostoAGT = TabelaEmpresa50.Item("CodigoCategoriaImpostoAGT").ToString
-        Produto250.CodigoTipoRetencao = TabelaEmpresa50.Item("CodigoTipoRetencao").ToString
-        Produto250.TaxaRetencaoNaFonte = TabelaEmpresa50.Item("TaxaRetencaoNaFonte").ToString
-        Produto250.CodigoTipoRetencaoAGT = TabelaEmpresa50.Item("CodigoTipoRetencaoAGT").ToString
-        Produto250.DescricaoRetencaoAGT = TabelaEmpresa50.Item("DescricaoRetencaoAGT").ToString
+        Try
+            ' If several rows share the code, only the first one returned is used. There is no
+            ' ORDER BY, so the database decides which row that is.
+            TabelaEmpresa50.Read()
 
-        ' Closing the connection also ends the open reader.
-        Conexao50.Close()
+            ' ToString turns a DBNull column into an empty string, so null fields come back as "".
+            Produto250.CodigoProduto = TabelaEmpresa50.Item("CodigoProduto").ToString
+            Produto250.Designacao = TabelaEmpresa50.Item("Designacao").ToString
+            Produto250.CodigoDoImposto = TabelaEmpresa50.Item("CodigoDoImposto").ToString
+            Produto250.CodigoDoImpostoAGT = TabelaEmpresa50.Item("CodigoDoImpostoAGT").ToString
+            Produto250.CodigoMotivo = TabelaEmpresa50.Item("CodigoMotivo").ToString
+            Produto250.TaxaDoImposto = TabelaEmpresa50.Item("TaxaDoImposto").ToString
+            Produto250.DesignacaoDoMotivo = TabelaEmpresa50.Item("DesignacaoDoMotivo").ToString
+            Produto250.NomeDoImposto = TabelaEmpresa50.Item("NomeDoImposto").ToString
+            Produto250.CodigoCategoriaImpostoAGT = TabelaEmpresa50.Item("CodigoCategoriaImpostoAGT").ToString
+            Produto250.CodigoTipoRetencao = TabelaEmpresa50.Item("CodigoTipoRetencao").ToString
+            Produto250.TaxaRetencaoNaFonte = TabelaEmpresa50.Item("TaxaRetencaoNaFonte").ToString
+            Produto250.CodigoTipoRetencaoAGT = TabelaEmpresa50.Item("CodigoTipoRetencaoAGT").ToString
+            Produto250.DescricaoRetencaoAGT = TabelaEmpresa50.Item("DescricaoRetencaoAGT").ToString
+        Finally
+            ' Closing the connection also ends the open reader.
+            Conexao50.Close()
+        End Try
         Return Produto250
     End Function
 
