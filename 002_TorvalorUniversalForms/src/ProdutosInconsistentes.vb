@@ -43,24 +43,26 @@ Public Class ProdutosInconsistentes
         Cmd.Parameters.AddWithValue("@CodigoProduto", If(Codigo_Funcao_Funcionario50, ""))
         'Criar um data ader que vai armazenar a informacao seleccinoada pelo comando SQL!
         Dim dr As OleDb.OleDbDataReader = Cmd.ExecuteReader
-        dr.Read()
-        'Ler as informacoes contidas no Datareader
         Dim FUNCAO_FUNCIONARIO As New ProdutosInconsistentes
-        FUNCAO_FUNCIONARIO.CodigoProduto = dr("CodigoProduto").ToString
-        FUNCAO_FUNCIONARIO.Designacao = dr("Designacao").ToString
-        FUNCAO_FUNCIONARIO.CodigoDoImposto = dr("CodigoDoImposto").ToString
-        FUNCAO_FUNCIONARIO.CodigoDoImpostoAGT = dr("CodigoDoImpostoAGT").ToString
-        FUNCAO_FUNCIONARIO.CodigoMotivo = dr("CodigoMotivo").ToString
-        FUNCAO_FUNCIONARIO.TaxaDoImposto = dr("TaxaDoImposto").ToString
-        FUNCAO_FUNCIONARIO.DesignacaoDoMotivo = dr("DesignacaoDoMotivo").ToString
-        FUNCAO_FUNCIONARIO.NomeDoImposto = dr("NomeDoImposto").ToString
-        FUNCAO_FUNCIONARIO.CodigoCategoriaImpostoAGT = dr("CodigoCategoriaImpostoAGT").ToString
-        FUNCAO_FUNCIONARIO.CodigoTipoRetencao = dr("CodigoTipoRetencao").ToString
-        FUNCAO_FUNCIONARIO.TaxaRetencaoNaFonte = dr("TaxaRetencaoNaFonte").ToString
-        FUNCAO_FUNCIONARIO.CodigoTipoRetencaoAGT = dr("CodigoTipoRetencaoAGT").ToString
-        FUNCAO_FUNCIONARIO.DescricaoRetencaoAGT = dr("DescricaoRetencaoAGT").ToString
-
-        Conn.Close()
+        Try
+            dr.Read()
+            'Ler as informacoes contidas no Datareader
+            FUNCAO_FUNCIONARIO.CodigoProduto = dr("CodigoProduto").ToString
+            FUNCAO_FUNCIONARIO.Designacao = dr("Designacao").ToString
+            FUNCAO_FUNCIONARIO.CodigoDoImposto = dr("CodigoDoImposto").ToString
+            FUNCAO_FUNCIONARIO.CodigoDoImpostoAGT = dr("CodigoDoImpostoAGT").ToString
+            FUNCAO_FUNCIONARIO.CodigoMotivo = dr("CodigoMotivo").ToString
+            FUNCAO_FUNCIONARIO.TaxaDoImposto = dr("TaxaDoImposto").ToString
+            FUNCAO_FUNCIONARIO.DesignacaoDoMotivo = dr("DesignacaoDoMotivo").ToString
+            FUNCAO_FUNCIONARIO.NomeDoImposto = dr("NomeDoImposto").ToString
+            FUNCAO_FUNCIONARIO.CodigoCategoriaImpostoAGT = dr("CodigoCategoriaImpostoAGT").ToString
+            FUNCAO_FUNCIONARIO.CodigoTipoRetencao = dr("CodigoTipoRetencao").ToString
+            FUNCAO_FUNCIONARIO.TaxaRetencaoNaFonte = dr("TaxaRetencaoNaFonte").ToString
+            FUNCAO_FUNCIONARIO.CodigoTipoRetencaoAGT = dr("CodigoTipoRetencaoAGT").ToString
+            FUNCAO_FUNCIONARIO.DescricaoRetencaoAGT = dr("DescricaoRetencaoAGT").ToString
+        Finally
+            Conn.Close()
+        End Try
         Return FUNCAO_FUNCIONARIO
     End Function
 
@@ -93,19 +95,22 @@ Public Class ProdutosInconsistentes
         Dim List As New List(Of ProdutosInconsistentes), Cont As Integer, NomeCamp As String
         'Ler as informacoes contidas no Datareader-->
         Cont = 0
-        While dr.Read = True
-            'Pode ler
-            NomeCamp = dr.GetString(0)
-            'Ler as informacoes contidas no Datareader
-            FUNCAO_FUNCIONARIO = New ProdutosInconsistentes
-            ' Each product opens a second connection while this reader still holds the first one.
-            ' The connection string must allow that.
-            FUNCAO_FUNCIONARIO = BUSCAR_UMA_FUNCAO_POR_CODIGO(StConexao50, NomeCamp)
+        Try
+            While dr.Read = True
+                'Pode ler
+                NomeCamp = dr.GetString(0)
+                'Ler as informacoes contidas no Datareader
+                FUNCAO_FUNCIONARIO = New ProdutosInconsistentes
+                ' Each product opens a second connection while this reader still holds the first one.
+                ' The connection string must allow that.
+                FUNCAO_FUNCIONARIO = BUSCAR_UMA_FUNCAO_POR_CODIGO(StConexao50, NomeCamp)
 
-            List.Add(FUNCAO_FUNCIONARIO)
+                List.Add(FUNCAO_FUNCIONARIO)
 
-        End While
-        Conn.Close()
+            End While
+        Finally
+            Conn.Close()
+        End Try
         Return List
     End Function
 
@@ -195,30 +200,33 @@ Public Class ProdutosInconsistentes
         Cont = 0
         Dim Correccoes As Integer
         Correccoes = 0
-        While dr.Read = True
-            'Pode ler
-            Cont = Cont + 1
-            NomeCamp = dr.GetString(0)
-            NomeCamp2 = dr(1).ToString
+        Try
+            While dr.Read = True
+                'Pode ler
+                Cont = Cont + 1
+                NomeCamp = dr.GetString(0)
+                NomeCamp2 = dr(1).ToString
 
-            'Buscar o novo codigo da categoria do imposto
-            Dim CodigoCategoriaImposto As String
-            CodigoCategoriaImposto = ImpostoAGT.BUSCAR_CODIGO_CATEGORIA_IMPOSTO_POR_CODIGO_IMPOSTO_SIGE(StConexao50, NomeCamp2)
+                'Buscar o novo codigo da categoria do imposto
+                Dim CodigoCategoriaImposto As String
+                CodigoCategoriaImposto = ImpostoAGT.BUSCAR_CODIGO_CATEGORIA_IMPOSTO_POR_CODIGO_IMPOSTO_SIGE(StConexao50, NomeCamp2)
 
-            'Daqui sempre
-            Dim c1 As Boolean, c2 As Boolean
-            ' The product is written before its sale lines. Each write opens and commits on its
-            ' own connection, so if the second call throws, the product keeps the new category.
-            c1 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_PRODUTO(StConexao50, NomeCamp, CodigoCategoriaImposto)
-            c2 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_DETALHE_VENDA(StConexao50, NomeCamp, CodigoCategoriaImposto)
+                'Daqui sempre
+                Dim c1 As Boolean, c2 As Boolean
+                ' The product is written before its sale lines. Each write opens and commits on its
+                ' own connection, so if the second call throws, the product keeps the new category.
+                c1 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_PRODUTO(StConexao50, NomeCamp, CodigoCategoriaImposto)
+                c2 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_DETALHE_VENDA(StConexao50, NomeCamp, CodigoCategoriaImposto)
 
-            ' Only the product result counts: 10 products each matching one row give 10, whatever
-            ' c2 returned.
-            If c1 = True Then
-                Correccoes = Correccoes + 1
-            End If
-        End While
-        Conn.Close()
+                ' Only the product result counts: 10 products each matching one row give 10, whatever
+                ' c2 returned.
+                If c1 = True Then
+                    Correccoes = Correccoes + 1
+                End If
+            End While
+        Finally
+            Conn.Close()
+        End Try
         Return Correccoes
     End Function
 
