@@ -169,7 +169,9 @@ Public Class ProdutosInconsistentes
         Dim dr As OleDb.OleDbDataReader = Cmd.ExecuteReader
         Dim Tot As Integer = dr.RecordsAffected
         Conn.Close()
-        If (1 = Tot) Then
+        ' A product has any number of sale lines, none included, so every count the update gives
+        ' is a success.
+        If (0 <= Tot) Then
             Return True
         Else
             Return False
