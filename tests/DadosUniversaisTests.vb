@@ -12,7 +12,7 @@ Public Class DadosUniversaisTests
     Public Sub ClientesCorrigeMarcaOsCriticosEResolverCorrigeOs()
         Dim con As String = NovaBase()
         Sql(con, ClienteCorrecto)
-        Sql(con, "INSERT INTO tb01Clientes (CodigoCliente, Designacao, CodigoCategoriaCliente, CodigoPais, CodigoProvincia, CodigoMunicipio, TipoDeContabilidade) VALUES ('C2', 'Bento', 'NAC', 'XX', 'YY', 'ZZ', 'D')")
+        Sql(con, "INSERT INTO tb01Clientes (CodigoCliente, Designacao, CodigoCategoriaCliente, CodigoPais, CodigoProvincia, CodigoMunicipio, TipoDeContabilidade) VALUES ('C2', 'Bento', 'OUTRA', 'XX', 'YY', 'ZZ', 'D')")
         Using f As New FrmClientesCORRIGE
             f.rodapeConexao.Text = con
             f.Show()
@@ -29,7 +29,7 @@ Public Class DadosUniversaisTests
             Dim textos As List(Of String) = Mensagens(Sub() f.botaoResolver.PerformClick())
 
             Assert.Contains("Total corrigidos: 1", textos.Single())
-            Assert.Equal("AO|UIG|UIG16|Uíge|D", Sql(con, "SELECT CodigoPais || '|' || CodigoProvincia || '|' || CodigoMunicipio || '|' || NomeCidade || '|' || TipoDeContabilidade FROM tb01Clientes WHERE CodigoCliente = 'C2'"))
+            Assert.Equal("AO|UIG|UIG16|Uíge|D|NAC", Sql(con, "SELECT CodigoPais || '|' || CodigoProvincia || '|' || CodigoMunicipio || '|' || NomeCidade || '|' || TipoDeContabilidade || '|' || CodigoCategoriaCliente FROM tb01Clientes WHERE CodigoCliente = 'C2'"))
             Assert.Equal("TODOS REGISTOS DE CLIENTES ESTÃO CORRECTOS!", f.legendaTotalCritocos.Text)
             f.botaoContinuar.PerformClick()
             Assert.False(f.Visible)
@@ -122,6 +122,13 @@ Public Class DadosUniversaisTests
             f.ActualizarColunaCategoriaImpostoToolStripMenuItem.PerformClick()
             Assert.Equal("IVA", Sql(con, "SELECT CodigoCategoriaImpostoAGT FROM tb03Produtos WHERE CodigoProduto = 'P1'"))
             Assert.Equal("TOTAL CRÍTICOS: 0", f.legendaTotalFalhas.Text)
+
+            ' A product with no tax code and no withholding rate is listed, and Resolver goes past it.
+            Sql(con, "INSERT INTO tb03Produtos (CodigoProduto, Designacao, CodigoMotivo, TaxaRetencaoNaFonte) VALUES ('P3', 'Sal', 'M00', NULL)")
+            f.Button2.PerformClick()
+            Assert.Equal("TOTAL CRÍTICOS: 1", f.legendaTotalFalhas.Text)
+            Assert.Equal({"(3) REGISTOS FORMAM CORRIGIDOS"}, Mensagens(Sub() f.botaoResolverTudo.PerformClick()))
+            Assert.Equal("", Sql(con, "SELECT CodigoCategoriaImpostoAGT FROM tb03Produtos WHERE CodigoProduto = 'P3'"))
         End Using
     End Sub
 
@@ -217,7 +224,8 @@ Public Class DadosUniversaisTests
         Assert.Equal("Arroz|NOR|6.5", produto.Designacao & "|" & produto.CodigoDoImposto & "|" & produto.TaxaRetencaoNaFonte)
         Assert.Equal("IVA", ImpostoAGT.BUSCAR_CODIGO_CATEGORIA_IMPOSTO_POR_CODIGO_IMPOSTO_SIGE(con, "NOR"))
         Assert.Equal("UIG16", ClienteCorrigir.BUSCAR_CODIGO_MUNICIPIO_POR_NOME(con, "UÍGE"))
-        Assert.Throws(Of InvalidOperationException)(Function() ClienteCorrigir.BUSCAR_CODIGO_PAIS_POR_NOME(con, "Portugal"))
+        ' A name with no row gives no code.
+        Assert.Equal({"", "", ""}, {ClienteCorrigir.BUSCAR_CODIGO_PAIS_POR_NOME(con, "Portugal"), ClienteCorrigir.BUSCAR_CODIGO_PROVINCIA_POR_NOME(con, "Lisboa"), ClienteCorrigir.BUSCAR_CODIGO_MUNICIPIO_POR_NOME(con, "Sintra")})
     End Sub
 
     <Fact>

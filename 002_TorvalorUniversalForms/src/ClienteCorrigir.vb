@@ -54,16 +54,17 @@ Public Class ClienteCorrigir
 
     End Function
     ''' <summary>
-    ''' Looks up the three codes from the names shown in the combos, then writes them to the client
+    ''' Looks up the four codes from the names shown in the combos, then writes them to the client
     ''' row. Returns True only when exactly one row changed, so an unknown client code (0 rows) or a
     ''' duplicated one (2 or more) gives False.
     ''' </summary>
-    Public Shared Function ACTUALIZAR_UM_CLIENTE(St50 As String, IdCliente50 As String, TipoContabil50 As String, Pais50 As ComboBox, Provincia50 As ComboBox, Municipio50 As ComboBox) As Boolean
-        ' Each lookup opens its own connection and throws if the name has no match, which happens
-        ' before the update connection is opened.
+    Public Shared Function ACTUALIZAR_UM_CLIENTE(St50 As String, IdCliente50 As String, TipoContabil50 As String, Pais50 As ComboBox, Provincia50 As ComboBox, Municipio50 As ComboBox, Categoria50 As ComboBox) As Boolean
+        ' Each lookup opens its own connection, before the update connection is opened, and gives
+        ' "" if the name has no match.
         Dim CodigoMunicipio As String = BUSCAR_CODIGO_MUNICIPIO_POR_NOME(St50, Municipio50.Text)
         Dim CodigoProvincia As String = BUSCAR_CODIGO_PROVINCIA_POR_NOME(St50, Provincia50.Text)
         Dim CodigoPais As String = BUSCAR_CODIGO_PAIS_POR_NOME(St50, Pais50.Text)
+        Dim CodigoCategoria As String = Buscas.BUSCAR_TEXTO_POR_UM_TEXTO(St50, "tb01CategoriaClientes", "CodigoCategoriaCliente", "Designacao", Categoria50.Text)
         ' The city name is stored as the municipality text exactly as it appears in the combo.
         Dim NomeCidade As String = Municipio50.Text
         ' Every branch below overwrites this value. "Vazio" reaches the Select in upper case and
@@ -93,20 +94,21 @@ Public Class ClienteCorrigir
         Campos1 = "NomeCidade = ?, " &
             "TipoDeContabilidade = ?"
 
-        Campos2 = ""
+        Campos2 = ", CodigoCategoriaCliente = ?"
         Campos = Campos & Campos1 & Campos2
 
         Condição = " WHERE CodigoCliente = ?"
         Sql = "UPDATE tb01Clientes SET " & Campos & "" & Condição & ""
         Sql = Sql
         MeuComando.CommandText = Sql
-        ' OleDb binds "?" placeholders by position, not by name. These six Adds must stay in the
+        ' OleDb binds "?" placeholders by position, not by name. These seven Adds must stay in the
         ' same order as the SET list and the WHERE clause.
         MeuComando.Parameters.AddWithValue("@CodigoPais", If(CodigoPais, ""))
         MeuComando.Parameters.AddWithValue("@CodigoProvincia", If(CodigoProvincia, ""))
         MeuComando.Parameters.AddWithValue("@CodigoMunicipio", If(CodigoMunicipio, ""))
         MeuComando.Parameters.AddWithValue("@NomeCidade", If(NomeCidade, ""))
         MeuComando.Parameters.AddWithValue("@TipoDeContabilidade", If(TipoContabilidade, ""))
+        MeuComando.Parameters.AddWithValue("@CodigoCategoriaCliente", If(CodigoCategoria, ""))
         MeuComando.Parameters.AddWithValue("@CodigoCliente", If(IdCliente50, ""))
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
@@ -124,8 +126,8 @@ Public Class ClienteCorrigir
         End If
     End Function
     ''' <summary>
-    ''' Returns the code of the first municipality with this exact name. Read's result is not
-    ''' checked: when no row matches, reading the column throws, so the name must exist.
+    ''' Returns the code of the first municipality with this exact name, or "" when no row has
+    ''' that name.
     ''' </summary>
     Public Shared Function BUSCAR_CODIGO_MUNICIPIO_POR_NOME(St50 As String, NomeMunicipio50 As String) As String
         Dim MinhaConexão As New OleDbConnection
@@ -137,8 +139,8 @@ Public Class ClienteCorrigir
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto
-        Registos.Read() 'Abre a primeira linha
-        Dim Resultado As String = Registos("CodigoMunicipio").ToString
+        Dim Resultado As String = ""
+        If Registos.Read() Then Resultado = Registos("CodigoMunicipio").ToString 'Abre a primeira linha
         MinhaConexão.Close()
         Return Resultado
     End Function
@@ -155,8 +157,8 @@ Public Class ClienteCorrigir
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto
-        Registos.Read() 'Abre a primeira linha
-        Dim Resultado As String = Registos("CodigoProvincia").ToString
+        Dim Resultado As String = ""
+        If Registos.Read() Then Resultado = Registos("CodigoProvincia").ToString 'Abre a primeira linha
         MinhaConexão.Close()
         Return Resultado
     End Function
@@ -173,8 +175,8 @@ Public Class ClienteCorrigir
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto
-        Registos.Read() 'Abre a primeira linha
-        Dim Resultado As String = Registos("CodigoPais").ToString
+        Dim Resultado As String = ""
+        If Registos.Read() Then Resultado = Registos("CodigoPais").ToString 'Abre a primeira linha
         MinhaConexão.Close()
         Return Resultado
     End Function
