@@ -31,6 +31,7 @@ Public Class F000NUMEROS
         FRM.textoNomedeUsuario.Text = Me.textoUsuario.Text
 
         FRM.ShowDialog()
+        FRM.Dispose()
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs)
@@ -118,11 +119,10 @@ Public Class F000NUMEROS
 
         End If
 
-        Dim NUMERO_ARREDONDADO As Integer
+        Dim NUMERO_ARREDONDADO As Double
 
-        ' Non-numeric text arrives here as 0. CInt throws OverflowException when the result is
-        ' outside the Integer range, and it rounds halves to even.
-        NUMERO_ARREDONDADO = CInt(Torvalor.Numeros.ARREDONDAR_TUDO_POR_DEFEITO_COM_IVA(AVALIAR_NUMERO, 5, comboUnidadeArredondamento.Text))
+        ' Non-numeric text arrives here as 0. The result keeps its cêntimos ("Nenhum").
+        NUMERO_ARREDONDADO = Torvalor.Numeros.ARREDONDAR_TUDO_POR_DEFEITO_COM_IVA(AVALIAR_NUMERO, 5, comboUnidadeArredondamento.Text)
 
         Label5.Text = Torvalor.Converter.COLOCAR_NO_FORMATO_CLIENTE(NUMERO_ARREDONDADO, True, "AOA", 4)
 

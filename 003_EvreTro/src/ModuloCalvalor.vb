@@ -11,28 +11,30 @@ Module ModuloCalvalor
 
 
         conexao.ConnectionString = StConecaoRemota50
-        conexao.Open()
+        Try
+            conexao.Open()
 
-        ' The half-open range from midnight today to midnight tomorrow catches any time of day.
-        ' MM/dd/yyyy in the invariant culture matches the month-first order Jet/Access reads
-        ' inside # literals.
-        Dim ConstringClauseWHERE As String = " WHERE DataRegistoDiario >= #" & Hoje.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# AND DataRegistoDiario < #" & AMANHA.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
-        Dim StrSQL As String = "UPDATE tb05CaixasIndividual SET EstaAberto = True" & ConstringClauseWHERE
-        MessageBox.Show(StrSQL)
+            ' The half-open range from midnight today to midnight tomorrow catches any time of day.
+            ' MM/dd/yyyy in the invariant culture matches the month-first order Jet/Access reads
+            ' inside # literals.
+            Dim ConstringClauseWHERE As String = " WHERE DataRegistoDiario >= #" & Hoje.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# AND DataRegistoDiario < #" & AMANHA.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+            Dim StrSQL As String = "UPDATE tb05CaixasIndividual SET EstaAberto = True" & ConstringClauseWHERE
+            MessageBox.Show(StrSQL)
 
-        command.CommandText = StrSQL
-        command.CommandType = CommandType.Text
-        command.Connection() = conexao
-        Dim resultado As Integer = command.ExecuteNonQuery()
+            command.CommandText = StrSQL
+            command.CommandType = CommandType.Text
+            command.Connection() = conexao
+            Dim resultado As Integer = command.ExecuteNonQuery()
 
-        conexao.Close()
-
-        ' If no register was recorded today, zero rows are updated and the result is False.
-        If resultado >= 1 Then
-            Return True
-        Else
-            Return False
-        End If
+            ' If no register was recorded today, zero rows are updated and the result is False.
+            If resultado >= 1 Then
+                Return True
+            Else
+                Return False
+            End If
+        Finally
+            conexao.Close()
+        End Try
 
     End Function
 
