@@ -14,8 +14,7 @@ Public Module Apoio
     ''' Conexao classes write them.
     ''' </summary>
     Public Function NovaBase() As String
-        Dim pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
-        IO.Directory.CreateDirectory(pasta)
+        Dim pasta As String = NovaPasta()
         Dim ficheiro As String = IO.Path.Combine(pasta, "teste.accdb")
         SQLitePCL.Batteries_V2.Init()
         Using ligacao As New SqliteConnection("Data Source=" & ficheiro)
@@ -26,6 +25,13 @@ Public Module Apoio
             End Using
         End Using
         Return "Provider='Microsoft.ACE.OLEDB.12.0';Data Source='" & ficheiro & "'"
+    End Function
+
+    ''' <summary>Makes a new empty folder in the temporary folder and returns its path.</summary>
+    Public Function NovaPasta() As String
+        Dim pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(pasta)
+        Return pasta
     End Function
 
     ''' <summary>

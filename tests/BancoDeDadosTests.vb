@@ -11,7 +11,7 @@ Public Class BancoDeDadosTests
     ''' </summary>
     Private Shared Sub NoEcra(ByVal acao As Action(Of EvreTro.F0000_BANCO_DE_DADOS, String, String))
         Dim local As String = IO.Path.Combine(Application.StartupPath, "Torvalor.accdb")
-        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
+        Dim raiz As String = NovaPasta()
         Dim remoto As String = IO.Path.Combine(raiz, "C/Windows/System32/DADOS/Bancos/sigenata.accdb")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(remoto))
         IO.File.Copy(NovaBase().Split("'"c)(3), local, True)

@@ -145,8 +145,7 @@ Public Class BuscasTests
         Next
         ' Each book in a folder of its own: Mono's open dialog watches the folder it showed, and
         ' a busy one such as the temporary folder makes it lose presses or crash the test host.
-        Dim pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
-        IO.Directory.CreateDirectory(pasta)
+        Dim pasta As String = NovaPasta()
         Dim caminho As String = IO.Path.Combine(pasta, "produtos.xls")
         Using ficheiro As IO.FileStream = IO.File.Create(caminho)
             livro.Write(ficheiro)

@@ -28,7 +28,7 @@ Public Class LicencasTests
 
     ''' <summary>Runs accao with the licences' database (ConexaoDeLicencas' drive path) made new.</summary>
     Private Shared Sub ComBaseDeLicencas(ByVal accao As Action)
-        Dim raiz As String = Path.Combine(Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
+        Dim raiz As String = NovaPasta()
         Dim ficheiro As String = Path.Combine(raiz, "C/O SOFTWARE/1-Empresarial/Licencidor378/Licencidor378/bin/Debug/DADOS/MS.accdb")
         Directory.CreateDirectory(Path.GetDirectoryName(ficheiro))
         File.Copy(NovaBase().Split("'"c)(3), ficheiro)

@@ -15,8 +15,7 @@ Public Class TorvalorTests
     ''' Runs the action in a new temporary folder as the current one.
     ''' </summary>
     Private Shared Function NumaPastaNova(ByVal acao As Action) As String
-        Dim pasta As String = IO.Path.Combine(IO.Path.GetTempPath(), "evretro-" & Guid.NewGuid.ToString("N"))
-        IO.Directory.CreateDirectory(pasta)
+        Dim pasta As String = NovaPasta()
         Dim antes As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = pasta
         Try
