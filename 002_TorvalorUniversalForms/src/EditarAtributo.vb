@@ -19,13 +19,13 @@ Public Class EditarAtributo
             End Using
             Return True
         Catch ex As Exception
-            Dim Y As String
-            Dim Z As String
-            Dim X As String
-            Y = "Não é possível actualizar o campo SÉRIES." & vbCrLf
-            Z = "sE VAI USAR facturação electrónica, contacte o Desenvolvedor." & vbCrLf
-            X = Y & Z
-            MessageBox.Show(X)
+            Dim Linha1 As String
+            Dim Linha2 As String
+            Dim Mensagem As String
+            Linha1 = "Não é possível actualizar o campo SÉRIES." & vbCrLf
+            Linha2 = "sE VAI USAR facturação electrónica, contacte o Desenvolvedor." & vbCrLf
+            Mensagem = Linha1 & Linha2
+            MessageBox.Show(Mensagem)
             Return True
         End Try
 
@@ -37,13 +37,13 @@ Public Class EditarAtributo
     ''' and the function returns False.
     ''' </summary>
     Public Shared Function REMOVER_RELACAO_SERIE(ByVal StConecaoRemota50 As String) As Boolean
-        Dim tb100tbl As String
+        Dim relacao50 As String
         Try
-            tb100tbl = "tb00SerieDeDocumentostb00TiposDocAGT"
-            Dim DropColumn As String = "ALTER TABLE " & "tb100TiposDocAGT DROP CONSTRAINT [" & tb100tbl & "]"
+            relacao50 = "tb00SerieDeDocumentostb00TiposDocAGT"
+            Dim DropConstraint As String = "ALTER TABLE " & "tb100TiposDocAGT DROP CONSTRAINT [" & relacao50 & "]"
 
             Using oleCnt As New OleDb.OleDbConnection(StConecaoRemota50)
-                Using oleCmd As New OleDb.OleDbCommand(DropColumn, oleCnt)
+                Using oleCmd As New OleDb.OleDbCommand(DropConstraint, oleCnt)
                     oleCnt.Open()
                     oleCmd.ExecuteNonQuery()
                 End Using
@@ -58,27 +58,27 @@ Public Class EditarAtributo
     End Function
     Public Shared Function ALTERAR_TAMANHO_SERIE_APLICACAO(ByVal St50 As String) As Boolean
         'tb100TiposDocAGT.CodigoSerieAplicacao
-        Dim byd50 As String
+        Dim cmdSql50 As String
         Dim cmd4 As String
         Dim cmd5 As String
         Dim messagem50 As String
         Try
 
-            Using cmd22 As New OleDb.OleDbConnection(St50)
-                cmd22.Open()
+            Using cnn As New OleDb.OleDbConnection(St50)
+                cnn.Open()
                 Try
                     ' The relation may exist under the tb100 or the tb00 name, so tb100 is tried
                     ' first. If both drops fail, the error is shown but the widening still goes
                     ' ahead.
                     cmd4 = "ALTER TABLE tb100TiposDocAGT DROP CONSTRAINT [tb100SerieDeDocumentostb100TiposDocAGT]"
-                    Using cmd3 As New OleDb.OleDbCommand(cmd4, cmd22)
+                    Using cmd3 As New OleDb.OleDbCommand(cmd4, cnn)
                         cmd3.ExecuteNonQuery()
                     End Using
 
                 Catch ex As Exception
                     Try
                         cmd4 = "ALTER TABLE tb100TiposDocAGT DROP CONSTRAINT [tb00SerieDeDocumentostb00TiposDocAGT]"
-                        Using cmd3 As New OleDb.OleDbCommand(cmd4, cmd22)
+                        Using cmd3 As New OleDb.OleDbCommand(cmd4, cnn)
                             cmd3.ExecuteNonQuery()
                         End Using
                     Catch exxx As Exception
@@ -87,15 +87,15 @@ Public Class EditarAtributo
                 End Try
                 ' Both drop attempts run before this, so the relation no longer covers the column
                 ' when it is altered.
-                byd50 = "ALTER TABLE tb100TiposDocAGT ALTER COLUMN CodigoSerieAplicacao TEXT(200)"
-                Using cmd24 As New OleDb.OleDbCommand(byd50, cmd22)
+                cmdSql50 = "ALTER TABLE tb100TiposDocAGT ALTER COLUMN CodigoSerieAplicacao TEXT(200)"
+                Using cmd24 As New OleDb.OleDbCommand(cmdSql50, cnn)
                     cmd24.ExecuteNonQuery()
                 End Using
 
                 ' The relation is always recreated under the tb100 name. If this step fails, False
                 ' is returned even though the column is already widened.
                 cmd5 = "ALTER TABLE tb100TiposDocAGT ADD CONSTRAINT [tb100SerieDeDocumentostb100TiposDocAGT] FOREIGN KEY (CodigoSerieAplicacao) REFERENCES tb100SerieDeDocumentos(CodigoSerie)"
-                Using liga5 As New OleDb.OleDbCommand(cmd5, cmd22)
+                Using liga5 As New OleDb.OleDbCommand(cmd5, cnn)
                     liga5.ExecuteNonQuery()
                 End Using
             End Using
@@ -114,9 +114,9 @@ Public Class EditarAtributo
         Dim StMensagem50 As String
         Try
             cmdSql50 = "ALTER TABLE " & Tabela50 & " ALTER COLUMN " & Atributo50 & " DOUBLE"
-            Using cmd22 As New OleDb.OleDbConnection(St50)
-                Using cmd23 As New OleDb.OleDbCommand(cmdSql50, cmd22)
-                    cmd22.Open()
+            Using cnn As New OleDb.OleDbConnection(St50)
+                Using cmd23 As New OleDb.OleDbCommand(cmdSql50, cnn)
+                    cnn.Open()
                     cmd23.ExecuteNonQuery()
                 End Using
             End Using
@@ -141,7 +141,7 @@ Public Class EditarAtributo
                     Dim tipoDado = Convert.ToInt32(dt.Rows(0).Item("DATA_TYPE"))
                     ' OLE DB type code 5 is DBTYPE_R8 (double), so the column already matches and
                     ' no ALTER runs.
-                    If tipoDado = 5 Then
+                    If tipoDado = OleDbType.Double Then
                         Return True
                     End If
                 Else
