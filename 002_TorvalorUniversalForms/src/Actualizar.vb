@@ -28,18 +28,18 @@ Public Class Actualizar
         ' OLE DB binds by position, so the "?" name is ignored. Nothing is sent as an empty
         ' string, which matches only a client with an empty code.
         Cm.Parameters.AddWithValue("?", If(CodigoCliente50, ""))
-        Dim x As Integer
+        Dim Tot As Integer
         Try
             Dr = Cm.ExecuteReader()
             ' This UPDATE returns no rows; RecordsAffected holds the changed-row count.
-            x = Dr.RecordsAffected
+            Tot = Dr.RecordsAffected
         Finally
             Cn.Close()
         End Try
         ' True only when exactly one row changed. No match gives False, and duplicate codes are
         ' all updated yet still give False.
-        If x = 1 Then
-            Return x = 1
+        If Tot = 1 Then
+            Return Tot = 1
         Else
             Return False
         End If
@@ -71,15 +71,15 @@ Public Class Actualizar
         Cm.Connection = Cn
         ' Same positional binding and empty-string fallback as the client update.
         Cm.Parameters.AddWithValue("?", If(CodigoFornecedor50, ""))
-        Dim x As Integer
+        Dim Tot As Integer
         Try
             Dr = Cm.ExecuteReader()
-            x = Dr.RecordsAffected
+            Tot = Dr.RecordsAffected
         Finally
             Cn.Close()
         End Try
-        If x = 1 Then
-            Return x = 1
+        If Tot = 1 Then
+            Return Tot = 1
         Else
             Return False
         End If

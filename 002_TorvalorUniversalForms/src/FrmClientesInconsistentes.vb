@@ -27,11 +27,11 @@ Public Class FrmClientesInconsistentes
                 Continue For
             End If
 
-            ' Relies on column index 5 of the listing holding the provisional name; a blank cell
+            ' Relies on column index 5 of the listing holding the client code; a blank cell
             ' makes ToString throw.
-            Dim nome_provisorio_cliente As String = dgRow.Cells(5).Value.ToString
+            Dim codigo_cliente As String = dgRow.Cells(5).Value.ToString
 
-            Actualizar.ACTUALIZAR_UM_ATRIBUTO_CLIENTE(rodapeConexao.Text, nome_provisorio_cliente)
+            Actualizar.ACTUALIZAR_UM_ATRIBUTO_CLIENTE(rodapeConexao.Text, codigo_cliente)
 
 
         Next

@@ -7,20 +7,20 @@ Public Class FrmFornecedoresInconsistentes
 
     Private Sub ACTUALIZAR_TUDO()
 
-        Dim codigoArtigoActual As String
+        Dim codigoFornecedorActual As String
 
         For Each row As DataGridViewRow In tabelaVendas.Rows
             If row.IsNewRow Then Continue For
 
             ' Column 5 must hold the supplier code, in the column order LISTAR_FORNECEDORES fills.
-            codigoArtigoActual = row.Cells(5).Value.ToString()
-            Actualizar.ACTUALIZAR_UM_ATRIBUTO_FORNECEDOR(rodapeConexao.Text, codigoArtigoActual)
+            codigoFornecedorActual = row.Cells(5).Value.ToString()
+            Actualizar.ACTUALIZAR_UM_ATRIBUTO_FORNECEDOR(rodapeConexao.Text, codigoFornecedorActual)
         Next
 
 
     End Sub
 
-    Private Sub continuar()
+    Private Sub carregar()
 
         ' rodapeConexao.Text is passed as the connection argument, so the caller must set it
         ' before the form loads.
@@ -58,7 +58,7 @@ Public Class FrmFornecedoresInconsistentes
     End Sub
 
     Private Sub FrmFornecedoresInconsistentes_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        continuar()
+        carregar()
     End Sub
 
 End Class

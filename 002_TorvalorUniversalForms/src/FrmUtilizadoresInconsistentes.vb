@@ -12,7 +12,7 @@ Public Class FrmUtilizadoresInconsistentes
     End Sub
 
 
-    Private Sub continuar()
+    Private Sub carregar()
         ' rodapeConexao.Text is the connection passed to every call, so it must be set before Load
         ' runs this.
         UtilizadorNaoIntegro.LISTAR_UTILIZADORES_ORFAOS(rodapeConexao.Text, tabelaVendas)
@@ -32,7 +32,7 @@ Public Class FrmUtilizadoresInconsistentes
     End Sub
 
     Private Sub FrmUtilizadoresInconsistentes_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        continuar()
+        carregar()
     End Sub
 
     Private Sub botaoContinuar_Click(sender As System.Object, e As System.EventArgs) Handles botaoContinuar.Click
