@@ -145,15 +145,15 @@ Public Class ClienteCorrigir
         Return Resultado
     End Function
     ''' <summary>
-    ''' Same lookup against Tb00Provincias. The parameter holds a province name despite its name.
+    ''' Same lookup against Tb00Provincias.
     ''' </summary>
-    Public Shared Function BUSCAR_CODIGO_PROVINCIA_POR_NOME(St50 As String, NomeMunicipio50 As String) As String
+    Public Shared Function BUSCAR_CODIGO_PROVINCIA_POR_NOME(St50 As String, NomeProvincia50 As String) As String
         Dim MinhaConexão As New OleDbConnection
         Dim MeuComando As New OleDbCommand
         MinhaConexão.ConnectionString = St50
         MinhaConexão.Open()
         MeuComando.CommandText = ("SELECT CodigoProvincia FROM Tb00Provincias WHERE Designacao = ?")
-        MeuComando.Parameters.AddWithValue("@Designacao", If(NomeMunicipio50, ""))
+        MeuComando.Parameters.AddWithValue("@Designacao", If(NomeProvincia50, ""))
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto
@@ -163,15 +163,15 @@ Public Class ClienteCorrigir
         Return Resultado
     End Function
     ''' <summary>
-    ''' Same lookup against Tb00Paises. The parameter holds a country name.
+    ''' Same lookup against Tb00Paises.
     ''' </summary>
-    Public Shared Function BUSCAR_CODIGO_PAIS_POR_NOME(St50 As String, NomeMunicipio50 As String) As String
+    Public Shared Function BUSCAR_CODIGO_PAIS_POR_NOME(St50 As String, NomePais50 As String) As String
         Dim MinhaConexão As New OleDbConnection
         Dim MeuComando As New OleDbCommand
         MinhaConexão.ConnectionString = St50
         MinhaConexão.Open()
         MeuComando.CommandText = ("SELECT CodigoPais FROM Tb00Paises WHERE Designacao = ?")
-        MeuComando.Parameters.AddWithValue("@Designacao", If(NomeMunicipio50, ""))
+        MeuComando.Parameters.AddWithValue("@Designacao", If(NomePais50, ""))
         MeuComando.CommandType = CommandType.Text
         MeuComando.Connection = MinhaConexão
         Dim Registos As OleDbDataReader = MeuComando.ExecuteReader 'Usar esta expressão enquanto espero de um valor exacto

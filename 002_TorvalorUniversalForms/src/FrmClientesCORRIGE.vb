@@ -28,7 +28,7 @@ Public Class FrmClientesCORRIGE
             For index As Integer = 0 To totalClientes - 1
 
                 Dim idCliente As String = tabelaClientes.Rows(index).Cells(1).Value
-                Dim nomeCliente As String = tabelaClientes.Rows(index).Cells(7).Value
+                Dim formaContabilidade As String = tabelaClientes.Rows(index).Cells(7).Value
                 ' UCase makes the "Normal" written by CONTROLAR_INCONSISTENCIAS match "NORMAL"
                 ' below. So this relies on that routine having run since the last load.
                 Dim estadoDoCliente As String = UCase(tabelaClientes.Rows(index).Cells(8).Value)
@@ -39,7 +39,7 @@ Public Class FrmClientesCORRIGE
                     'Actualizar estrutura deste cliente
                     Dim registoCorrigido As Boolean = ClienteCorrigir.ACTUALIZAR_UM_CLIENTE(statusCon, _
                                                                                             idCliente, _
-                                                                                            nomeCliente, _
+                                                                                            formaContabilidade, _
                                                                                             comboPais, _
                                                                                             comboProvincia, _
                                                                                             comboMunicipio, _
@@ -115,9 +115,9 @@ Public Class FrmClientesCORRIGE
 
             'CAPTURAR DADOS DE CADA COLUNA DO DATAGRIDVIEW
             Dim codigoCategoriaCliente As String = tabelaClientes.Rows(iIndexLinhasDoDataGridView).Cells(numeroDaColunaCodigoCategoria).Value
-            Dim nomePais As String = tabelaClientes.Rows(iIndexLinhasDoDataGridView).Cells(numeroDaColunaCodigoPais).Value
-            Dim nomeProvincia As String = tabelaClientes.Rows(iIndexLinhasDoDataGridView).Cells(numeroDaColunaCodigoProvincia).Value
-            Dim nomeMunicipio As String = tabelaClientes.Rows(iIndexLinhasDoDataGridView).Cells(numeroDaColunaCodigoMunicipio).Value
+            Dim codigoPais As String = tabelaClientes.Rows(iIndexLinhasDoDataGridView).Cells(numeroDaColunaCodigoPais).Value
+            Dim codigoProvincia As String = tabelaClientes.Rows(iIndexLinhasDoDataGridView).Cells(numeroDaColunaCodigoProvincia).Value
+            Dim codigoMunicipio As String = tabelaClientes.Rows(iIndexLinhasDoDataGridView).Cells(numeroDaColunaCodigoMunicipio).Value
 
             'FAZER TRIAGEM DAS INCONSISTENCIAS, PROCURANDO QUAL FALTA
             Dim categoriaClienteExiste As Boolean = ClienteCorrigir.ESTE_CODIGO_EXISTE_NA_TABELA(rodapeConexao.Text, _
@@ -128,17 +128,17 @@ Public Class FrmClientesCORRIGE
             Dim paisExiste As Boolean = ClienteCorrigir.ESTE_CODIGO_EXISTE_NA_TABELA(rodapeConexao.Text, _
                                                                                      "Tb00Paises", _
                                                                                      "CodigoPais", _
-                                                                                     nomePais)
+                                                                                     codigoPais)
 
             Dim provinciaExiste As Boolean = ClienteCorrigir.ESTE_CODIGO_EXISTE_NA_TABELA(rodapeConexao.Text, _
                                                                                           "Tb00Provincias", _
                                                                                           "CodigoProvincia", _
-                                                                                          nomeProvincia)
+                                                                                          codigoProvincia)
 
             Dim municipioExiste As Boolean = ClienteCorrigir.ESTE_CODIGO_EXISTE_NA_TABELA(rodapeConexao.Text, _
                                                                                           "Tb00Municipios", _
                                                                                           "CodigoMunicipio", _
-                                                                                          nomeMunicipio)
+                                                                                          codigoMunicipio)
 
 
             'ESTADO DO CLIENTE
