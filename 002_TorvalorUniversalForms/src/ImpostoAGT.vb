@@ -141,7 +141,7 @@ Public Class ImpostoAGT
     ''' string, so it matches only a product whose code is empty. The product is expected to
     ''' exist, because the field reads below need a current row.
     ''' </summary>
-    Public Shared Function BUSCAR_UMA_FUNCAO_POR_CODIGO(ByVal StConexao50 As String, ByVal Codigo_Funcao_Funcionario50 As String) As ProdutosInconsistentes
+    Public Shared Function BUSCAR_UMA_FUNCAO_POR_CODIGO(ByVal StConexao50 As String, ByVal Codigo_Produto50 As String) As ProdutosInconsistentes
 
         Dim Conexao50 As New OleDb.OleDbConnection
         Dim Meucomando50 As New OleDb.OleDbCommand
@@ -149,7 +149,7 @@ Public Class ImpostoAGT
         Dim Coluna As String
         Dim Colunas01 As String
         Dim Colunas02 As String
-        Dim TabelaEmpresa50 As OleDb.OleDbDataReader
+        Dim Registos50 As OleDb.OleDbDataReader
 
         Conexao50.ConnectionString = StConexao50
         Conexao50.Open() 'Abrir Conexao
@@ -169,28 +169,28 @@ Public Class ImpostoAGT
         Meucomando50.Connection = Conexao50
         ' OLE DB binds "?" placeholders by position, not by name. Parameters must be added in
         ' the same order as the placeholders appear.
-        Meucomando50.Parameters.AddWithValue("?", If(Codigo_Funcao_Funcionario50, ""))
-        TabelaEmpresa50 = Meucomando50.ExecuteReader()
+        Meucomando50.Parameters.AddWithValue("?", If(Codigo_Produto50, ""))
+        Registos50 = Meucomando50.ExecuteReader()
         Dim Produto250 As New ProdutosInconsistentes
         Try
             ' If several rows share the code, only the first one returned is used. There is no
             ' ORDER BY, so the database decides which row that is.
-            TabelaEmpresa50.Read()
+            Registos50.Read()
 
             ' ToString turns a DBNull column into an empty string, so null fields come back as "".
-            Produto250.CodigoProduto = TabelaEmpresa50.Item("CodigoProduto").ToString
-            Produto250.Designacao = TabelaEmpresa50.Item("Designacao").ToString
-            Produto250.CodigoDoImposto = TabelaEmpresa50.Item("CodigoDoImposto").ToString
-            Produto250.CodigoDoImpostoAGT = TabelaEmpresa50.Item("CodigoDoImpostoAGT").ToString
-            Produto250.CodigoMotivo = TabelaEmpresa50.Item("CodigoMotivo").ToString
-            Produto250.TaxaDoImposto = TabelaEmpresa50.Item("TaxaDoImposto").ToString
-            Produto250.DesignacaoDoMotivo = TabelaEmpresa50.Item("DesignacaoDoMotivo").ToString
-            Produto250.NomeDoImposto = TabelaEmpresa50.Item("NomeDoImposto").ToString
-            Produto250.CodigoCategoriaImpostoAGT = TabelaEmpresa50.Item("CodigoCategoriaImpostoAGT").ToString
-            Produto250.CodigoTipoRetencao = TabelaEmpresa50.Item("CodigoTipoRetencao").ToString
-            Produto250.TaxaRetencaoNaFonte = TabelaEmpresa50.Item("TaxaRetencaoNaFonte").ToString
-            Produto250.CodigoTipoRetencaoAGT = TabelaEmpresa50.Item("CodigoTipoRetencaoAGT").ToString
-            Produto250.DescricaoRetencaoAGT = TabelaEmpresa50.Item("DescricaoRetencaoAGT").ToString
+            Produto250.CodigoProduto = Registos50.Item("CodigoProduto").ToString
+            Produto250.Designacao = Registos50.Item("Designacao").ToString
+            Produto250.CodigoDoImposto = Registos50.Item("CodigoDoImposto").ToString
+            Produto250.CodigoDoImpostoAGT = Registos50.Item("CodigoDoImpostoAGT").ToString
+            Produto250.CodigoMotivo = Registos50.Item("CodigoMotivo").ToString
+            Produto250.TaxaDoImposto = Registos50.Item("TaxaDoImposto").ToString
+            Produto250.DesignacaoDoMotivo = Registos50.Item("DesignacaoDoMotivo").ToString
+            Produto250.NomeDoImposto = Registos50.Item("NomeDoImposto").ToString
+            Produto250.CodigoCategoriaImpostoAGT = Registos50.Item("CodigoCategoriaImpostoAGT").ToString
+            Produto250.CodigoTipoRetencao = Registos50.Item("CodigoTipoRetencao").ToString
+            Produto250.TaxaRetencaoNaFonte = Registos50.Item("TaxaRetencaoNaFonte").ToString
+            Produto250.CodigoTipoRetencaoAGT = Registos50.Item("CodigoTipoRetencaoAGT").ToString
+            Produto250.DescricaoRetencaoAGT = Registos50.Item("DescricaoRetencaoAGT").ToString
         Finally
             ' Closing the connection also ends the open reader.
             Conexao50.Close()
@@ -212,7 +212,7 @@ Public Class ImpostoAGT
         Dim Coluna As String
         Dim Colunas01 As String
         Dim Colunas02 As String
-        Dim TabelaEmpresa50 As OleDb.OleDbDataReader
+        Dim Registos50 As OleDb.OleDbDataReader
         Dim CodigoCategoriaImposto As String
 
         Conexao50.ConnectionString = StConexao50
@@ -231,11 +231,11 @@ Public Class ImpostoAGT
         Meucomando50.Connection = Conexao50
         Meucomando50.Parameters.AddWithValue("?", If(IdImpostoSige50, ""))
 
-        TabelaEmpresa50 = Meucomando50.ExecuteReader()
+        Registos50 = Meucomando50.ExecuteReader()
 
         ' A tax code with no row, or with a null category, gives "".
         CodigoCategoriaImposto = ""
-        If TabelaEmpresa50.Read() Then CodigoCategoriaImposto = TabelaEmpresa50.Item(0).ToString
+        If Registos50.Read() Then CodigoCategoriaImposto = Registos50.Item(0).ToString
 
         Conexao50.Close()
 

@@ -18,7 +18,7 @@ Public Class ProdutosInconsistentes
     ''' Returns one product's tax and withholding fields. The code must match an existing row,
     ''' because only the first row is read and fields are taken from it without checking.
     ''' </summary>
-    Public Shared Function BUSCAR_UMA_FUNCAO_POR_CODIGO(ByVal StConexao50 As String, ByVal Codigo_Funcao_Funcionario50 As String) As ProdutosInconsistentes
+    Public Shared Function BUSCAR_UMA_FUNCAO_POR_CODIGO(ByVal StConexao50 As String, ByVal Codigo_Produto50 As String) As ProdutosInconsistentes
         'criar uma conexao rapida
         Dim Conn As New OleDb.OleDbConnection, Cmd As New OleDb.OleDbCommand, St As String, CamposAler, CamposActuais, StCampos As String
         'Abrir a conexao
@@ -40,30 +40,30 @@ Public Class ProdutosInconsistentes
         Cmd.Connection = Conn
         ' OLE DB binds "?" by position, so the name is only a label. A null code is sent as an
         ' empty string.
-        Cmd.Parameters.AddWithValue("@CodigoProduto", If(Codigo_Funcao_Funcionario50, ""))
+        Cmd.Parameters.AddWithValue("@CodigoProduto", If(Codigo_Produto50, ""))
         'Criar um data ader que vai armazenar a informacao seleccinoada pelo comando SQL!
         Dim dr As OleDb.OleDbDataReader = Cmd.ExecuteReader
-        Dim FUNCAO_FUNCIONARIO As New ProdutosInconsistentes
+        Dim PRODUTO As New ProdutosInconsistentes
         Try
             dr.Read()
             'Ler as informacoes contidas no Datareader
-            FUNCAO_FUNCIONARIO.CodigoProduto = dr("CodigoProduto").ToString
-            FUNCAO_FUNCIONARIO.Designacao = dr("Designacao").ToString
-            FUNCAO_FUNCIONARIO.CodigoDoImposto = dr("CodigoDoImposto").ToString
-            FUNCAO_FUNCIONARIO.CodigoDoImpostoAGT = dr("CodigoDoImpostoAGT").ToString
-            FUNCAO_FUNCIONARIO.CodigoMotivo = dr("CodigoMotivo").ToString
-            FUNCAO_FUNCIONARIO.TaxaDoImposto = dr("TaxaDoImposto").ToString
-            FUNCAO_FUNCIONARIO.DesignacaoDoMotivo = dr("DesignacaoDoMotivo").ToString
-            FUNCAO_FUNCIONARIO.NomeDoImposto = dr("NomeDoImposto").ToString
-            FUNCAO_FUNCIONARIO.CodigoCategoriaImpostoAGT = dr("CodigoCategoriaImpostoAGT").ToString
-            FUNCAO_FUNCIONARIO.CodigoTipoRetencao = dr("CodigoTipoRetencao").ToString
-            FUNCAO_FUNCIONARIO.TaxaRetencaoNaFonte = dr("TaxaRetencaoNaFonte").ToString
-            FUNCAO_FUNCIONARIO.CodigoTipoRetencaoAGT = dr("CodigoTipoRetencaoAGT").ToString
-            FUNCAO_FUNCIONARIO.DescricaoRetencaoAGT = dr("DescricaoRetencaoAGT").ToString
+            PRODUTO.CodigoProduto = dr("CodigoProduto").ToString
+            PRODUTO.Designacao = dr("Designacao").ToString
+            PRODUTO.CodigoDoImposto = dr("CodigoDoImposto").ToString
+            PRODUTO.CodigoDoImpostoAGT = dr("CodigoDoImpostoAGT").ToString
+            PRODUTO.CodigoMotivo = dr("CodigoMotivo").ToString
+            PRODUTO.TaxaDoImposto = dr("TaxaDoImposto").ToString
+            PRODUTO.DesignacaoDoMotivo = dr("DesignacaoDoMotivo").ToString
+            PRODUTO.NomeDoImposto = dr("NomeDoImposto").ToString
+            PRODUTO.CodigoCategoriaImpostoAGT = dr("CodigoCategoriaImpostoAGT").ToString
+            PRODUTO.CodigoTipoRetencao = dr("CodigoTipoRetencao").ToString
+            PRODUTO.TaxaRetencaoNaFonte = dr("TaxaRetencaoNaFonte").ToString
+            PRODUTO.CodigoTipoRetencaoAGT = dr("CodigoTipoRetencaoAGT").ToString
+            PRODUTO.DescricaoRetencaoAGT = dr("DescricaoRetencaoAGT").ToString
         Finally
             Conn.Close()
         End Try
-        Return FUNCAO_FUNCIONARIO
+        Return PRODUTO
     End Function
 
     ''' <summary>
@@ -91,21 +91,21 @@ Public Class ProdutosInconsistentes
         Cmd.Connection = Conn
         'Criar um data ader que vai armazenar a informacao seleccinoada pelo comando SQL!
         Dim dr As OleDb.OleDbDataReader = Cmd.ExecuteReader
-        Dim FUNCAO_FUNCIONARIO As ProdutosInconsistentes
-        Dim List As New List(Of ProdutosInconsistentes), Cont As Integer, NomeCamp As String
+        Dim PRODUTO As ProdutosInconsistentes
+        Dim List As New List(Of ProdutosInconsistentes), Cont As Integer, CodigoProduto50 As String
         'Ler as informacoes contidas no Datareader-->
         Cont = 0
         Try
             While dr.Read = True
                 'Pode ler
-                NomeCamp = dr.GetString(0)
+                CodigoProduto50 = dr.GetString(0)
                 'Ler as informacoes contidas no Datareader
-                FUNCAO_FUNCIONARIO = New ProdutosInconsistentes
+                PRODUTO = New ProdutosInconsistentes
                 ' Each product opens a second connection while this reader still holds the first one.
                 ' The connection string must allow that.
-                FUNCAO_FUNCIONARIO = BUSCAR_UMA_FUNCAO_POR_CODIGO(StConexao50, NomeCamp)
+                PRODUTO = BUSCAR_UMA_FUNCAO_POR_CODIGO(StConexao50, CodigoProduto50)
 
-                List.Add(FUNCAO_FUNCIONARIO)
+                List.Add(PRODUTO)
 
             End While
         Finally
@@ -196,8 +196,8 @@ Public Class ProdutosInconsistentes
         Cmd.Connection = Conn
         'Criar um data ader que vai armazenar a informacao seleccinoada pelo comando SQL!
         Dim dr As OleDb.OleDbDataReader = Cmd.ExecuteReader
-        Dim FUNCAO_FUNCIONARIO As ProdutosInconsistentes
-        Dim List As New List(Of ProdutosInconsistentes), Cont As Integer, NomeCamp, NomeCamp2 As String
+        Dim PRODUTO As ProdutosInconsistentes
+        Dim List As New List(Of ProdutosInconsistentes), Cont As Integer, CodigoProduto50, CodigoDoImposto50 As String
         'Ler as informacoes contidas no Datareader-->
         Cont = 0
         Dim Correccoes As Integer
@@ -206,19 +206,19 @@ Public Class ProdutosInconsistentes
             While dr.Read = True
                 'Pode ler
                 Cont = Cont + 1
-                NomeCamp = dr.GetString(0)
-                NomeCamp2 = dr(1).ToString
+                CodigoProduto50 = dr.GetString(0)
+                CodigoDoImposto50 = dr(1).ToString
 
                 'Buscar o novo codigo da categoria do imposto
                 Dim CodigoCategoriaImposto As String
-                CodigoCategoriaImposto = ImpostoAGT.BUSCAR_CODIGO_CATEGORIA_IMPOSTO_POR_CODIGO_IMPOSTO_SIGE(StConexao50, NomeCamp2)
+                CodigoCategoriaImposto = ImpostoAGT.BUSCAR_CODIGO_CATEGORIA_IMPOSTO_POR_CODIGO_IMPOSTO_SIGE(StConexao50, CodigoDoImposto50)
 
                 'Daqui sempre
                 Dim c1 As Boolean, c2 As Boolean
                 ' The product is written before its sale lines. Each write opens and commits on its
                 ' own connection, so if the second call throws, the product keeps the new category.
-                c1 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_PRODUTO(StConexao50, NomeCamp, CodigoCategoriaImposto)
-                c2 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_DETALHE_VENDA(StConexao50, NomeCamp, CodigoCategoriaImposto)
+                c1 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_PRODUTO(StConexao50, CodigoProduto50, CodigoCategoriaImposto)
+                c2 = ACTUALIZAR_CODIGO_CATEGORIA_IMPOSTO_NO_DETALHE_VENDA(StConexao50, CodigoProduto50, CodigoCategoriaImposto)
 
                 ' Only the product result counts: 10 products each matching one row give 10, whatever
                 ' c2 returned.
