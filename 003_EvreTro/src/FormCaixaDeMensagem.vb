@@ -16,12 +16,12 @@ Public Class FormCaixaDeMensagem
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The message, window title and type come from the hidden footer labels, which a caller sets
         ' before showing the dialog.
-        Dim TEXTO_TITULO_MENSAGEM As String = Me.rodapeMensagem.Text
-        Dim TEXTO_RODAPE As String = Me.rodapeTitulo.Text
-        Dim TIPONOT7387 As String = Me.rodapeTipo.Text
+        Dim TEXTO_MENSAGEM As String = Me.rodapeMensagem.Text
+        Dim TEXTO_TITULO As String = Me.rodapeTitulo.Text
+        Dim TIPO_NOTIFICACAO As String = Me.rodapeTipo.Text
 
 
-        CARREGAR_IMAGEM(TIPONOT7387, TEXTO_TITULO_MENSAGEM, TEXTO_RODAPE)
+        CARREGAR_IMAGEM(TIPO_NOTIFICACAO, TEXTO_MENSAGEM, TEXTO_TITULO)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
