@@ -46,11 +46,11 @@ Public Class frmBuscas
         ' Implicit conversion: non-numeric text throws before anything is saved. The same box
         ' picks the row when the photo is read back.
         Dim idCodigo As Integer = textopesquisa1.Text
-        Dim databaseSystem As String = "Fotos"
+        Dim campoFoto As String = "Fotos"
         Dim database As String = Caminho_do_Banco
         ' Writes whatever image Quadro holds, including none, into Fotos for the Alunos row with
         ' this Codigo.
-        Dim resultado As Boolean = Actalizar_Foto_Num_Banco_com_quadro(database, "Alunos", databaseSystem, Quadro, "Codigo", idCodigo)
+        Dim resultado As Boolean = Actalizar_Foto_Num_Banco_com_quadro(database, "Alunos", campoFoto, Quadro, "Codigo", idCodigo)
         If resultado = True Then
             MessageBox.Show("Foto gravada com sucesso!")
         Else
@@ -65,8 +65,8 @@ Public Class frmBuscas
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Dim idCodigo As Integer = textopesquisa1.Text
         Dim db As String = Caminho_do_Banco
-        Dim databaseSystem As String = "Fotos"
-        Quadro.Image = BUSCAR_UMA_FOTO_NO_ACCESS_por_filtro_inteiro(db, "Alunos", databaseSystem, "Codigo", idCodigo)
+        Dim campoFoto As String = "Fotos"
+        Quadro.Image = BUSCAR_UMA_FOTO_NO_ACCESS_por_filtro_inteiro(db, "Alunos", campoFoto, "Codigo", idCodigo)
     End Sub
     Private Sub CARREGAR_GRELHA()
         PREENCHER_GRELHA_APARTIR_DE_UMA_TABELA(Tabela, Caminho80, "Alunos")
