@@ -187,9 +187,9 @@ Public Class F000DATAS
 
         Dim soma As Integer
         minutoSaida = Microsoft.VisualBasic.Right(textoDataSaida.Text, 2)
-        Dim lista As String = "M"
+        Dim unidade As String = "M"
 
-        soma = Torvalor.Tempo.DIFERENCA_DE_TEMPO_ENTRE_DUAS_HORAS_DO_MESMO_DIA(hrEntrada, minutoEntrada, hrSaida, minutoSaida, lista)
+        soma = Torvalor.Tempo.DIFERENCA_DE_TEMPO_ENTRE_DUAS_HORAS_DO_MESMO_DIA(hrEntrada, minutoEntrada, hrSaida, minutoSaida, unidade)
 
         ' The Integer becomes text by implicit conversion.
         legendaMinutos.Text = soma
