@@ -70,7 +70,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         ' The "Permitir lista vazia" box starts checked, so empty lists are allowed by default.
-        Dim SoOnce As Boolean = selectorpermitirListaVazia.Checked
+        Dim permitirListaVazia As Boolean = selectorpermitirListaVazia.Checked
         ' The key box is filled from the form's resources at start-up and may be edited before
         ' clicking.
         Dim pChavePrivada As String = textoChavePrivada.Text
@@ -89,7 +89,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
         Dim documentoTEXTO As Object
 
         documentoTEXTO = _
-            FacturacaoElectronica.ConverterFE.DE_DOCUMENTO_PARA_DOCUMENTO_JSON(documentoClassico_, SoOnce)
+            FacturacaoElectronica.ConverterFE.DE_DOCUMENTO_PARA_DOCUMENTO_JSON(documentoClassico_, permitirListaVazia)
 
 
         ' documentoTEXTO is an Object and is turned into a string on assignment.
@@ -102,7 +102,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        Dim SoOnce As Boolean = selectorpermitirListaVazia.Checked
+        Dim permitirListaVazia As Boolean = selectorpermitirListaVazia.Checked
         Dim pChavePrivada As String = textoChavePrivada.Text
         Dim pNIF As String = Agora.NifDaEmpresa
         Dim listaDeDocumentos As List(Of FacturacaoElectronica.Documento)
@@ -178,7 +178,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
         softwareInfosoftwareVersionNumber, _
         cassinaturaOK, _
         listaDeDocumentos, _
-        SoOnce
+        permitirListaVazia
         )
 
 
@@ -201,7 +201,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim SoOnce As Boolean = selectorpermitirListaVazia.Checked
+        Dim permitirListaVazia As Boolean = selectorpermitirListaVazia.Checked
         Dim pChavePrivada As String = textoChavePrivada.Text
         Dim pNIF As String = Agora.NifDaEmpresa
 
@@ -220,7 +220,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
         Dim documentoTEXTO As Object
 
         documentoTEXTO = _
-            FacturacaoElectronica.ConverterFE.DE_DOCUMENTO_PARA_DOCUMENTO_JSON(documentoClassico_, SoOnce)
+            FacturacaoElectronica.ConverterFE.DE_DOCUMENTO_PARA_DOCUMENTO_JSON(documentoClassico_, permitirListaVazia)
 
 
 
@@ -292,7 +292,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
     ''' Shows the raw withholding list; Button13 shows the same list wrapped.
     ''' </summary>
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-        Dim SoOnce As Boolean = selectorpermitirListaVazia.Checked
+        Dim permitirListaVazia As Boolean = selectorpermitirListaVazia.Checked
         Dim retencao As New FacturacaoElectronica.RetencoesNaFonteDoDocumento
         Dim listaRETENCAO As List(Of FacturacaoElectronica.RetencoesNaFonteDoDocumento) 'Criar a lista certa(sem mil propriedade)
         Dim textoListaRETECAO As String
@@ -301,12 +301,12 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
 
         listaRETENCAO = FacturacaoElectronica.DadosFEParaTestes.CRIA_LISTA_DE_RETENCOES
 
-        textoListaRETECAO = FacturacaoElectronica.ConverterFE.DE_LISTA_DE_RETENCOES_PARA_JSON(listaRETENCAO, SoOnce)
+        textoListaRETECAO = FacturacaoElectronica.ConverterFE.DE_LISTA_DE_RETENCOES_PARA_JSON(listaRETENCAO, permitirListaVazia)
         textoCasaGrande.Text = textoListaRETECAO
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        Dim SoOnce As Boolean = selectorpermitirListaVazia.Checked
+        Dim permitirListaVazia As Boolean = selectorpermitirListaVazia.Checked
         Dim textoListaRETECAO As String
         Dim inicio As String = "{" & vbNewLine & """AtributoSoDeTeste"": ""ValorSoDeTeste""," & vbNewLine
         Dim fim As String = vbNewLine & "}"
@@ -319,7 +319,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
 
         listaRETENCAO = FacturacaoElectronica.DadosFEParaTestes.CRIA_LISTA_DE_RETENCOES
 
-        textoListaRETECAO = FacturacaoElectronica.ConverterFE.DE_LISTA_DE_RETENCOES_PARA_JSON(listaRETENCAO, SoOnce)
+        textoListaRETECAO = FacturacaoElectronica.ConverterFE.DE_LISTA_DE_RETENCOES_PARA_JSON(listaRETENCAO, permitirListaVazia)
 
         textoListaRETECAO = inicio & "" & textoListaRETECAO
         textoListaRETECAO = textoListaRETECAO & fim
@@ -364,7 +364,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
-        Dim SoOnce As Boolean = selectorpermitirListaVazia.Checked
+        Dim permitirListaVazia As Boolean = selectorpermitirListaVazia.Checked
         Dim pChavePrivada As String = textoChavePrivada.Text
         Dim pNIF As String = Agora.NifDaEmpresa
 
@@ -382,7 +382,7 @@ Partial Public Class F000MENU_FACTURACAO_ELECTRONICA
         Dim documentoTEXTO As Object
 
         documentoTEXTO = _
-            FacturacaoElectronica.ConverterFE.DE_DOCUMENTO_PARA_DOCUMENTO_JSON(documentoClassico_, SoOnce)
+            FacturacaoElectronica.ConverterFE.DE_DOCUMENTO_PARA_DOCUMENTO_JSON(documentoClassico_, permitirListaVazia)
 
 
         textoCasaGrande.Text = documentoTEXTO
