@@ -46,7 +46,7 @@ Public Class frmRelatorioDeFuncionarios
                 MessageBox.Show(renderer.Name.Trim)
 
                 ' "optionally hide extension"
-                Dim ft As System.Reflection.FieldInfo = CType(renderer, Object).GetType.GetField("m_isVisible", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance))
+                Dim ft As System.Reflection.FieldInfo = renderer.GetType.GetField("m_isVisible", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance))
                 ft.SetValue(renderer, False)
             End If
         Next
