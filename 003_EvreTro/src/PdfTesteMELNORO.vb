@@ -121,7 +121,7 @@ Public Class PdfTesteMELNORO
         ' Split into three phrases so only the number uses the red font; the year is the year of
         ' printing, not taken from any parameter.
         Dim phraseTitulo As New Phrase("DECLARAÇÃO DE SERVÍÇO Nº ", myFont50)
-        Dim phraseNumero As New Phrase(CStr(Numero_Declaracao), myFont14)
+        Dim phraseNumero As New Phrase(Numero_Declaracao, myFont14)
         Dim phraseAno As New Phrase("/" & CStr(Now.Year), myFont50)
 
         Dim paragraphTitulo As New Paragraph
