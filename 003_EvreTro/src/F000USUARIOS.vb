@@ -101,13 +101,13 @@ Public Class F000USUARIOS
     ''' goes through as an empty string.
     ''' </summary>
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
-        Dim af As String = de_Conexao.torvalor_STRING_DE_COMEXAO
+        Dim stringConexao As String = de_Conexao.torvalor_STRING_DE_COMEXAO
         'Buscar o nome de utioizador
         Dim nome_de_usaurio As String = textoUsuario.Text
         'Bsucara senha
         Dim senha As String = textoSenha.Text
         'faer o loog in 
-        Dim este_usaurio_existe As Boolean = Utilizador.ESTE_USUARIO_EXISTE(af, nome_de_usaurio, senha)
+        Dim este_usaurio_existe As Boolean = Utilizador.ESTE_USUARIO_EXISTE(stringConexao, nome_de_usaurio, senha)
         ' The Boolean is converted to text, so the box shows only "True" or "False".
         MessageBox.Show(este_usaurio_existe)
     End Sub
@@ -117,8 +117,8 @@ Public Class F000USUARIOS
     ''' ADICIONAR_USUARIO_PADRAO1.
     ''' </summary>
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
-        Dim af As String = de_Conexao.torvalor_STRING_DE_COMEXAO
-        Dim adicionou As Boolean = Utilizador.ADICIONAR_USUARIO_PADRAO1(af)
+        Dim stringConexao As String = de_Conexao.torvalor_STRING_DE_COMEXAO
+        Dim adicionou As Boolean = Utilizador.ADICIONAR_USUARIO_PADRAO1(stringConexao)
         ' Any False result is reported as the admin already existing. No other failure is told
         ' apart here.
         If adicionou = True Then
