@@ -18,20 +18,20 @@ Public Class F000FICHEIROS
 
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        Dim NOME As String
-        Dim PASTA As String
+        Dim CAMINHO_DO_FICHEIRO As String
+        Dim NOME_DO_FICHEIRO As String
         Dim CAMINHO_COMPLELTO_PASTA As String
 
 
-        NOME = textoNumero.Text
+        CAMINHO_DO_FICHEIRO = textoNumero.Text
 
-        PASTA = "AGDIAGNOSTIC.nata"
+        NOME_DO_FICHEIRO = "AGDIAGNOSTIC.nata"
 
 
 
-        ' NOME is the raw text of textoNumero, which may be a path Button1 put there. The result
-        ' is shown unchanged.
-        CAMINHO_COMPLELTO_PASTA = torvalor.Ficheiro.BUSCAR_COMPLETO_DA_PASTA_DESTE_FICHEIRO(NOME, PASTA)
+        ' CAMINHO_DO_FICHEIRO is the raw text of textoNumero, which may be a path Button1 put
+        ' there. The result is shown unchanged.
+        CAMINHO_COMPLELTO_PASTA = torvalor.Ficheiro.BUSCAR_COMPLETO_DA_PASTA_DESTE_FICHEIRO(CAMINHO_DO_FICHEIRO, NOME_DO_FICHEIRO)
         legendaCaminhoDaPasta.Text = CAMINHO_COMPLELTO_PASTA
 
     End Sub
@@ -51,11 +51,11 @@ Public Class F000FICHEIROS
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        Dim CAMINHO_DO_FICHEIRO As String
+        Dim CAMINHO_DA_PASTA As String
 
-        CAMINHO_DO_FICHEIRO = torvalor.Ficheiro.BUSCAR_CAMINHO_DE_UMA_PASTA_NO_PC
+        CAMINHO_DA_PASTA = torvalor.Ficheiro.BUSCAR_CAMINHO_DE_UMA_PASTA_NO_PC
 
-        MessageBox.Show(CAMINHO_DO_FICHEIRO)
+        MessageBox.Show(CAMINHO_DA_PASTA)
 
     End Sub
 
